@@ -79,7 +79,7 @@ Partial Public Class frmMain
         ' InitControl selects cboBolt index 2, so the five bolt entries must be in the list before
         ' that call.
         For i = 0 To 4
-            cboBolt.Items.Add(blt_c(i))
+            cboBolt.Items.Add(BoltSizes(i))
         Next
 
 

@@ -167,7 +167,7 @@ Partial Public Class frmMain
     '印刷スタイル設定
     Private Sub mnuPrnStyle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPrnStyle.Click
 
-        Dim f As New frmPrnStyle
+        Dim f As New PageLayoutForm
         f.ShowDialog()
         ' A form shown with ShowDialog is not disposed on close, so it is disposed here.
         f.Dispose()
@@ -191,17 +191,17 @@ Partial Public Class frmMain
                 pr_flag(Idx) = 1
             Next
         Else 'データ選択出力の場合
-            Dim s As New frmSelectData()
-            s.m_Job = 2
-            s.m_Count = Counter
-            ReDim s.m_Title(Counter)
-            ReDim s.m_Select(Counter)
+            Dim s As New TitleSelectionForm()
+            s.Result = 2
+            s.ItemCount = Counter
+            ReDim s.Titles(Counter)
+            ReDim s.SelectedIndices(Counter)
             For Idx = 0 To Counter - 1
-                s.m_Title(Idx) = Data(Idx).title
+                s.Titles(Idx) = Data(Idx).title
             Next
             If s.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 For Idx = 0 To Counter - 1
-                    pr_flag(Idx + 1) = s.m_Select(Idx)
+                    pr_flag(Idx + 1) = s.SelectedIndices(Idx)
                 Next
                 s.Dispose()
             Else
@@ -235,7 +235,7 @@ Partial Public Class frmMain
     Private Sub mnuPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPreview.Click
         Dim Idx As Integer
         Dim OK As Integer
-        Dim f As New frmPreview
+        Dim f As New PrintPreviewForm
 
         If Counter = 0 Then Exit Sub
         If CurMode > 0 Then Call PutCurData() 'コントロールに入力中のデータを保存
@@ -255,7 +255,7 @@ Partial Public Class frmMain
             PrintDocument1.DocumentName = CurName
         End If
 
-        f.PrintPreviewControl1.Document = PrintDocument1
+        CType(f.Controls("PreviewControl"), PrintPreviewControl).Document = PrintDocument1
         OK = 0
         If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
             OK = 1
@@ -309,18 +309,18 @@ Partial Public Class frmMain
         Dim TmpFile As String
         Dim b As Integer
 
-        Dim s As New frmSelectData()
+        Dim s As New TitleSelectionForm()
 
         If Counter = 0 Then Exit Sub
 
         '削除データを選択
-        s.m_Job = Del_Mark
-        s.m_Count = Counter                       '最大データ数
-        ReDim s.m_Title(Counter)
-        ReDim s.m_Select(Counter)
+        s.Result = Del_Mark
+        s.ItemCount = Counter                     '最大データ数
+        ReDim s.Titles(Counter)
+        ReDim s.SelectedIndices(Counter)
 
         For i = 0 To Counter - 1
-            s.m_Title(i) = Data(i).title
+            s.Titles(i) = Data(i).title
         Next
 
         If s.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -330,7 +330,7 @@ Partial Public Class frmMain
 
                 b = 0
                 For i = 0 To Counter - 1
-                    If s.m_Select(i) = 0 Then
+                    If s.SelectedIndices(i) = 0 Then
                         b = b + 1    '有効データの数
                         ' Only records the user left unselected are written, in their original
                         ' order, so reading them back compacts the array.
@@ -339,7 +339,7 @@ Partial Public Class frmMain
                 Next
                 ' The record after the kept ones is written too, but only the first b records are
                 ' read back below.
-                FilePut(1, Data(s.m_Select(Counter)))        '一番端は常に有効データ
+                FilePut(1, Data(s.SelectedIndices(Counter)))        '一番端は常に有効データ
                 FileClose(1)
 
                 '残ったデータを読み込む
@@ -351,6 +351,7 @@ Partial Public Class frmMain
                     FileGet(1, Data(i))
                 Next
                 FileClose(1)
+                InitData(Counter)
 
                 ' Tag stays 0 while the list and its selection are rebuilt, and goes back to 1
                 ' only after the current case is loaded and shown.
@@ -387,24 +388,23 @@ Partial Public Class frmMain
         Dim i As Integer
         Dim TmpFile As String
 
-        Dim s As New frmSortData()
+        Dim s As New ItemPickerForm()
 
         If Counter = 0 Then Exit Sub
 
-        s.m_Count = Counter                       '最大データ数
-        ReDim s.m_Title(Counter)
-        ReDim s.m_Sort(Counter)
+        ReDim s.Titles(Counter - 1)
+        ReDim s.Codes(Counter - 1)
 
         For i = 0 To Counter - 1
-            s.m_Title(i) = Data(i).title
+            s.Titles(i) = Data(i).title
+            s.Codes(i) = i
         Next
         If s.ShowDialog() = Windows.Forms.DialogResult.OK Then
             TmpFile = GetTempFile(2, 5)
             FileOpen(1, TmpFile, OpenMode.Binary, OpenAccess.Write)
-            For i = 1 To Counter
-                ' m_Sort holds 1-based case numbers in their new order, so subtracting 1 gives the
-                ' Data index.
-                FilePut(1, Data(s.m_Sort(i) - 1))
+            For i = 0 To Counter - 1
+                ' Codes holds the Data indices in their new order.
+                FilePut(1, Data(s.Codes(i)))
             Next
             ' Slot Counter is carried along, so all Counter+1 array entries go through the temp
             ' file and come back.
@@ -470,7 +470,7 @@ Partial Public Class frmMain
 
     'Version情報
     Private Sub mnuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAbout.Click
-        Dim f As New frmAbout
+        Dim f As New AboutForm
 
         f.ShowDialog()
 

@@ -564,6 +564,9 @@ Module MainMod
         ' must stay within 0 to 3, because datf2, dati3 and resf have three rows.
         PutKantanInfo(nMaterial, (3 - nload), nload, UserName, OutFile)
         OutFile.Close()
+        ' nNode and nMemb hold upper indices here; Main stores counts, as for XML.
+        nNode += 1
+        nMemb += 1
         Return (1)
     End Function
     Private Sub PutKantanInfo(nMatList As Integer, SumLoad As Integer, LoadSet As Integer, UserName() As String, OutFile As IO.StreamWriter)

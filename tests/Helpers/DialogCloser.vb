@@ -12,8 +12,9 @@ Public Class DialogCloser
     Private ReadOnly m_Timer As New Timer With {.Interval = 150}
     Private ReadOnly m_Answer As Func(Of Form, DialogResult)
     Private ReadOnly m_Known As New HashSet(Of Form)
+    Private ReadOnly m_Answered As New Dictionary(Of Form, DialogResult)
 
-    ''' <param name="answer">Gives the result for each dialog found; the default answers OK.</param>
+    ''' <param name="answer">Gives the result for each dialog found (None leaves it open); the default answers OK.</param>
     Public Sub New(Optional answer As Func(Of Form, DialogResult) = Nothing)
         m_Answer = If(answer, Function(f) DialogResult.OK)
         For Each f As Form In Application.OpenForms
@@ -36,11 +37,30 @@ Public Class DialogCloser
     Private Sub OnTick(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If f.Modal AndAlso Not m_Known.Contains(f) AndAlso f.Visible Then
-                Seen.Add(TextOf(f))
-                f.DialogResult = m_Answer(f)
-                If f.DialogResult = DialogResult.None Then m_Known.Add(f)
+                ' The answer is given again on each tick until the dialog has closed, since one
+                ' given before its modal loop starts is lost.
+                If Not m_Answered.ContainsKey(f) Then
+                    Seen.Add(TextOf(f))
+                    m_Answered(f) = m_Answer(f)
+                End If
+                If m_Answered(f) = DialogResult.None Then
+                    m_Known.Add(f)
+                Else
+                    Answer(f, m_Answered(f))
+                End If
             End If
         Next
+    End Sub
+
+    ''' <summary>Clicks the dialog's button for the answer where it has one, else sets the result.</summary>
+    Private Shared Sub Answer(f As Form, result As DialogResult)
+        For Each btn As Button In f.Controls.OfType(Of Button)()
+            If btn.DialogResult = result Then
+                btn.PerformClick()
+                Return
+            End If
+        Next
+        f.DialogResult = result
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

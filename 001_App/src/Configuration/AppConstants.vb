@@ -6,7 +6,7 @@ Namespace Configuration
 ''' Shared settings for the whole tool: registry key paths, file names, layout sizes, print fonts
 ''' and unit labels.
 ''' </summary>
-Module AppConstants
+Public Module AppConstants
     ''' <summary>
     ''' These are relative key paths and name no registry hive.
     ''' </summary>

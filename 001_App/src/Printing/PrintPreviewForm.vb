@@ -57,7 +57,7 @@ Public Class PrintPreviewForm
         currentZoom = curStyle
 
         '*****ページの設定
-        plotPages = 1
+        plotPages = CountPages(Me.PreviewControl.Document)
         Me.PreviewControl.Document.PrinterSettings.ToPage = plotPages
 
         currentPlot = 1
@@ -114,14 +114,27 @@ Public Class PrintPreviewForm
         currentPlot = Me.PreviewControl.StartPage
         currentPlot = currentPlot + 1
 
-        ' When plotPages = 1, one step forward (0 to 1) disables Next.
-        If currentPlot >= plotPages Then
+        ' StartPage is zero-based, so the last page is plotPages - 1.
+        If currentPlot >= plotPages - 1 Then
             Me.NextButton.Enabled = False
         End If
 
         Me.PreviewControl.StartPage = currentPlot
 
     End Sub
+
+    'ページ数(ドキュメントをメモリ上に出力して数える)
+    Private Function CountPages(ByVal doc As PrintDocument) As Integer
+        Dim saved As PrintController = doc.PrintController
+        Dim counter As New PreviewPrintController()
+        doc.PrintController = counter
+        Try
+            doc.Print()
+        Finally
+            doc.PrintController = saved
+        End Try
+        Return counter.GetPreviewPageInfo().Length
+    End Function
 
     Private Sub cboStyle_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles StyleComboBox.SelectedIndexChanged
         Me.PreviewControl.Zoom = zoomValue(StyleComboBox.SelectedIndex)

@@ -56,5 +56,12 @@ Public Class ParameterForm
     Private Sub chkShowAll_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowAllCheck.CheckedChanged
     End Sub
 
+    'ダブルクリックした形状を選択する
+    Private Sub ParamList_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        If ParamList.SelectedItems.Count = 0 Then Exit Sub
+        SelectedShape = ParamList.SelectedItems(0).Index
+        ShapeName = ParamList.SelectedItems(0).Text
+    End Sub
+
 End Class
 End Namespace

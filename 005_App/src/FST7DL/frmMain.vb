@@ -546,6 +546,18 @@ Public Class frmMain
 
     End Sub
 
+    ''' <summary>
+    ''' Opens a document or address with the program the system gives for it. Mono does not hand
+    ''' it on to the desktop itself, so there xdg-open is started with the path.
+    ''' </summary>
+    Private Sub OpenDocument(ByVal strFile As String)
+        Try
+            Process.Start(strFile)
+        Catch ex As System.ComponentModel.Win32Exception
+            Process.Start("xdg-open", """" + strFile.Replace(PATH_CHAR, Path.DirectorySeparatorChar) + """")
+        End Try
+    End Sub
+
     Private Sub GetNRInfo()
         Dim strExe As String
         Dim psi As ProcessStartInfo
@@ -885,7 +897,7 @@ Public Class frmMain
                 strFile = strExDir + PATH_CHAR & strExSel(i)
                 ' Files go to the Recycle Bin. Errors are reported by the shell dialog, and the
                 ' exception is ignored so the list is still refreshed.
-                My.Computer.FileSystem.DeleteFile(strFile, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin)
+                My.Computer.FileSystem.DeleteFile(strFile, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin, FileIO.UICancelOption.ThrowException)
             Next
         Catch ex As Exception
         End Try
@@ -927,7 +939,7 @@ Public Class frmMain
             MsgBox(ERR_MSG2, MsgBoxStyle.Critical, "エラー")
             Exit Sub
         End If
-        Process.Start(strFile)
+        OpenDocument(strFile)
 
     End Sub
 
@@ -939,7 +951,7 @@ Public Class frmMain
             MsgBox(ERR_MSG2, MsgBoxStyle.Critical, "エラー")
             Exit Sub
         End If
-        Process.Start(strFile)
+        OpenDocument(strFile)
 
     End Sub
 
@@ -951,7 +963,7 @@ Public Class frmMain
             MsgBox(ERR_MSG2, MsgBoxStyle.Critical, "エラー")
             Exit Sub
         End If
-        Process.Start(strFile)
+        OpenDocument(strFile)
 
     End Sub
 
@@ -963,7 +975,7 @@ Public Class frmMain
             MsgBox(ERR_MSG2, MsgBoxStyle.Critical, "エラー")
             Exit Sub
         End If
-        Process.Start(strFile)
+        OpenDocument(strFile)
 
     End Sub
 
@@ -1023,7 +1035,7 @@ Public Class frmMain
             MsgBox("history.htm が見つかりません", MsgBoxStyle.Critical, "エラー")
             Exit Sub
         End If
-        Process.Start(strFile)
+        OpenDocument(strFile)
 
     End Sub
 
@@ -1035,12 +1047,12 @@ Public Class frmMain
             MsgBox("about.htm が見つかりません", MsgBoxStyle.Critical, "エラー")
             Exit Sub
         End If
-        Process.Start(strFile)
+        OpenDocument(strFile)
 
     End Sub
 
     Private Sub LinkManual_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkManual.LinkClicked
-        Process.Start("http://www.vendor.example/manual.html")
+        OpenDocument("http://www.vendor.example/manual.html")
     End Sub
 
     Private Sub LinkActivate_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkActivate.LinkClicked

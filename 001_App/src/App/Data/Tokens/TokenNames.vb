@@ -3,7 +3,7 @@ Namespace App.Data.Tokens
 ''' Tag text must match the record data exactly. Changing a value stops existing records from
 ''' matching it.
 ''' </summary>
-Module TokenNames
+Public Module TokenNames
 #Region "定数宣言"
 
     '**************************************************

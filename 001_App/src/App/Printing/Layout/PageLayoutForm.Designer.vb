@@ -82,5 +82,758 @@ Partial Class PageLayoutForm
     Friend WithEvents OptionLabel As System.Windows.Forms.Label
     Friend WithEvents OptionCheck As System.Windows.Forms.CheckBox
 
+
+    'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Label20 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Font0Combo = New System.Windows.Forms.ComboBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.SpinZeroBox = New System.Windows.Forms.NumericUpDown()
+        Me.Margin0Label = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.SpinOneBox = New System.Windows.Forms.NumericUpDown()
+        Me.Margin1Label = New System.Windows.Forms.Label()
+        Me.Label21 = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.Font1Combo = New System.Windows.Forms.ComboBox()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.SpinTwoBox = New System.Windows.Forms.NumericUpDown()
+        Me.Margin2Label = New System.Windows.Forms.Label()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.SpinThreeBox = New System.Windows.Forms.NumericUpDown()
+        Me.Margin3Label = New System.Windows.Forms.Label()
+        Me.CapStyleLabel = New System.Windows.Forms.Label()
+        Me.CapStyleCheck = New System.Windows.Forms.CheckBox()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.LineSpaceCombo = New System.Windows.Forms.ComboBox()
+        Me.LineWidthLabel = New System.Windows.Forms.Label()
+        Me.LineWidthCombo = New System.Windows.Forms.ComboBox()
+        Me.Label22 = New System.Windows.Forms.Label()
+        Me.CmqFormCombo = New System.Windows.Forms.ComboBox()
+        Me.PageCheckLabel = New System.Windows.Forms.Label()
+        Me.PageCheck = New System.Windows.Forms.CheckBox()
+        Me.PagePositionLabel = New System.Windows.Forms.Label()
+        Me.PagePositionCombo = New System.Windows.Forms.ComboBox()
+        Me.Page0Label = New System.Windows.Forms.Label()
+        Me.Page1Label = New System.Windows.Forms.Label()
+        Me.Page1HintLabel = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.SectionCheck = New System.Windows.Forms.CheckBox()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.SpinFourBox = New System.Windows.Forms.NumericUpDown()
+        Me.Margin4Label = New System.Windows.Forms.Label()
+        Me.SpinFiveLabel = New System.Windows.Forms.Label()
+        Me.CaptionSpinFive = New System.Windows.Forms.NumericUpDown()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.CenteringCheck = New System.Windows.Forms.CheckBox()
+        Me.Label26 = New System.Windows.Forms.Label()
+        Me.SpinSixBox = New System.Windows.Forms.NumericUpDown()
+        Me.Label27 = New System.Windows.Forms.Label()
+        Me.CaptionLabel = New System.Windows.Forms.Label()
+        Me.CaptionBox = New System.Windows.Forms.TextBox()
+        Me.OptionLabel = New System.Windows.Forms.Label()
+        Me.OptionCheck = New System.Windows.Forms.CheckBox()
+        Me.ResetLink = New System.Windows.Forms.LinkLabel()
+        Me.SampleLink = New System.Windows.Forms.LinkLabel()
+        Me.OkButton = New System.Windows.Forms.Button()
+        Me.CancelButton = New System.Windows.Forms.Button()
+        Me.SamplePanel = New System.Windows.Forms.Panel()
+        Me.Label23 = New System.Windows.Forms.Label()
+        Me.Label24 = New System.Windows.Forms.Label()
+        Me.FontNameCombo = New System.Windows.Forms.ComboBox()
+        Me.Label25 = New System.Windows.Forms.Label()
+        Me.PicturePreview1 = New System.Windows.Forms.PictureBox()
+        Me.PicturePreview2 = New System.Windows.Forms.PictureBox()
+        Me.CloseLink = New System.Windows.Forms.LinkLabel()
+        Me.SamplePanel.SuspendLayout()
+        CType(Me.SpinZeroBox, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SpinOneBox, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SpinTwoBox, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SpinThreeBox, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SpinFourBox, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CaptionSpinFive, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SpinSixBox, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicturePreview1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicturePreview2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Label20
+        '
+        Me.Label20.AutoSize = True
+        Me.Label20.Location = New System.Drawing.Point(12, 12)
+        Me.Label20.Name = "Label20"
+        Me.Label20.Size = New System.Drawing.Size(41, 12)
+        Me.Label20.TabIndex = 0
+        Me.Label20.Text = "【本文】"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(24, 36)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(53, 12)
+        Me.Label1.TabIndex = 1
+        Me.Label1.Text = "書体"
+        '
+        'Font0Combo
+        '
+        Me.Font0Combo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.Font0Combo.FormattingEnabled = True
+        Me.Font0Combo.Location = New System.Drawing.Point(110, 33)
+        Me.Font0Combo.Name = "Font0Combo"
+        Me.Font0Combo.Size = New System.Drawing.Size(130, 20)
+        Me.Font0Combo.TabIndex = 2
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(24, 62)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(41, 12)
+        Me.Label2.TabIndex = 3
+        Me.Label2.Text = "大きさ"
+        '
+        'SpinZeroBox
+        '
+        Me.SpinZeroBox.Maximum = New Decimal(New Integer() {72, 0, 0, 0})
+        Me.SpinZeroBox.Minimum = New Decimal(New Integer() {6, 0, 0, 0})
+        Me.SpinZeroBox.Location = New System.Drawing.Point(110, 60)
+        Me.SpinZeroBox.Name = "SpinZeroBox"
+        Me.SpinZeroBox.Size = New System.Drawing.Size(60, 19)
+        Me.SpinZeroBox.TabIndex = 4
+        '
+        'Margin0Label
+        '
+        Me.Margin0Label.AutoSize = True
+        Me.Margin0Label.Location = New System.Drawing.Point(176, 62)
+        Me.Margin0Label.Name = "Margin0Label"
+        Me.Margin0Label.Size = New System.Drawing.Size(17, 12)
+        Me.Margin0Label.TabIndex = 5
+        Me.Margin0Label.Text = "pt"
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(24, 88)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(53, 12)
+        Me.Label3.TabIndex = 6
+        Me.Label3.Text = "文字間隔"
+        '
+        'SpinOneBox
+        '
+        Me.SpinOneBox.Maximum = New Decimal(New Integer() {50, 0, 0, 0})
+        Me.SpinOneBox.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.SpinOneBox.Location = New System.Drawing.Point(110, 86)
+        Me.SpinOneBox.Name = "SpinOneBox"
+        Me.SpinOneBox.Size = New System.Drawing.Size(60, 19)
+        Me.SpinOneBox.TabIndex = 7
+        '
+        'Margin1Label
+        '
+        Me.Margin1Label.AutoSize = True
+        Me.Margin1Label.Location = New System.Drawing.Point(176, 88)
+        Me.Margin1Label.Name = "Margin1Label"
+        Me.Margin1Label.Size = New System.Drawing.Size(41, 12)
+        Me.Margin1Label.TabIndex = 8
+        Me.Margin1Label.Text = "0.1mm"
+        '
+        'Label21
+        '
+        Me.Label21.AutoSize = True
+        Me.Label21.Location = New System.Drawing.Point(12, 118)
+        Me.Label21.Name = "Label21"
+        Me.Label21.Size = New System.Drawing.Size(53, 12)
+        Me.Label21.TabIndex = 9
+        Me.Label21.Text = "【見出し】"
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Location = New System.Drawing.Point(24, 142)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(53, 12)
+        Me.Label4.TabIndex = 10
+        Me.Label4.Text = "書体"
+        '
+        'Font1Combo
+        '
+        Me.Font1Combo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.Font1Combo.FormattingEnabled = True
+        Me.Font1Combo.Location = New System.Drawing.Point(110, 139)
+        Me.Font1Combo.Name = "Font1Combo"
+        Me.Font1Combo.Size = New System.Drawing.Size(130, 20)
+        Me.Font1Combo.TabIndex = 11
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Location = New System.Drawing.Point(24, 168)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(41, 12)
+        Me.Label5.TabIndex = 12
+        Me.Label5.Text = "大きさ"
+        '
+        'SpinTwoBox
+        '
+        Me.SpinTwoBox.Maximum = New Decimal(New Integer() {72, 0, 0, 0})
+        Me.SpinTwoBox.Minimum = New Decimal(New Integer() {6, 0, 0, 0})
+        Me.SpinTwoBox.Location = New System.Drawing.Point(110, 166)
+        Me.SpinTwoBox.Name = "SpinTwoBox"
+        Me.SpinTwoBox.Size = New System.Drawing.Size(60, 19)
+        Me.SpinTwoBox.TabIndex = 13
+        '
+        'Margin2Label
+        '
+        Me.Margin2Label.AutoSize = True
+        Me.Margin2Label.Location = New System.Drawing.Point(176, 168)
+        Me.Margin2Label.Name = "Margin2Label"
+        Me.Margin2Label.Size = New System.Drawing.Size(17, 12)
+        Me.Margin2Label.TabIndex = 14
+        Me.Margin2Label.Text = "pt"
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Location = New System.Drawing.Point(24, 194)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(53, 12)
+        Me.Label6.TabIndex = 15
+        Me.Label6.Text = "文字間隔"
+        '
+        'SpinThreeBox
+        '
+        Me.SpinThreeBox.Maximum = New Decimal(New Integer() {50, 0, 0, 0})
+        Me.SpinThreeBox.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.SpinThreeBox.Location = New System.Drawing.Point(110, 192)
+        Me.SpinThreeBox.Name = "SpinThreeBox"
+        Me.SpinThreeBox.Size = New System.Drawing.Size(60, 19)
+        Me.SpinThreeBox.TabIndex = 16
+        '
+        'Margin3Label
+        '
+        Me.Margin3Label.AutoSize = True
+        Me.Margin3Label.Location = New System.Drawing.Point(176, 194)
+        Me.Margin3Label.Name = "Margin3Label"
+        Me.Margin3Label.Size = New System.Drawing.Size(41, 12)
+        Me.Margin3Label.TabIndex = 17
+        Me.Margin3Label.Text = "0.1mm"
+        '
+        'CapStyleLabel
+        '
+        Me.CapStyleLabel.AutoSize = True
+        Me.CapStyleLabel.Location = New System.Drawing.Point(24, 220)
+        Me.CapStyleLabel.Name = "CapStyleLabel"
+        Me.CapStyleLabel.Size = New System.Drawing.Size(53, 12)
+        Me.CapStyleLabel.TabIndex = 18
+        Me.CapStyleLabel.Text = "書式"
+        '
+        'CapStyleCheck
+        '
+        Me.CapStyleCheck.AutoSize = True
+        Me.CapStyleCheck.Location = New System.Drawing.Point(110, 218)
+        Me.CapStyleCheck.Name = "CapStyleCheck"
+        Me.CapStyleCheck.Size = New System.Drawing.Size(84, 16)
+        Me.CapStyleCheck.TabIndex = 19
+        Me.CapStyleCheck.Text = "枠で囲む"
+        Me.CapStyleCheck.UseVisualStyleBackColor = True
+        '
+        'Label8
+        '
+        Me.Label8.AutoSize = True
+        Me.Label8.Location = New System.Drawing.Point(12, 250)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(41, 12)
+        Me.Label8.TabIndex = 20
+        Me.Label8.Text = "【行】"
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.Location = New System.Drawing.Point(24, 274)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(29, 12)
+        Me.Label7.TabIndex = 21
+        Me.Label7.Text = "行間"
+        '
+        'LineSpaceCombo
+        '
+        Me.LineSpaceCombo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.LineSpaceCombo.FormattingEnabled = True
+        Me.LineSpaceCombo.Items.AddRange(New Object() {"狭い", "標準", "広い"})
+        Me.LineSpaceCombo.Location = New System.Drawing.Point(110, 271)
+        Me.LineSpaceCombo.Name = "LineSpaceCombo"
+        Me.LineSpaceCombo.Size = New System.Drawing.Size(100, 20)
+        Me.LineSpaceCombo.TabIndex = 22
+        '
+        'LineWidthLabel
+        '
+        Me.LineWidthLabel.AutoSize = True
+        Me.LineWidthLabel.Location = New System.Drawing.Point(24, 300)
+        Me.LineWidthLabel.Name = "LineWidthLabel"
+        Me.LineWidthLabel.Size = New System.Drawing.Size(65, 12)
+        Me.LineWidthLabel.TabIndex = 23
+        Me.LineWidthLabel.Text = "罫線の太さ"
+        '
+        'LineWidthCombo
+        '
+        Me.LineWidthCombo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.LineWidthCombo.FormattingEnabled = True
+        Me.LineWidthCombo.Items.AddRange(New Object() {"0.1mm", "0.2mm", "0.3mm"})
+        Me.LineWidthCombo.Location = New System.Drawing.Point(110, 297)
+        Me.LineWidthCombo.Name = "LineWidthCombo"
+        Me.LineWidthCombo.Size = New System.Drawing.Size(100, 20)
+        Me.LineWidthCombo.TabIndex = 24
+        '
+        'Label22
+        '
+        Me.Label22.AutoSize = True
+        Me.Label22.Location = New System.Drawing.Point(24, 326)
+        Me.Label22.Name = "Label22"
+        Me.Label22.Size = New System.Drawing.Size(65, 12)
+        Me.Label22.TabIndex = 25
+        Me.Label22.Text = "CMQ の形式"
+        '
+        'CmqFormCombo
+        '
+        Me.CmqFormCombo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.CmqFormCombo.FormattingEnabled = True
+        Me.CmqFormCombo.Items.AddRange(New Object() {"表形式", "一覧形式"})
+        Me.CmqFormCombo.Location = New System.Drawing.Point(110, 323)
+        Me.CmqFormCombo.Name = "CmqFormCombo"
+        Me.CmqFormCombo.Size = New System.Drawing.Size(100, 20)
+        Me.CmqFormCombo.TabIndex = 26
+        '
+        'PageCheckLabel
+        '
+        Me.PageCheckLabel.AutoSize = True
+        Me.PageCheckLabel.Location = New System.Drawing.Point(262, 12)
+        Me.PageCheckLabel.Name = "PageCheckLabel"
+        Me.PageCheckLabel.Size = New System.Drawing.Size(65, 12)
+        Me.PageCheckLabel.TabIndex = 27
+        Me.PageCheckLabel.Text = "【ページ番号】"
+        '
+        'PageCheck
+        '
+        Me.PageCheck.AutoSize = True
+        Me.PageCheck.Location = New System.Drawing.Point(274, 34)
+        Me.PageCheck.Name = "PageCheck"
+        Me.PageCheck.Size = New System.Drawing.Size(72, 16)
+        Me.PageCheck.TabIndex = 28
+        Me.PageCheck.Text = "印刷する"
+        Me.PageCheck.UseVisualStyleBackColor = True
+        '
+        'PagePositionLabel
+        '
+        Me.PagePositionLabel.AutoSize = True
+        Me.PagePositionLabel.Location = New System.Drawing.Point(274, 60)
+        Me.PagePositionLabel.Name = "PagePositionLabel"
+        Me.PagePositionLabel.Size = New System.Drawing.Size(29, 12)
+        Me.PagePositionLabel.TabIndex = 29
+        Me.PagePositionLabel.Text = "位置"
+        '
+        'PagePositionCombo
+        '
+        Me.PagePositionCombo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.PagePositionCombo.FormattingEnabled = True
+        Me.PagePositionCombo.Items.AddRange(New Object() {"下中央", "下右", "上右"})
+        Me.PagePositionCombo.Location = New System.Drawing.Point(340, 57)
+        Me.PagePositionCombo.Name = "PagePositionCombo"
+        Me.PagePositionCombo.Size = New System.Drawing.Size(100, 20)
+        Me.PagePositionCombo.TabIndex = 30
+        '
+        'Page0Label
+        '
+        Me.Page0Label.AutoSize = True
+        Me.Page0Label.Location = New System.Drawing.Point(274, 84)
+        Me.Page0Label.Name = "Page0Label"
+        Me.Page0Label.Size = New System.Drawing.Size(53, 12)
+        Me.Page0Label.TabIndex = 31
+        Me.Page0Label.Text = "印刷例"
+        '
+        'Page1Label
+        '
+        Me.Page1Label.AutoSize = True
+        Me.Page1Label.Location = New System.Drawing.Point(340, 84)
+        Me.Page1Label.Name = "Page1Label"
+        Me.Page1Label.Size = New System.Drawing.Size(29, 12)
+        Me.Page1Label.TabIndex = 32
+        Me.Page1Label.Text = "- 1 -"
+        '
+        'Page1HintLabel
+        '
+        Me.Page1HintLabel.AutoSize = True
+        Me.Page1HintLabel.Location = New System.Drawing.Point(274, 102)
+        Me.Page1HintLabel.Name = "Page1HintLabel"
+        Me.Page1HintLabel.Size = New System.Drawing.Size(180, 12)
+        Me.Page1HintLabel.TabIndex = 33
+        Me.Page1HintLabel.Text = "(1 ページ目から通し番号)"
+        '
+        'Label9
+        '
+        Me.Label9.AutoSize = True
+        Me.Label9.Location = New System.Drawing.Point(262, 128)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(53, 12)
+        Me.Label9.TabIndex = 34
+        Me.Label9.Text = "【字下げ】"
+        '
+        'SectionCheck
+        '
+        Me.SectionCheck.AutoSize = True
+        Me.SectionCheck.Location = New System.Drawing.Point(274, 150)
+        Me.SectionCheck.Name = "SectionCheck"
+        Me.SectionCheck.Size = New System.Drawing.Size(150, 16)
+        Me.SectionCheck.TabIndex = 35
+        Me.SectionCheck.Text = "見出しごとに字下げする"
+        Me.SectionCheck.UseVisualStyleBackColor = True
+        '
+        'Label10
+        '
+        Me.Label10.AutoSize = True
+        Me.Label10.Location = New System.Drawing.Point(274, 176)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(53, 12)
+        Me.Label10.TabIndex = 36
+        Me.Label10.Text = "見出し"
+        '
+        'SpinFourBox
+        '
+        Me.SpinFourBox.Maximum = New Decimal(New Integer() {20, 0, 0, 0})
+        Me.SpinFourBox.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.SpinFourBox.Location = New System.Drawing.Point(340, 174)
+        Me.SpinFourBox.Name = "SpinFourBox"
+        Me.SpinFourBox.Size = New System.Drawing.Size(60, 19)
+        Me.SpinFourBox.TabIndex = 37
+        '
+        'Margin4Label
+        '
+        Me.Margin4Label.AutoSize = True
+        Me.Margin4Label.Location = New System.Drawing.Point(406, 176)
+        Me.Margin4Label.Name = "Margin4Label"
+        Me.Margin4Label.Size = New System.Drawing.Size(29, 12)
+        Me.Margin4Label.TabIndex = 38
+        Me.Margin4Label.Text = "文字"
+        '
+        'SpinFiveLabel
+        '
+        Me.SpinFiveLabel.AutoSize = True
+        Me.SpinFiveLabel.Location = New System.Drawing.Point(274, 202)
+        Me.SpinFiveLabel.Name = "SpinFiveLabel"
+        Me.SpinFiveLabel.Size = New System.Drawing.Size(29, 12)
+        Me.SpinFiveLabel.TabIndex = 39
+        Me.SpinFiveLabel.Text = "本文"
+        '
+        'CaptionSpinFive
+        '
+        Me.CaptionSpinFive.Maximum = New Decimal(New Integer() {20, 0, 0, 0})
+        Me.CaptionSpinFive.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.CaptionSpinFive.Location = New System.Drawing.Point(340, 200)
+        Me.CaptionSpinFive.Name = "CaptionSpinFive"
+        Me.CaptionSpinFive.Size = New System.Drawing.Size(60, 19)
+        Me.CaptionSpinFive.TabIndex = 40
+        '
+        'Label18
+        '
+        Me.Label18.AutoSize = True
+        Me.Label18.Location = New System.Drawing.Point(406, 202)
+        Me.Label18.Name = "Label18"
+        Me.Label18.Size = New System.Drawing.Size(29, 12)
+        Me.Label18.TabIndex = 41
+        Me.Label18.Text = "文字"
+        '
+        'Label19
+        '
+        Me.Label19.AutoSize = True
+        Me.Label19.Location = New System.Drawing.Point(262, 232)
+        Me.Label19.Name = "Label19"
+        Me.Label19.Size = New System.Drawing.Size(53, 12)
+        Me.Label19.TabIndex = 42
+        Me.Label19.Text = "【配置】"
+        '
+        'CenteringCheck
+        '
+        Me.CenteringCheck.AutoSize = True
+        Me.CenteringCheck.Location = New System.Drawing.Point(274, 254)
+        Me.CenteringCheck.Name = "CenteringCheck"
+        Me.CenteringCheck.Size = New System.Drawing.Size(150, 16)
+        Me.CenteringCheck.TabIndex = 43
+        Me.CenteringCheck.Text = "用紙の左右中央に配置する"
+        Me.CenteringCheck.UseVisualStyleBackColor = True
+        '
+        'Label26
+        '
+        Me.Label26.AutoSize = True
+        Me.Label26.Location = New System.Drawing.Point(274, 280)
+        Me.Label26.Name = "Label26"
+        Me.Label26.Size = New System.Drawing.Size(41, 12)
+        Me.Label26.TabIndex = 44
+        Me.Label26.Text = "左余白"
+        '
+        'SpinSixBox
+        '
+        Me.SpinSixBox.Maximum = New Decimal(New Integer() {100, 0, 0, 0})
+        Me.SpinSixBox.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.SpinSixBox.Location = New System.Drawing.Point(340, 278)
+        Me.SpinSixBox.Name = "SpinSixBox"
+        Me.SpinSixBox.Size = New System.Drawing.Size(60, 19)
+        Me.SpinSixBox.TabIndex = 45
+        '
+        'Label27
+        '
+        Me.Label27.AutoSize = True
+        Me.Label27.Location = New System.Drawing.Point(406, 280)
+        Me.Label27.Name = "Label27"
+        Me.Label27.Size = New System.Drawing.Size(23, 12)
+        Me.Label27.TabIndex = 46
+        Me.Label27.Text = "mm"
+        '
+        'CaptionLabel
+        '
+        Me.CaptionLabel.AutoSize = True
+        Me.CaptionLabel.Location = New System.Drawing.Point(12, 356)
+        Me.CaptionLabel.Name = "CaptionLabel"
+        Me.CaptionLabel.Size = New System.Drawing.Size(29, 12)
+        Me.CaptionLabel.TabIndex = 47
+        Me.CaptionLabel.Text = "表題"
+        '
+        'CaptionBox
+        '
+        Me.CaptionBox.Location = New System.Drawing.Point(110, 353)
+        Me.CaptionBox.Name = "CaptionBox"
+        Me.CaptionBox.Size = New System.Drawing.Size(340, 19)
+        Me.CaptionBox.TabIndex = 48
+        '
+        'OptionLabel
+        '
+        Me.OptionLabel.AutoSize = True
+        Me.OptionLabel.Location = New System.Drawing.Point(12, 382)
+        Me.OptionLabel.Name = "OptionLabel"
+        Me.OptionLabel.Size = New System.Drawing.Size(53, 12)
+        Me.OptionLabel.TabIndex = 49
+        Me.OptionLabel.Text = "その他"
+        '
+        'OptionCheck
+        '
+        Me.OptionCheck.AutoSize = True
+        Me.OptionCheck.Location = New System.Drawing.Point(110, 380)
+        Me.OptionCheck.Name = "OptionCheck"
+        Me.OptionCheck.Size = New System.Drawing.Size(150, 16)
+        Me.OptionCheck.TabIndex = 50
+        Me.OptionCheck.Text = "日付を印刷する"
+        Me.OptionCheck.UseVisualStyleBackColor = True
+        '
+        'ResetLink
+        '
+        Me.ResetLink.AutoSize = True
+        Me.ResetLink.Location = New System.Drawing.Point(12, 418)
+        Me.ResetLink.Name = "ResetLink"
+        Me.ResetLink.Size = New System.Drawing.Size(65, 12)
+        Me.ResetLink.TabIndex = 51
+        Me.ResetLink.TabStop = True
+        Me.ResetLink.Text = "既定値に戻す"
+        '
+        'SampleLink
+        '
+        Me.SampleLink.AutoSize = True
+        Me.SampleLink.Location = New System.Drawing.Point(100, 418)
+        Me.SampleLink.Name = "SampleLink"
+        Me.SampleLink.Size = New System.Drawing.Size(53, 12)
+        Me.SampleLink.TabIndex = 52
+        Me.SampleLink.TabStop = True
+        Me.SampleLink.Text = "見本を表示"
+        '
+        'OkButton
+        '
+        Me.OkButton.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.OkButton.Location = New System.Drawing.Point(294, 412)
+        Me.OkButton.Name = "OkButton"
+        Me.OkButton.Size = New System.Drawing.Size(75, 25)
+        Me.OkButton.TabIndex = 53
+        Me.OkButton.Text = "OK"
+        Me.OkButton.UseVisualStyleBackColor = True
+        '
+        'CancelButton
+        '
+        Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.CancelButton.Location = New System.Drawing.Point(375, 412)
+        Me.CancelButton.Name = "CancelButton"
+        Me.CancelButton.Size = New System.Drawing.Size(75, 25)
+        Me.CancelButton.TabIndex = 54
+        Me.CancelButton.Text = "キャンセル"
+        Me.CancelButton.UseVisualStyleBackColor = True
+        '
+        'SamplePanel
+        '
+        Me.SamplePanel.Controls.Add(Me.Label23)
+        Me.SamplePanel.Controls.Add(Me.Label24)
+        Me.SamplePanel.Controls.Add(Me.FontNameCombo)
+        Me.SamplePanel.Controls.Add(Me.Label25)
+        Me.SamplePanel.Controls.Add(Me.PicturePreview1)
+        Me.SamplePanel.Controls.Add(Me.PicturePreview2)
+        Me.SamplePanel.Controls.Add(Me.CloseLink)
+        Me.SamplePanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.SamplePanel.Visible = False
+        Me.SamplePanel.Location = New System.Drawing.Point(12, 12)
+        Me.SamplePanel.Name = "SamplePanel"
+        Me.SamplePanel.Size = New System.Drawing.Size(438, 390)
+        Me.SamplePanel.TabIndex = 55
+        '
+        'Label23
+        '
+        Me.Label23.AutoSize = True
+        Me.Label23.Location = New System.Drawing.Point(12, 12)
+        Me.Label23.Name = "Label23"
+        Me.Label23.Size = New System.Drawing.Size(65, 12)
+        Me.Label23.TabIndex = 0
+        Me.Label23.Text = "【見本】"
+        '
+        'Label24
+        '
+        Me.Label24.AutoSize = True
+        Me.Label24.Location = New System.Drawing.Point(12, 38)
+        Me.Label24.Name = "Label24"
+        Me.Label24.Size = New System.Drawing.Size(29, 12)
+        Me.Label24.TabIndex = 1
+        Me.Label24.Text = "書体"
+        '
+        'FontNameCombo
+        '
+        Me.FontNameCombo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.FontNameCombo.FormattingEnabled = True
+        Me.FontNameCombo.Location = New System.Drawing.Point(60, 35)
+        Me.FontNameCombo.Name = "FontNameCombo"
+        Me.FontNameCombo.Size = New System.Drawing.Size(130, 20)
+        Me.FontNameCombo.TabIndex = 2
+        '
+        'Label25
+        '
+        Me.Label25.AutoSize = True
+        Me.Label25.Location = New System.Drawing.Point(12, 70)
+        Me.Label25.Name = "Label25"
+        Me.Label25.Size = New System.Drawing.Size(65, 12)
+        Me.Label25.TabIndex = 3
+        Me.Label25.Text = "本文"
+        '
+        'PicturePreview1
+        '
+        Me.PicturePreview1.BackColor = System.Drawing.Color.White
+        Me.PicturePreview1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PicturePreview1.Location = New System.Drawing.Point(12, 88)
+        Me.PicturePreview1.Name = "PicturePreview1"
+        Me.PicturePreview1.Size = New System.Drawing.Size(410, 120)
+        Me.PicturePreview1.TabIndex = 4
+        Me.PicturePreview1.TabStop = False
+        '
+        'PicturePreview2
+        '
+        Me.PicturePreview2.BackColor = System.Drawing.Color.White
+        Me.PicturePreview2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PicturePreview2.Location = New System.Drawing.Point(12, 240)
+        Me.PicturePreview2.Name = "PicturePreview2"
+        Me.PicturePreview2.Size = New System.Drawing.Size(410, 110)
+        Me.PicturePreview2.TabIndex = 5
+        Me.PicturePreview2.TabStop = False
+        '
+        'CloseLink
+        '
+        Me.CloseLink.AutoSize = True
+        Me.CloseLink.Location = New System.Drawing.Point(382, 360)
+        Me.CloseLink.Name = "CloseLink"
+        Me.CloseLink.Size = New System.Drawing.Size(41, 12)
+        Me.CloseLink.TabIndex = 6
+        Me.CloseLink.TabStop = True
+        Me.CloseLink.Text = "閉じる"
+        '
+        'PageLayoutForm
+        '
+        MyBase.AcceptButton = Me.OkButton
+        MyBase.CancelButton = Me.CancelButton
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(462, 449)
+        Me.Controls.Add(Me.Label20)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.Font0Combo)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.SpinZeroBox)
+        Me.Controls.Add(Me.Margin0Label)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.SpinOneBox)
+        Me.Controls.Add(Me.Margin1Label)
+        Me.Controls.Add(Me.Label21)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.Font1Combo)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.SpinTwoBox)
+        Me.Controls.Add(Me.Margin2Label)
+        Me.Controls.Add(Me.Label6)
+        Me.Controls.Add(Me.SpinThreeBox)
+        Me.Controls.Add(Me.Margin3Label)
+        Me.Controls.Add(Me.CapStyleLabel)
+        Me.Controls.Add(Me.CapStyleCheck)
+        Me.Controls.Add(Me.Label8)
+        Me.Controls.Add(Me.Label7)
+        Me.Controls.Add(Me.LineSpaceCombo)
+        Me.Controls.Add(Me.LineWidthLabel)
+        Me.Controls.Add(Me.LineWidthCombo)
+        Me.Controls.Add(Me.Label22)
+        Me.Controls.Add(Me.CmqFormCombo)
+        Me.Controls.Add(Me.PageCheckLabel)
+        Me.Controls.Add(Me.PageCheck)
+        Me.Controls.Add(Me.PagePositionLabel)
+        Me.Controls.Add(Me.PagePositionCombo)
+        Me.Controls.Add(Me.Page0Label)
+        Me.Controls.Add(Me.Page1Label)
+        Me.Controls.Add(Me.Page1HintLabel)
+        Me.Controls.Add(Me.Label9)
+        Me.Controls.Add(Me.SectionCheck)
+        Me.Controls.Add(Me.Label10)
+        Me.Controls.Add(Me.SpinFourBox)
+        Me.Controls.Add(Me.Margin4Label)
+        Me.Controls.Add(Me.SpinFiveLabel)
+        Me.Controls.Add(Me.CaptionSpinFive)
+        Me.Controls.Add(Me.Label18)
+        Me.Controls.Add(Me.Label19)
+        Me.Controls.Add(Me.CenteringCheck)
+        Me.Controls.Add(Me.Label26)
+        Me.Controls.Add(Me.SpinSixBox)
+        Me.Controls.Add(Me.Label27)
+        Me.Controls.Add(Me.CaptionLabel)
+        Me.Controls.Add(Me.CaptionBox)
+        Me.Controls.Add(Me.OptionLabel)
+        Me.Controls.Add(Me.OptionCheck)
+        Me.Controls.Add(Me.ResetLink)
+        Me.Controls.Add(Me.SampleLink)
+        Me.Controls.Add(Me.OkButton)
+        Me.Controls.Add(Me.CancelButton)
+        Me.Controls.Add(Me.SamplePanel)
+        Me.Name = "PageLayoutForm"
+        Me.Text = "印刷書式の設定"
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.SamplePanel.BringToFront()
+        CType(Me.SpinZeroBox, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SpinOneBox, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SpinTwoBox, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SpinThreeBox, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SpinFourBox, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CaptionSpinFive, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SpinSixBox, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PicturePreview1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PicturePreview2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.SamplePanel.ResumeLayout(False)
+        Me.SamplePanel.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
 End Class
 End Namespace

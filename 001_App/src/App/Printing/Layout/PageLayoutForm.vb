@@ -29,5 +29,106 @@ Public Class PageLayoutForm
         AddHandler CloseLink.LinkClicked, AddressOf CloseLink_LinkClicked
     End Sub
 
+    '印刷書式を読み込んで表示する
+    Private Sub PageLayoutForm_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim s As RCS8.PrnStyle = RCS8.ReadPrnStyle()
+        For i As Integer = 0 To RCS8.PrnFontCount() - 1
+            Font0Combo.Items.Add(RCS8.PrnFontName(i))
+            Font1Combo.Items.Add(RCS8.PrnFontName(i))
+            FontNameCombo.Items.Add(RCS8.PrnFontName(i))
+        Next
+        FontNameCombo.SelectedIndex = 0
+        setFont0Name = s.Font0Name : setFont1Name = s.Font1Name
+        setFont0Pitch = s.Font0Pitch : setFont1Pitch = s.Font1Pitch
+        setFont0Height = s.Font0Height : setFont1Height = s.Font1Height
+        setPages = s.Pages : setPagePos = s.PagePos
+        setSpacing = s.Spacing : setCentering = s.Centering
+        setSection = s.Section : setFirstIndent = s.FirstIndent
+        setOthersIndent = s.OthersIndent : setFromCmdQ = s.FromCmdQ
+        setCapStyle = s.CapStyle : setLineSpac = s.LineSpac
+        setLineWidth = s.LineWidth
+        ShowStyle(s)
+    End Sub
+
+    '書式をコントロールに表示する
+    Private Sub ShowStyle(ByVal s As RCS8.PrnStyle)
+        Font0Combo.SelectedIndex = s.Font0Name
+        Font1Combo.SelectedIndex = s.Font1Name
+        SpinZeroBox.Value = s.Font0Height
+        SpinOneBox.Value = s.Font0Pitch
+        SpinTwoBox.Value = s.Font1Height
+        SpinThreeBox.Value = s.Font1Pitch
+        PageCheck.Checked = (s.Pages = 1)
+        PagePositionCombo.SelectedIndex = s.PagePos
+        SpinSixBox.Value = s.Spacing
+        CenteringCheck.Checked = (s.Centering = 1)
+        SectionCheck.Checked = (s.Section = 1)
+        SpinFourBox.Value = s.FirstIndent
+        CaptionSpinFive.Value = s.OthersIndent
+        CmqFormCombo.SelectedIndex = s.FromCmdQ
+        CapStyleCheck.Checked = (s.CapStyle = 1)
+        LineSpaceCombo.SelectedIndex = s.LineSpac
+        LineWidthCombo.SelectedIndex = s.LineWidth
+        CaptionBox.Text = s.Caption
+        PageCheck_CheckedChanged(PageCheck, EventArgs.Empty)
+        SectionCheck_CheckedChanged(SectionCheck, EventArgs.Empty)
+        CenteringCheck_CheckedChanged(CenteringCheck, EventArgs.Empty)
+    End Sub
+
+    'ページ番号を印刷するときだけ位置を選べる
+    Private Sub PageCheck_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        PagePositionCombo.Enabled = PageCheck.Checked
+    End Sub
+
+    '字下げするときだけ字下げ量を入力できる
+    Private Sub SectionCheck_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        SpinFourBox.Enabled = SectionCheck.Checked
+        CaptionSpinFive.Enabled = SectionCheck.Checked
+    End Sub
+
+    '中央に配置するときは左余白を使わない
+    Private Sub CenteringCheck_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        SpinSixBox.Enabled = Not CenteringCheck.Checked
+    End Sub
+
+    'コントロールの書式を保存して閉じる
+    Private Sub OkButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim s As RCS8.PrnStyle
+        setFont0Name = Font0Combo.SelectedIndex : setFont1Name = Font1Combo.SelectedIndex
+        setFont0Height = CInt(SpinZeroBox.Value) : setFont0Pitch = CInt(SpinOneBox.Value)
+        setFont1Height = CInt(SpinTwoBox.Value) : setFont1Pitch = CInt(SpinThreeBox.Value)
+        setPages = If(PageCheck.Checked, 1, 0) : setPagePos = PagePositionCombo.SelectedIndex
+        setSpacing = CInt(SpinSixBox.Value) : setCentering = If(CenteringCheck.Checked, 1, 0)
+        setSection = If(SectionCheck.Checked, 1, 0) : setFirstIndent = CInt(SpinFourBox.Value)
+        setOthersIndent = CInt(CaptionSpinFive.Value) : setFromCmdQ = CmqFormCombo.SelectedIndex
+        setCapStyle = If(CapStyleCheck.Checked, 1, 0) : setLineSpac = LineSpaceCombo.SelectedIndex
+        setLineWidth = LineWidthCombo.SelectedIndex
+        s.Font0Name = setFont0Name : s.Font1Name = setFont1Name
+        s.Font0Pitch = setFont0Pitch : s.Font1Pitch = setFont1Pitch
+        s.Font0Height = setFont0Height : s.Font1Height = setFont1Height
+        s.Pages = setPages : s.PagePos = setPagePos
+        s.Spacing = setSpacing : s.Centering = setCentering
+        s.Section = setSection : s.FirstIndent = setFirstIndent
+        s.OthersIndent = setOthersIndent : s.FromCmdQ = setFromCmdQ
+        s.CapStyle = setCapStyle : s.LineSpac = setLineSpac
+        s.LineWidth = setLineWidth
+        s.Caption = CaptionBox.Text
+        RCS8.WritePrnStyle(s)
+        Me.Close()
+    End Sub
+
+    '既定値に戻す(保存は OK のとき)
+    Private Sub ResetLink_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        ShowStyle(RCS8.DefaultPrnStyle())
+    End Sub
+
+    Private Sub SampleLink_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        SamplePanel.Visible = True
+    End Sub
+
+    Private Sub CloseLink_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        SamplePanel.Visible = False
+    End Sub
+
 End Class
 End Namespace

@@ -1,5 +1,5 @@
 Namespace App.Steel.Tables
-Module SteelData
+Public Module SteelData
     Public Const BeamDesignTitle As String = "小梁の設計"
     Public Const DefaultGradeIndex As Integer = 2
     Public Const DefaultSectionIndex As Integer = 1

@@ -59,6 +59,7 @@ Public Class ColumnDesignForm
         AddHandler MnuPrnStyle.Click, AddressOf MnuPrnStyle_Click
         AddHandler MnuPrint.Click, AddressOf MnuPrint_Click
         AddHandler PrintDocument1.PrintPage, AddressOf PrintDocument1_PrintPage
+        AddHandler PrintDocument1.BeginPrint, AddressOf PrintDocument1_BeginPrint
         AddHandler MnuPreview.Click, AddressOf MnuPreview_Click
         ' The Print Data item runs the same MnuPrint_Click as MnuPrint.
         AddHandler MnuPrintData.Click, AddressOf MnuPrint_Click
@@ -67,6 +68,9 @@ Public Class ColumnDesignForm
         ' ChkReikan shares ChkCon_CheckedChanged, so that handler must not assume its sender is
         ' ChkCon.
         AddHandler ChkReikan.CheckedChanged, AddressOf ChkCon_CheckedChanged
+        ' Chk2jiku and ChkWeb switch their inputs through it too.
+        AddHandler Chk2jiku.CheckedChanged, AddressOf ChkCon_CheckedChanged
+        AddHandler ChkWeb.CheckedChanged, AddressOf ChkCon_CheckedChanged
         AddHandler LinkShowGraph.LinkClicked, AddressOf LinkShowGraph_LinkClicked
         AddHandler BtnHelp.Click, AddressOf BtnHelp_Click
         AddHandler MnuHelpFile.Click, AddressOf MnuHelpFile_Click

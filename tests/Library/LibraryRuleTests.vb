@@ -1,0 +1,86 @@
+Imports System.Drawing.Printing
+Imports System.Reflection
+Imports App.Printing.Layout
+Imports App.Printing.Selection
+Imports App.Ui.Dialogs
+
+''' <summary>Rules and branches the library's forms rest on.</summary>
+Public Class LibraryRuleTests
+
+    <Fact>
+    Public Sub PageLayoutChecksEnableTheirInputs()
+        Using New SavedPrnStyle()
+            Dim f As New PageLayoutForm()
+            f.Show()
+            Assert.True(f.PagePositionCombo.Enabled)
+            Assert.False(f.SpinFourBox.Enabled)
+            Assert.True(f.SpinSixBox.Enabled)
+            f.PageCheck.Checked = False
+            f.SectionCheck.Checked = True
+            f.CenteringCheck.Checked = True
+            Assert.False(f.PagePositionCombo.Enabled)
+            Assert.True(f.SpinFourBox.Enabled)
+            Assert.True(f.CaptionSpinFive.Enabled)
+            Assert.False(f.SpinSixBox.Enabled)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PrintStyleFillsMissingValuesWithDefaults()
+        Using New SavedPrnStyle()
+            Using k = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(Configuration.PrinterKeyPath)
+                k.SetValue("Font1Height", 14)
+            End Using
+            Dim s = RCS8.ReadPrnStyle()
+            Assert.Equal(14, s.Font1Height)
+            Assert.Equal(10, s.Font0Height)
+            Assert.Equal(1, s.Pages)
+            Assert.Equal("", s.Caption)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PreviewOfOnePageKeepsNextDisabled()
+        Dim f As New Global.Printing.PrintPreviewForm()
+        f.PreviewControl.Document = LibraryJobTests.MakeDoc(1)
+        f.PreviewControl.Document.PrintController = New PreviewPrintController()
+        f.Show()
+        Assert.False(f.NextButton.Enabled)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TitleSelectionFillsItsListOnce()
+        Dim f As New TitleSelectionForm() With {.Titles = {"A", "B"}, .ItemCount = 2}
+        f.Show()
+        Activate(f)
+        Activate(f)
+        Assert.Equal(2, f.TitleList.Items.Count)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ItemPickerWithoutSelectionDisablesBothButtons()
+        Dim codes = New Integer() {0, 1}
+        Dim f As New ItemPickerForm() With {.Titles = {"A", "B"}, .Codes = codes}
+        f.Show()
+        Activate(f)
+        Assert.False(f.UpButton.Enabled)
+        Assert.False(f.DownButton.Enabled)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ParameterDoubleClickSelectsTheShape()
+        Dim f As New ShapeForms.ParameterForm()
+        f.Show()
+        f.ParamList.Items.Add("H形鋼")
+        f.ParamList.Items.Add("角形鋼管")
+        f.ParamList.Items(1).Selected = True
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.ParamList, New Object() {EventArgs.Empty})
+        Assert.Equal(1, f.SelectedShape)
+        Assert.Equal("角形鋼管", f.ShapeName)
+        f.Close()
+    End Sub
+End Class
