@@ -255,7 +255,7 @@ Partial Public Class frmMain
             PrintDocument1.DocumentName = CurName
         End If
 
-        CType(f.Controls("PreviewControl"), PrintPreviewControl).Document = PrintDocument1
+        f.PreviewControl.Document = PrintDocument1
         OK = 0
         If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
             OK = 1

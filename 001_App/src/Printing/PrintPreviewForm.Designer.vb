@@ -31,7 +31,7 @@ Partial Class PrintPreviewForm
     Friend WithEvents CloseButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents StatusStrip As System.Windows.Forms.StatusStrip
     Friend WithEvents PageStatusLabel As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents PreviewControl As System.Windows.Forms.PrintPreviewControl
+    Public WithEvents PreviewControl As System.Windows.Forms.PrintPreviewControl
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。
     <System.Diagnostics.DebuggerStepThrough()> _

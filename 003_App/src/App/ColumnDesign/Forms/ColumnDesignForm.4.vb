@@ -57,7 +57,7 @@ Partial Class ColumnDesignForm
         Next i
         PrintDocument1.DocumentName = If(sFileName = "", str_MuDai_Data, sFileName)
         ' The preview's own Print button prints the same document.
-        CType(f.Controls.Find("PreviewControl", True)(0), PrintPreviewControl).Document = PrintDocument1
+        f.PreviewControl.Document = PrintDocument1
         f.ShowDialog()
         f.Dispose()
     End Sub
