@@ -67,17 +67,9 @@ Friend Module ColumnHelpers
         Return DialogResult.Yes
     End Function
 
-    ''' <summary>Answers a message box through its button with the given text (Yes, No, Cancel).</summary>
-    Friend Function ColumnPress(strButton As String) As Func(Of Form, DialogResult)
-        Return Function(d)
-                   d.Controls.OfType(Of Button)().First(Function(b) b.Text = strButton).PerformClick()
-                   Return DialogResult.None
-               End Function
-    End Function
-
     ''' <summary>Closes the form, answering No to the question about changes.</summary>
     Friend Sub ColumnClose(f As ColumnDesignForm)
-        Using New DialogCloser(ColumnPress("No"))
+        Using New DialogCloser(Function(d) DialogResult.No)
             f.Close()
         End Using
         f.Dispose()

@@ -95,7 +95,7 @@ Public Class ColumnJobTests
         End Using
         For Each answer As DialogResult In {DialogResult.Cancel, DialogResult.No, DialogResult.Yes}
             f.TxtTitle.Text = "閉じる前 " & answer.ToString()
-            Using New DialogCloser(ColumnPress(answer.ToString()))
+            Using New DialogCloser(Function(d) answer)
                 f.Close()
             End Using
             Assert.Equal(answer = DialogResult.Cancel, f.Visible)

@@ -156,18 +156,19 @@ Public Class GirderJobTests
             Next
         End Using
 
-        'closing with changes: yes saves, no discards
+        'closing with changes: cancel stays open, yes saves, no discards
         Dim answer As DialogResult
         Using c As New DialogCloser(Function(d) answer)
-            For Each answer In {DialogResult.Yes, DialogResult.No}
-                Dim f As frmMain = StartWith(strBin)
+            Dim f As frmMain = StartWith(strBin)
+            For Each answer In {DialogResult.Cancel, DialogResult.Yes, DialogResult.No}
+                If f.IsDisposed Then f = StartWith(strBin)
                 f.txtDatf10.Text = If(answer = DialogResult.No, "5", "6")
                 f.btnNext.PerformClick()
                 f.Close()
                 Application.DoEvents()
-                Assert.True(f.IsDisposed)
+                Assert.Equal(answer <> DialogResult.Cancel, f.IsDisposed)
             Next
-            Assert.Equal(2, c.Seen.Count)
+            Assert.Equal(3, c.Seen.Count)
         End Using
         Using f As frmMain = StartWith(strBin)
             Assert.Equal("6", f.txtDatf10.Text)

@@ -52,15 +52,16 @@ Public Class DialogCloser
         Next
     End Sub
 
-    ''' <summary>Clicks the dialog's button for the answer where it has one, else sets the result.</summary>
+    ''' <summary>Clicks the dialog's button for the answer (by its result or its text) where it has one, else sets the result.</summary>
     Private Shared Sub Answer(f As Form, result As DialogResult)
-        For Each btn As Button In f.Controls.OfType(Of Button)()
-            If btn.DialogResult = result Then
-                btn.PerformClick()
-                Return
-            End If
-        Next
-        f.DialogResult = result
+        ' The text comes first: Mono's message box gives its No button the result Cancel too.
+        Dim btn As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = result.ToString())
+        If btn Is Nothing Then btn = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = result)
+        If btn Is Nothing Then
+            f.DialogResult = result
+        Else
+            btn.PerformClick()
+        End If
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
