@@ -38,7 +38,6 @@ Partial Public Class frmMain
         Dim L As Double = datf1(0)
         Dim bC As Boolean = (dati(0) = 4)
         Dim H(2) As Double, B(2) As Double, tw(2) As Double, tf(2) As Double, F(2) As Double
-        Dim v(4) As Double
 
         For i = 0 To 65
             resf(i) = 0
@@ -99,8 +98,9 @@ Partial Public Class frmMain
             QS(p) = QL(p) + QE
         Next p
 
-        '軸力は圧縮として中央の断面で座屈を考える (令90条 fc)
-        Dim NL As Double = Abs(datf1(17)) * 1000, NS As Double = (Abs(datf1(17)) + Abs(datf1(18))) * 1000
+        '軸力は圧縮として中央の断面で座屈を考える (令90条 fc)。2C は軸力を入力しないので 0
+        Dim NL As Double = 0, NS As Double = 0
+        If Not bC Then NL = Abs(datf1(17)) * 1000 : NS = NL + Abs(datf1(18)) * 1000
         Dim Ac As Double = 2 * B(1) * tf(1) + (H(1) - 2 * tf(1)) * tw(1)
         Dim Ix As Double = (B(1) * H(1) ^ 3 - (B(1) - tw(1)) * (H(1) - 2 * tf(1)) ^ 3) / 12
         Dim Iy As Double = 2 * tf(1) * B(1) ^ 3 / 12 + (H(1) - 2 * tf(1)) * tw(1) ^ 3 / 12
@@ -115,12 +115,12 @@ Partial Public Class frmMain
             If bC And (p = 1 Or p = 3) Then Continue For    '2C には継手がない
 
             Dim hw As Double = H(i) - 2 * tf(i)
-            'ウェブの有効率 (ウェブの曲げ耐力を考慮しなければ 0)、端部のスカラップ、継手のフランジのボルト孔
+            'ウェブの有効率 (スカラップを考慮する端部と 2C は 1、ウェブの曲げ耐力を考慮しなければ 0)、端部のスカラップ、継手のフランジのボルト孔
             Dim eta As Double = If(p = 2, datf1(13), If(p = 1 Or p = 3, datf1(15), datf1(14)))
-            If bC Then eta = 1
-            If dati(9) = 1 Then eta = 0
             Dim hs As Double = hw
-            If (p = 0 Or p = 4) And opt(8) = 1 And Not bC Then hs = hw - 2 * SCALLOP
+            If (p = 0 Or p = 4) And opt(8) = 1 And Not bC Then hs = hw - 2 * SCALLOP : eta = 1
+            If dati(9) = 1 Then eta = 0
+            If bC Then eta = 1
             Dim nh As Double = If((p = 1 Or p = 3) And dati(10) = 0, nHole, 0)
 
             Dim Ib As Double = B(i) * (H(i) ^ 3 - hw ^ 3) / 12 - 2 * nh * dHole * tf(i) * ((H(i) - tf(i)) / 2) ^ 2 + eta * tw(i) * hs ^ 3 / 12
@@ -361,10 +361,10 @@ Partial Public Class frmMain
         PrintDsp(g, 11, "MS", {5, 6, -1, 7, 8})
         PrintDsp(g, 12, "QL", {12, 13, -1, 14, 15})
         PrintDsp(g, 13, "QS", {16, 17, -1, 18, 19})
-        PrintDsp(g, 14, "長期 fb (N/mm2)", {9, -1, 10, -1, 11})
+        PrintDsp(g, 14, "長期fb N/mm2", {9, -1, 10, -1, 11})
         PrintDsp(g, 15, "幅厚比 F / W", {22, -1, 23, -1, 24})
         PrintText(g, 2, 16, "曲げとせん断の合成 長期 " & m_dsp(20) & "  短期 " & m_dsp(21) & "   うち軸力 長期 " & m_dsp(25) & "  短期 " & m_dsp(26))
-        PrintText(g, 2, 17, "長期の変位量 " & m_dsp(A_LBL_RESF) & " mm")
+        PrintText(g, 2, 17, "長期の変位量 (mm) " & m_dsp(A_LBL_RESF))
     End Sub
 
     Private Sub PrintRow(ByVal g As Graphics, ByVal nRow As Integer, ByVal sLabel As String, ByVal v() As Double)

@@ -14,16 +14,16 @@ Public Class Shell
 End Class
 
 Public Class Shortcut
-    Public Property FullName As String
+    Private ReadOnly m_strPath As String
     Public Property TargetPath As String = ""
     Public Property Description As String = ""
 
     Public Sub New(ByVal strPath As String)
-        FullName = strPath
+        m_strPath = strPath
     End Sub
 
     Public Sub Save()
-        Directory.CreateDirectory(Path.GetDirectoryName(FullName))
-        File.WriteAllLines(FullName, {"[Shortcut]", "TargetPath=" & TargetPath, "Description=" & Description})
+        Directory.CreateDirectory(Path.GetDirectoryName(m_strPath))
+        File.WriteAllLines(m_strPath, {"[Shortcut]", "TargetPath=" & TargetPath, "Description=" & Description})
     End Sub
 End Class

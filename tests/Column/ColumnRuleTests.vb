@@ -76,7 +76,6 @@ Public Class ColumnRuleTests
         ColumnClick(f, "MnuCalc_Click")
         ' The other axis adds MLU 50 / Ma 595 kN・m.
         Assert.Equal(0.08, both - CDbl(f.LblResf10.Text), 1)
-        Assert.False(f.TxtDatf111.Enabled)
         ColumnClose(f)
     End Sub
 

@@ -36,6 +36,11 @@ Public Class GirderJobTests
                 Assert.Equal("7.2", f.txtDatf10.Text)
                 Assert.Equal("H-600x200x11x17", f.cboMem0.Text)
                 Assert.Equal("0.50", Result(f, 0).Text)
+                f.cboTitle.SelectedIndex = 1
+                Assert.Equal("SN490", f.cboSteelMat0.Text)
+                f.cboTitle.SelectedIndex = 2
+                Assert.Equal("2C-200x90x8x13.5", f.cboMem0.Text)
+                Assert.Equal("0.26", Result(f, 0).Text)
             End Using
         Next
     End Sub

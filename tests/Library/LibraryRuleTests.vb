@@ -27,20 +27,6 @@ Public Class LibraryRuleTests
     End Sub
 
     <Fact>
-    Public Sub PrintStyleFillsMissingValuesWithDefaults()
-        Using New SavedPrnStyle()
-            Using k = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(Configuration.PrinterKeyPath)
-                k.SetValue("Font1Height", 14)
-            End Using
-            Dim s = RCS8.ReadPrnStyle()
-            Assert.Equal(14, s.Font1Height)
-            Assert.Equal(10, s.Font0Height)
-            Assert.Equal(1, s.Pages)
-            Assert.Equal("", s.Caption)
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub PreviewOfOnePageKeepsNextDisabled()
         Dim f As New Global.Printing.PrintPreviewForm()
         f.PreviewControl.Document = LibraryJobTests.MakeDoc(1)

@@ -119,6 +119,7 @@ Partial Class ColumnDesignForm
             sFilePath = aPath
             sFileName = Path.GetFileNameWithoutExtension(aPath)
         End If
+        iFileMode = 0
         SetTitleBar()
         SetTitleList(0)
         jdat = 0

@@ -134,12 +134,6 @@ Partial Class ColumnDesignForm
         If Not bH Then CboAxis.SelectedIndex = 0
         TxtFc.Enabled = ChkCon.Checked
         LabelFc.Enabled = ChkCon.Checked
-        TxtSvf11.Enabled = ChkWeb.Checked And bH
-        LabelSvf11.Enabled = TxtSvf11.Enabled
-        For i = 11 To 18
-            txtDatf(i).Enabled = Chk2jiku.Checked
-        Next i
-        Label13.Enabled = Chk2jiku.Checked
     End Sub
 
     ''' <summary>
@@ -214,8 +208,8 @@ Partial Class ColumnDesignForm
     ''' <summary>
     ''' 柱の検定 (許容応力度設計、鋼構造設計規準と告示による)。結果は Stresses と Ratios に、
     ''' 入力の誤りは Kind に置く。Stresses: 0 λx, 1 λy, 2 Λ, 3 fc, 4 fb, 5 fs, 6 長期 N, 7 短期 N,
-    ''' 8, 9 Na 長期・短期, 10, 11 Ma 長期・短期, 12, 13 フランジ・ウェブの幅厚比ランク, 14 他軸の fb,
-    ''' 15 ft, 16 他軸の Ma 長期, 17 A, 18 Z, 19 他軸の Z, 20 ix, 21 iy (N/mm2, kN, kN・m, mm)。
+    ''' 8, 9 Na 長期・短期, 10, 11 Ma 長期・短期, 12, 13 フランジ・ウェブの幅厚比ランク,
+    ''' 15 ft, 17 A, 18 Z, 19 他軸の Z, 20 ix, 21 iy (N/mm2, kN, kN・m, mm)。
     ''' Ratios: 0, 1 軸力, 2, 3 柱頭, 4, 5 柱脚, 6, 7 せん断 (長期・短期), 8 最大。
     ''' </summary>
     Private Sub DoCalc(ByVal n As Integer)
@@ -323,13 +317,13 @@ Partial Class ColumnDesignForm
             Dim pos As Integer, t As Integer
             For pos = 0 To 1
                 Dim M1 As Double = Math.Abs(m(pos)), M2 As Double = If(y2, Math.Abs(m(8 + pos)), 0)
-                r.Ratios(2 + 2 * pos) = Combined(m(6), M1, M2, A, Z1, Z2, kL * fc, kL * fb1a, kL * fb2a, kL * ft, NaL)
+                r.Ratios(2 + 2 * pos) = Combined(m(6), M1, M2, A, Z1, Z2, kL * fb1a, kL * fb2a, kL * ft, NaL)
                 For t = 0 To If(y2, 1, 0)
                     Dim E1 As Double = If(t = 0, k * Math.Abs(m(2 + pos)), 0), E2 As Double = If(t = 1, k * Math.Abs(m(10 + pos)), 0)
                     Dim NL As Double = m(6 + 8 * t), NE As Double = Math.Abs(m(7 + 8 * t))
                     For Each Ns As Double In New Double() {NL + NE, NL - NE}
                         r.Ratios(3 + 2 * pos) = Math.Max(r.Ratios(3 + 2 * pos),
-                            Combined(Ns, M1 + E1, M2 + E2, A, Z1, Z2, 1.5 * fc, 1.5 * fb1a, 1.5 * fb2a, 1.5 * ft, NaS))
+                            Combined(Ns, M1 + E1, M2 + E2, A, Z1, Z2, 1.5 * fb1a, 1.5 * fb2a, 1.5 * ft, NaS))
                     Next
                 Next t
             Next pos
@@ -364,7 +358,7 @@ Partial Class ColumnDesignForm
             st(6) = m(6) : st(7) = NSmax
             st(8) = NaL : st(9) = NaS
             st(10) = kL * fb1a * Z1 / 1000000.0 : st(11) = 1.5 * fb1a * Z1 / 1000000.0
-            st(14) = fb2a : st(15) = ft : st(16) = kL * fb2a * Z2 / 1000000.0
+            st(15) = ft
             st(17) = A : st(18) = Z1 : st(19) = Z2 : st(20) = ix_ : st(21) = iy_
         End If
         selDat(n) = r
@@ -401,7 +395,7 @@ Partial Class ColumnDesignForm
 
     ' 軸力と曲げの検定比 (N kN 圧縮を正, M kN・m, 許容応力度 N/mm2, Na kN)。
     Private Function Combined(ByVal N As Double, ByVal M1 As Double, ByVal M2 As Double, ByVal A As Double,
-                              ByVal Z1 As Double, ByVal Z2 As Double, ByVal fc As Double, ByVal fb1 As Double,
+                              ByVal Z1 As Double, ByVal Z2 As Double, ByVal fb1 As Double,
                               ByVal fb2 As Double, ByVal ft As Double, ByVal Na As Double) As Double
         Dim sb1 As Double = M1 * 1000000.0 / Z1, sb2 As Double = M2 * 1000000.0 / Z2
         Dim s As Double = Math.Abs(N) * 1000 / A

@@ -162,7 +162,6 @@ Partial Class ColumnDesignForm
 
     Private Function SectionText(ByVal r As DesignRecord) As String
         Dim v() As Double = r.Values
-        If r.Codes(0) = SHAPE_BH Then Return v(6) & "x" & v(7) & "x" & v(8) & "x" & v(9)
         If r.Codes(0) = SHAPE_BOX Then Return v(6) & "x" & v(6) & "x" & v(7)
         If r.Codes(0) = SHAPE_BOX_LIST Then Return v(6) & "x" & v(7) & "x" & v(8)
         Return v(6) & "x" & v(7) & "x" & v(8) & "x" & v(9)

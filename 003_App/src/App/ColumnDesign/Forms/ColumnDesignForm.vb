@@ -68,9 +68,6 @@ Public Class ColumnDesignForm
         ' ChkReikan shares ChkCon_CheckedChanged, so that handler must not assume its sender is
         ' ChkCon.
         AddHandler ChkReikan.CheckedChanged, AddressOf ChkCon_CheckedChanged
-        ' Chk2jiku and ChkWeb switch their inputs through it too.
-        AddHandler Chk2jiku.CheckedChanged, AddressOf ChkCon_CheckedChanged
-        AddHandler ChkWeb.CheckedChanged, AddressOf ChkCon_CheckedChanged
         AddHandler LinkShowGraph.LinkClicked, AddressOf LinkShowGraph_LinkClicked
         AddHandler BtnHelp.Click, AddressOf BtnHelp_Click
         AddHandler MnuHelpFile.Click, AddressOf MnuHelpFile_Click
