@@ -101,8 +101,7 @@ Public Class ActivationJobTests
     Public Sub ActivationOldUiStartsAndWindowCloses()
         Dim strDir As String = Path.GetDirectoryName(Application.ExecutablePath)
         Dim strOld As String = Path.Combine(strDir, "FST7NR_Old.exe")
-        Dim strStandIn As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory,
-                                                "..", "..", "..", "..", "stubs", "HostStandIn", "bin", "Debug", "net48", "HostStandIn.exe")
+        Dim strStandIn As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "HostStandIn.exe")
         File.Copy(strStandIn, strOld, True)
         Dim before As HashSet(Of Integer) = OldUiProcesses()
         Dim started As New HashSet(Of Integer)

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports App.ColumnDesign.Forms
 
 ''' <summary>
@@ -15,27 +14,15 @@ Friend Module ColumnHelpers
         Return f
     End Function
 
-    Friend Function ColumnCall(f As ColumnDesignForm, strName As String, ParamArray args() As Object) As Object
-        Return GetType(ColumnDesignForm).GetMethod(strName, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, args)
-    End Function
-
     ''' <summary>Runs a handler of the form with an empty event.</summary>
     Friend Sub ColumnClick(f As ColumnDesignForm, strName As String, Optional sender As Object = Nothing)
-        ColumnCall(f, strName, sender, EventArgs.Empty)
+        CallPrivate(f, strName, sender, EventArgs.Empty)
         Application.DoEvents()
     End Sub
 
     ''' <summary>The example file that ships with the tool.</summary>
     Friend Function ColumnExample() As String
-        Dim d As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until File.Exists(Path.Combine(d, "003_App", "example", "columns.xml"))
-            d = Path.GetDirectoryName(d.TrimEnd("/"c))
-        Loop
-        Return Path.Combine(d, "003_App", "example", "columns.xml")
-    End Function
-
-    Friend Function ColumnTemp(strExt As String) As String
-        Return Path.Combine(Path.GetTempPath(), "column_" & Guid.NewGuid().ToString("N") & strExt)
+        Return RepoFile("003_App", "example", "columns.xml")
     End Function
 
     ''' <summary>

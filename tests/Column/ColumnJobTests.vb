@@ -10,8 +10,8 @@ Public Class ColumnJobTests
         Assert.Equal(3, f.CboTitle.Items.Count)
         Assert.Equal("1階 C1 (H形鋼)", f.TxtTitle.Text)
         Assert.Equal("3.5", f.TxtDatf10.Text)
-        Dim strBin As String = ColumnTemp(".d206")
-        ColumnCall(f, "DataToFile", strBin)
+        Dim strBin As String = TempName("column_", ".d206")
+        CallPrivate(f, "DataToFile", strBin)
         ColumnClose(f)
 
         f = ColumnStart(strBin)
@@ -76,7 +76,7 @@ Public Class ColumnJobTests
         Dim f As ColumnDesignForm = ColumnStart(ColumnExample())
         f.TxtTitle.Text = "保存した柱"
         ' The XML file is not kept as the current file, so Save asks for a name (binary here).
-        Dim strBin As String = ColumnTemp(".d206"), strXml As String = ColumnTemp(".xml")
+        Dim strBin As String = TempName("column_", ".d206"), strXml As String = TempName("column_", ".xml")
         For Each strPath As String In {strBin, strXml}
             f.SaveFileDialog1.FileName = strPath
             Using New DialogCloser(AddressOf ColumnFileAnswer)
@@ -88,7 +88,7 @@ Public Class ColumnJobTests
         Next
 
         ' Saved as binary again, the file is written on closing without asking for a name.
-        strBin = ColumnTemp(".d206")
+        strBin = TempName("column_", ".d206")
         f.SaveFileDialog1.FileName = strBin
         Using New DialogCloser(AddressOf ColumnFileAnswer)
             ColumnClick(f, "MnuName_Click")
@@ -163,7 +163,7 @@ Public Class ColumnJobTests
     <Fact>
     Public Sub GraphHelpAndAbout()
         Dim f As ColumnDesignForm = ColumnStart(ColumnExample())
-        ColumnCall(f, "LinkShowGraph_LinkClicked", f.LinkShowGraph, Nothing)
+        CallPrivate(f, "LinkShowGraph_LinkClicked", f.LinkShowGraph, Nothing)
         Dim g As ColumnGraphForm = Application.OpenForms.OfType(Of ColumnGraphForm)().Single()
         Assert.Contains("1階 C1", g.Text)
         g.Close()

@@ -18,19 +18,13 @@ Public Class ConverterBench
         Registry.CurrentUser.CreateSubKey(REG_KEY).Close()
     End Sub
 
-    Public Shared ReadOnly Property BinFolder As String
-        Get
-            Return Path.GetDirectoryName(New Uri(GetType(ConverterBench).Assembly.CodeBase).LocalPath)
-        End Get
-    End Property
-
     ''' <summary>Starts Project.exe on the argument; through the test runner where a message box is expected.</summary>
     Public Sub Run(argument As String, Optional throughRunner As Boolean = False)
-        Dim strExe As String = Path.Combine(BinFolder, "Project.exe")
+        Dim strExe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Project.exe")
         Dim info As New ProcessStartInfo("mono") With {.UseShellExecute = False, .RedirectStandardOutput = True}
         If throughRunner Then
             info.EnvironmentVariables("RUNNER_TARGET") = strExe
-            strExe = Path.Combine(BinFolder, "Runner.exe")
+            strExe = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Runner.exe")
         End If
         info.Arguments = """" & strExe & """ " & argument
         info.EnvironmentVariables("TMPDIR") = Folder

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports SBeam3
 
 ''' <summary>
@@ -15,25 +14,13 @@ Friend Module GirderHelpers
         Return f
     End Function
 
-    Friend Function CallPrivate(f As frmMain, strName As String, ParamArray args() As Object) As Object
-        Return GetType(frmMain).GetMethod(strName, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, args)
-    End Function
-
     ''' <summary>The example file that ships with the tool.</summary>
     Friend Function ExampleFile() As String
-        Dim d As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until File.Exists(Path.Combine(d, "002_SBeam3", "example", "sample.xml"))
-            d = Path.GetDirectoryName(d.TrimEnd("/"c))
-        Loop
-        Return Path.Combine(d, "002_SBeam3", "example", "sample.xml")
+        Return RepoFile("002_SBeam3", "example", "sample.xml")
     End Function
 
     Friend Function Result(f As frmMain, n As Integer) As Label
         Return CType(f.PanelResult.Controls("lblResf" & n), Label)
-    End Function
-
-    Friend Function TempName(strExt As String) As String
-        Return Path.Combine(Path.GetTempPath(), "girder_" & Guid.NewGuid().ToString("N") & strExt)
     End Function
 
 End Module

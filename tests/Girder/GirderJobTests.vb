@@ -21,7 +21,7 @@ Public Class GirderJobTests
 
     <Fact>
     Public Sub GirderStartLoadsXmlBinaryAndOldFiles()
-        Dim strBin As String = TempName(".d205"), strOld As String = TempName(".d205")
+        Dim strBin As String = TempName("girder_", ".d205"), strOld As String = TempName("girder_", ".d205")
         Using f As frmMain = StartWith(ExampleFile())
             Assert.Equal(3, f.cboTitle.Items.Count)
             Assert.Equal("G1 2通り 3-4間", f.txtTitle.Text)
@@ -47,7 +47,7 @@ Public Class GirderJobTests
 
     <Fact>
     Public Sub GirderStartWithoutGoodFileExits()
-        Dim strBad As String = TempName(".d205")
+        Dim strBad As String = TempName("girder_", ".d205")
         File.WriteAllText(strBad, "not a girder file")
         Using c As New DialogCloser()
             For Each strPath As String In {"", strBad}
@@ -137,7 +137,7 @@ Public Class GirderJobTests
 
     <Fact>
     Public Sub GirderSaveReopenRecentFileAndCloseAsks()
-        Dim strBin As String = TempName(".d205"), strXml As String = TempName(".xml")
+        Dim strBin As String = TempName("girder_", ".d205"), strXml As String = TempName("girder_", ".xml")
         Using c As New DialogCloser()
             Using f As frmMain = StartWith(ExampleFile())
                 f.txtDatf10.Text = "8.1"
@@ -182,7 +182,7 @@ Public Class GirderJobTests
 
     <Fact>
     Public Sub GirderDeleteAndSortRecords()
-        Dim strBin As String = TempName(".d205")
+        Dim strBin As String = TempName("girder_", ".d205")
         Using f0 As frmMain = StartWith(ExampleFile())
             CallPrivate(f0, "DataToFile", strBin)
         End Using

@@ -4,7 +4,6 @@ Partial Class ColumnDesignForm
     'ツールの区別 (GetFilter, GetDataID, ShapeGroup に渡す。柱の設計 = 2, 6)
     Private Const TOOL_SERIES As Integer = 2
     Private Const TOOL_ID As Integer = 6
-    Private Const RECENT_KEY As String = "Software\Structure\FreeStructure7\Tools\RecentFiles"
 
     ' selDat(0) to selDat(iMax - 1) hold the records and idat is the one on screen (from 0);
     ' jdat counts the edits not yet saved.
@@ -200,7 +199,7 @@ Partial Class ColumnDesignForm
             Return 0
         End Try
         jdat = 0
-        PutRecentFile(aPath, RECENT_KEY)
+        PutRecentFile(aPath, Configuration.RecentFilesKeyPath)
         Return 1
     End Function
 
