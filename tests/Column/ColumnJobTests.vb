@@ -138,26 +138,30 @@ Public Class ColumnJobTests
     End Sub
 
     <Fact>
-    Public Sub PrintStylePrintAllChosenAndPreviewMakePages()
-        Dim strDir As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Dim nBefore As Integer = If(Directory.Exists(strDir), Directory.GetFiles(strDir, "*.pdf").Length, 0)
+    Public Sub PrintStylePrintAllChosenAndPreviewPrintPages()
+        Dim titles() As String = {"1階 C1 (H形鋼)", "1階 C2 (CFT 角形鋼管)", "2階 C3 (組立H 弱軸)"}, results() As String = {"0.71OK", "0.75OK", "1.13NG"}
+        Dim checkAll = Sub(strText As String)
+                           For i As Integer = 0 To 2
+                               Assert.Contains("■" & titles(i).Replace(" ", ""), strText)
+                               Assert.Contains("最大の検定比" & results(i), strText)
+                           Next
+                           Assert.Contains("-1-", strText)
+                       End Sub
         Dim f As ColumnDesignForm = ColumnStart(ColumnExample())
         Using c As New DialogCloser(Function(d)
                                         If d.Name = "TitleSelectionForm" Then ColumnChoose(d, 2)
-                                        Return If(d.Name = "PrintPreviewForm", DialogResult.Cancel, DialogResult.OK)
+                                        Return DialogResult.OK
                                     End Function)
-            ColumnClick(f, "MnuPrnStyle_Click")
-            ColumnClick(f, "MnuPrint_Click", f.MnuPrint)
-            ColumnClick(f, "MnuPrint_Click", f.MnuPrintData)
-            ColumnClick(f, "MnuPreview_Click", f.MnuPreview)
-            Assert.Contains(c.Seen, Function(s) s.Contains("プレビュー") Or s.StartsWith("Print"))
+            f.MnuPrnStyle.PerformClick()
+            checkAll(PrintedText(Sub() f.MnuPrint.PerformClick()))
+            Dim strChosen As String = PrintedText(Sub() f.MnuPrintData.PerformClick())
+            Assert.Contains("■2階C3(組立H弱軸)", strChosen)
+            Assert.DoesNotContain("C1", strChosen)
+        End Using
+        Using New DialogCloser(AddressOf PreviewPrintAndClose)
+            checkAll(PrintedText(Sub() f.MnuPreview.PerformClick()))
         End Using
         ColumnClose(f)
-        Dim t As Date = Now.AddSeconds(60)
-        Do While Now < t AndAlso If(Directory.Exists(strDir), Directory.GetFiles(strDir, "*.pdf").Length, 0) < nBefore + 3
-            Threading.Thread.Sleep(500)
-        Loop
-        Assert.True(Directory.GetFiles(strDir, "*.pdf").Length >= nBefore + 3)
     End Sub
 
     <Fact>
@@ -166,6 +170,10 @@ Public Class ColumnJobTests
         CallPrivate(f, "LinkShowGraph_LinkClicked", f.LinkShowGraph, Nothing)
         Dim g As ColumnGraphForm = Application.OpenForms.OfType(Of ColumnGraphForm)().Single()
         Assert.Contains("1階 C1", g.Text)
+        ' H-300x300x10x15: A = 11700 mm2, Z = 1328850 mm3 (web counted); fc = 182.4, fb = 216.7 N/mm2; short term 1.5 times.
+        Dim field = Function(strName As String) CType(GetType(ColumnGraphForm).GetField(strName, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(g), Double())
+        Assert.Equal({2134, 3200}, field("m_Na").Select(Function(v) Math.Round(v)))
+        Assert.Equal({288, 432}, field("m_Ma").Select(Function(v) Math.Round(v)))
         g.Close()
 
         Dim strTitle As String = ""

@@ -6,12 +6,18 @@ Imports App.Ui.Dialogs
 ''' <summary>The girder tool's jobs, through frmMain as the program starts it.</summary>
 Public Class GirderJobTests
 
-    ''' <summary>Runs act on the dialog once its modal loop runs; the dialog then closes itself.</summary>
+    ''' <summary>Runs act on the dialog once its list is filled; the dialog then closes itself.</summary>
     Private Shared Function Later(f As Form, act As Action) As DialogResult
-        f.BeginInvoke(New MethodInvoker(Sub()
-                                            LibraryHelpers.Activate(f)
-                                            act()
-                                        End Sub))
+        ' The list fills on Activated, which the window manager raises.
+        Dim list As ListBox = Find(Of ListBox)(f, "TitleList")
+        Dim t As New Timer With {.Interval = 100}
+        Dim limit As Date = Now.AddSeconds(10)
+        AddHandler t.Tick, Sub()
+                               If list.Items.Count = 0 AndAlso Now < limit Then Exit Sub
+                               t.Dispose()
+                               act()
+                           End Sub
+        t.Start()
         Return DialogResult.None
     End Function
 
@@ -32,6 +38,7 @@ Public Class GirderJobTests
         For Each strPath As String In {strBin, strOld}
             Using f As frmMain = StartWith(strPath)
                 Assert.Equal(3, f.cboTitle.Items.Count)
+                Assert.Equal("G1 2通り 3-4間", f.cboTitle.Items(0))
                 Assert.Equal("B1 2C", f.cboTitle.Items(2))
                 Assert.Equal("7.2", f.txtDatf10.Text)
                 Assert.Equal("H-600x200x11x17", f.cboMem0.Text)
@@ -204,6 +211,7 @@ Public Class GirderJobTests
                                         End Function)
                 f.mnuDeleteData.PerformClick()
                 Assert.Equal(2, f.cboTitle.Items.Count)
+                Assert.Equal("G1 2通り 3-4間", f.cboTitle.Items(0))
                 Assert.Equal("B1 2C", f.cboTitle.Items(1))
                 f.mnuSortData.PerformClick()
                 Assert.Equal("B1 2C", f.cboTitle.Items(0))
@@ -219,22 +227,16 @@ Public Class GirderJobTests
         End Using
     End Sub
 
-    ''' <summary>Names of the PDF files the PDF printer has written so far.</summary>
-    Private Shared Function Pdfs() As HashSet(Of String)
-        Dim d As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Return New HashSet(Of String)(If(Directory.Exists(d), Directory.GetFiles(d, "*.pdf"), New String() {}))
-    End Function
-
-    Private Shared Sub AssertNewPdf(before As HashSet(Of String))
-        Dim t As DateTime = Now.AddSeconds(30)
-        Do While Now < t And Pdfs().Except(before).Count() = 0
-            Threading.Thread.Sleep(300)
-        Loop
-        Assert.NotEmpty(Pdfs().Except(before))
-    End Sub
-
     <Fact>
-    Public Sub GirderPrintStylePrintChosenAndPreviewMakePages()
+    Public Sub GirderPrintStylePrintChosenAndPreviewPrintPages()
+        Dim titles() As String = {"G1 2通り 3-4間", "G2 BH 端部", "B1 2C"}, results() As String = {"1/2422", "1/470", "1/2202"}
+        Dim checkAll = Sub(strText As String)
+                           For i As Integer = 0 To 2
+                               Assert.Contains("■" & titles(i).Replace(" ", ""), strText)
+                               Assert.Contains(results(i), strText)
+                           Next
+                           Assert.Contains("-2-", strText)
+                       End Sub
         Using f As frmMain = StartWith(ExampleFile())
             Using c As New DialogCloser(Function(d)
                                             If TypeOf d Is TitleSelectionForm Then
@@ -246,16 +248,13 @@ Public Class GirderJobTests
                                             Return DialogResult.OK
                                         End Function)
                 f.mnuPrnStyle.PerformClick()
-                For Each mnu As ToolStripMenuItem In {f.mnuPrint, f.mnuPrintData}
-                    Dim before As HashSet(Of String) = Pdfs()
-                    mnu.PerformClick()
-                    AssertNewPdf(before)
-                Next
+                checkAll(PrintedText(Sub() f.mnuPrint.PerformClick()))
+                Dim strChosen As String = PrintedText(Sub() f.mnuPrintData.PerformClick())
+                Assert.Contains("■B12C", strChosen)
+                Assert.DoesNotContain("G1", strChosen)
             End Using
-            Using c As New DialogCloser(Function(d) DialogResult.Cancel)
-                Dim before As HashSet(Of String) = Pdfs()
-                f.mnuPreview.PerformClick()
-                AssertNewPdf(before)
+            Using c As New DialogCloser(AddressOf PreviewPrintAndClose)
+                checkAll(PrintedText(Sub() f.mnuPreview.PerformClick()))
             End Using
         End Using
     End Sub

@@ -17,6 +17,37 @@ Public Module TestFiles
         Return Path.Combine(Path.GetTempPath(), strPrefix & Guid.NewGuid().ToString("N") & strExt)
     End Function
 
+    ''' <summary>Runs act, which prints, and returns the text (pdftotext, without white space) of the PDF that the PDF printer writes for it.</summary>
+    Public Function PrintedText(act As Action) As String
+        Dim strDir As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Directory.CreateDirectory(strDir)
+        Dim before As New HashSet(Of String)(Directory.GetFiles(strDir, "*.pdf"))
+        act()
+        Dim t As Date = Now.AddSeconds(60)
+        Do While Now < t
+            Threading.Thread.Sleep(500)
+            For Each strPdf As String In Directory.GetFiles(strDir, "*.pdf").Where(Function(s) Not before.Contains(s))
+                Dim psi As New Diagnostics.ProcessStartInfo("pdftotext", """" & strPdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+                Using p As Diagnostics.Process = Diagnostics.Process.Start(psi)
+                    Dim strText As String = p.StandardOutput.ReadToEnd()
+                    p.WaitForExit()
+                    If p.ExitCode = 0 And strText.Trim() <> "" Then Return String.Concat(strText.Where(Function(ch) Not Char.IsWhiteSpace(ch)))
+                End Using
+            Next
+        Loop
+        Throw New Xunit.Sdk.XunitException("no PDF was printed")
+    End Function
+
+    ''' <summary>Answers the print preview: presses its 印刷, then 閉じる.</summary>
+    Public Function PreviewPrintAndClose(d As Form) As DialogResult
+        Dim p As Global.Printing.PrintPreviewForm = CType(d, Global.Printing.PrintPreviewForm)
+        p.BeginInvoke(New MethodInvoker(Sub()
+                                            p.PrintButton.PerformClick()
+                                            p.CloseButton.PerformClick()
+                                        End Sub))
+        Return DialogResult.None
+    End Function
+
     ''' <summary>Calls a private method of the object, as its own handlers do.</summary>
     Public Function CallPrivate(obj As Object, strName As String, ParamArray args() As Object) As Object
         Return obj.GetType().GetMethod(strName, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(obj, args)
