@@ -21,21 +21,31 @@ Public Module TestFiles
     Public Function PrintedText(act As Action) As String
         Dim strDir As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Directory.CreateDirectory(strDir)
+        ' The jobs printed before end first, so that the new PDF is this one's.
+        Dim t As Date = Now.AddSeconds(60)
+        Do While Now < t AndAlso Output("lpstat", "-o") <> ""
+            Threading.Thread.Sleep(300)
+        Loop
         Dim before As New HashSet(Of String)(Directory.GetFiles(strDir, "*.pdf"))
         act()
-        Dim t As Date = Now.AddSeconds(60)
+        t = Now.AddSeconds(60)
         Do While Now < t
             Threading.Thread.Sleep(500)
             For Each strPdf As String In Directory.GetFiles(strDir, "*.pdf").Where(Function(s) Not before.Contains(s))
-                Dim psi As New Diagnostics.ProcessStartInfo("pdftotext", """" & strPdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}
-                Using p As Diagnostics.Process = Diagnostics.Process.Start(psi)
-                    Dim strText As String = p.StandardOutput.ReadToEnd()
-                    p.WaitForExit()
-                    If p.ExitCode = 0 And strText.Trim() <> "" Then Return String.Concat(strText.Where(Function(ch) Not Char.IsWhiteSpace(ch)))
-                End Using
+                Dim strText As String = Output("pdftotext", """" & strPdf & """ -")
+                If strText.Trim() <> "" Then Return String.Concat(strText.Where(Function(ch) Not Char.IsWhiteSpace(ch)))
             Next
         Loop
         Throw New Xunit.Sdk.XunitException("no PDF was printed")
+    End Function
+
+    ''' <summary>What the command writes to standard output, or nothing when it fails.</summary>
+    Private Function Output(strCmd As String, strArgs As String) As String
+        Using p As Diagnostics.Process = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo(strCmd, strArgs) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim strText As String = p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            Return If(p.ExitCode = 0, strText, "")
+        End Using
     End Function
 
     ''' <summary>Answers the print preview: presses its 印刷, then 閉じる.</summary>
