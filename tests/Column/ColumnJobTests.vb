@@ -139,14 +139,8 @@ Public Class ColumnJobTests
 
     <Fact>
     Public Sub PrintStylePrintAllChosenAndPreviewPrintPages()
-        Dim titles() As String = {"1階 C1 (H形鋼)", "1階 C2 (CFT 角形鋼管)", "2階 C3 (組立H 弱軸)"}, results() As String = {"0.71OK", "0.75OK", "1.13NG"}
-        Dim checkAll = Sub(strText As String)
-                           For i As Integer = 0 To 2
-                               Assert.Contains("■" & titles(i).Replace(" ", ""), strText)
-                               Assert.Contains("最大の検定比" & results(i), strText)
-                           Next
-                           Assert.Contains("-1-", strText)
-                       End Sub
+        Dim titles() As String = {"1階 C1 (H形鋼)", "1階 C2 (CFT 角形鋼管)", "2階 C3 (組立H 弱軸)"}, results() As String = {"最大の検定比0.71OK", "最大の検定比0.75OK", "最大の検定比1.13NG"}
+        Dim checkAll = Sub(strText As String) AssertAllPrinted(strText, titles, results, "-1-")
         Dim f As ColumnDesignForm = ColumnStart(ColumnExample())
         Using c As New DialogCloser(Function(d)
                                         If d.Name = "TitleSelectionForm" Then ColumnChoose(d, 2)

@@ -230,13 +230,7 @@ Public Class GirderJobTests
     <Fact>
     Public Sub GirderPrintStylePrintChosenAndPreviewPrintPages()
         Dim titles() As String = {"G1 2通り 3-4間", "G2 BH 端部", "B1 2C"}, results() As String = {"1/2422", "1/470", "1/2202"}
-        Dim checkAll = Sub(strText As String)
-                           For i As Integer = 0 To 2
-                               Assert.Contains("■" & titles(i).Replace(" ", ""), strText)
-                               Assert.Contains(results(i), strText)
-                           Next
-                           Assert.Contains("-2-", strText)
-                       End Sub
+        Dim checkAll = Sub(strText As String) AssertAllPrinted(strText, titles, results, "-2-")
         Using f As frmMain = StartWith(ExampleFile())
             Using c As New DialogCloser(Function(d)
                                             If TypeOf d Is TitleSelectionForm Then

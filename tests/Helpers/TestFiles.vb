@@ -48,6 +48,15 @@ Public Module TestFiles
         End Using
     End Function
 
+    ''' <summary>Checks that the printed text holds every record's title behind its "■", its result and the last page's number.</summary>
+    Public Sub AssertAllPrinted(strText As String, titles() As String, results() As String, strLastPage As String)
+        For i As Integer = 0 To titles.Length - 1
+            Assert.Contains("■" & titles(i).Replace(" ", ""), strText)
+            Assert.Contains(results(i), strText)
+        Next
+        Assert.Contains(strLastPage, strText)
+    End Sub
+
     ''' <summary>Answers the print preview: presses its 印刷, then 閉じる.</summary>
     Public Function PreviewPrintAndClose(d As Form) As DialogResult
         Dim p As Global.Printing.PrintPreviewForm = CType(d, Global.Printing.PrintPreviewForm)
