@@ -174,6 +174,22 @@ Public Class LauncherJobTests
     End Sub
 
     <Fact>
+    Public Sub FolderWithADotIsListedAndEnteredByItsWholeName()
+        Using b As New LauncherBench()
+            Dim strDir = b.ProgDir & "work"
+            Directory.CreateDirectory(strDir & "/rev.2")
+            b.Open()
+            Using New DialogCloser(b.ChooseFolder(strDir))
+                b.Click("LinkNewFolder")
+            End Using
+            Assert.Equal({"|rev.2"}, b.Rows())
+            b.SelectRows("rev.2")
+            LauncherBench.Invoke(b.Ctl(Of ListView)("ListViewEx"), "OnDoubleClick", EventArgs.Empty)
+            Assert.Equal(strDir & "\rev.2", b.Ctl(Of TextBox)("txtExDir").Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub UserFolderIsChosenShownAndStored()
         Using b As New LauncherBench()
             Dim strDir = b.ProgDir & "user"

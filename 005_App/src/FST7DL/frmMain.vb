@@ -328,9 +328,9 @@ Public Class frmMain
             ' + 1.
             pItem = New ListViewItem(strApp, nIndex - 1)
             ListViewEx.Items.Add(pItem)
-            ' Only the name without extension is shown. Commands rebuild the file name by adding
-            ' EXT_NAME for the item's type.
-            pItem.SubItems.Add(Path.GetFileNameWithoutExtension(strExName(nID)))
+            ' A file shows its name without extension; commands rebuild the file name by adding
+            ' EXT_NAME for the item's type. A folder shows its whole name.
+            pItem.SubItems.Add(If(nIndex < 5, Path.GetFileNameWithoutExtension(strExName(nID)), CStr(strExName(nID))))
             pItem.SubItems.Add(strStr)
         Next
 
