@@ -174,6 +174,26 @@ Public Class LauncherJobTests
     End Sub
 
     <Fact>
+    Public Sub DefaultFolderUncheckedStaysUncheckedAtNextStart()
+        Using b As New LauncherBench()
+            b.SetValue("DefFolder", MakeWork(b))
+            b.Open()
+            Using New DialogCloser(Function(f)
+                                       LauncherBench.Ctl(Of CheckBox)(f, "ChkDefaultExDir").Checked = False
+                                       LauncherBench.Ctl(Of Button)(f, "BtnOk").PerformClick()
+                                       Return f.DialogResult
+                                   End Function)
+                b.Click("LinkViewOpt")
+            End Using
+            Assert.Equal("", b.Value("DefFolder"))
+            b.Form.Close()
+            b.Open()
+            Assert.Equal("", b.Ctl(Of TextBox)("txtExDir").Text)
+            Assert.Empty(b.Rows())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FolderWithADotIsListedAndEnteredByItsWholeName()
         Using b As New LauncherBench()
             Dim strDir = b.ProgDir & "work"

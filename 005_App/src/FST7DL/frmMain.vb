@@ -643,7 +643,7 @@ Public Class frmMain
             bDefaultExDir = dlgViewOpt.m_bDefaultExDir
 
             Dim rkReg = Registry.CurrentUser.OpenSubKey(KEY_START, True)
-            rkReg.SetValue(VAL_DEFAULT_FOLDER, strDefaultExDir)
+            rkReg.SetValue(VAL_DEFAULT_FOLDER, If(bDefaultExDir, strDefaultExDir, ""))
             rkReg.Close()
         End If
         dlgViewOpt.Dispose()
