@@ -83,6 +83,24 @@ Public Class LauncherBench
         Application.DoEvents()
     End Sub
 
+    ''' <summary>
+    ''' Clicks a link with the mouse as the user does: the left button goes down and up on the
+    ''' middle of the link's text where the label aligns it, sent to its window procedure as the
+    ''' system delivers them.
+    ''' </summary>
+    Public Sub MouseClick(ByVal strName As String)
+        Dim lnk = Ctl(Of LinkLabel)(strName)
+        Dim sz = TextRenderer.MeasureText(lnk.Text, lnk.Font)
+        ' TextAlign is 2 ^ (4 * row + column), row and column 0 to 2 from the top left.
+        Dim n = CInt(Math.Log(lnk.TextAlign, 2))
+        Dim pos As New IntPtr(((lnk.Height - sz.Height) * (n \ 4) \ 2 + sz.Height \ 2) << 16 Or ((lnk.Width - sz.Width) * (n Mod 4) \ 2 + sz.Width \ 2))
+        ' WM_LBUTTONDOWN with the left button held, then WM_LBUTTONUP.
+        For Each m In {Message.Create(lnk.Handle, &H201, New IntPtr(1), pos), Message.Create(lnk.Handle, &H202, IntPtr.Zero, pos)}
+            lnk.GetType().GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(lnk, {m})
+        Next
+        Application.DoEvents()
+    End Sub
+
     Public Shared Sub Invoke(ByVal obj As Object, ByVal strMethod As String, ByVal arg As Object)
         obj.GetType().GetMethod(strMethod, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {arg.GetType()}, Nothing).Invoke(obj, {arg})
     End Sub

@@ -231,21 +231,41 @@ Public Class LauncherJobTests
         Using b As New LauncherBench(), c As New DialogCloser()
             Directory.CreateDirectory(b.ProgDir & "Docs")
             File.WriteAllText(b.ProgDir & "Docs/history.htm", "<html></html>")
-            File.WriteAllText(b.ProgDir & "Docs/Tutrial_2D.pdf", "")
             b.Open()
             b.Click("LinkHistory")
             Assert.NotEqual("", LauncherBench.WaitStarted("xdg-open " & b.ProgDir & "Docs/history.htm"))
-            b.Click("LinkTutrial_2D")
-            Assert.NotEqual("", LauncherBench.WaitStarted("xdg-open " & b.ProgDir & "Docs/Tutrial_2D.pdf"))
             b.Click("LinkManual")
             Assert.NotEqual("", LauncherBench.WaitStarted("xdg-open http://www.vendor.example/manual.html"))
             LauncherBench.KillStarted("www.vendor.example/manual.html")
             Assert.Empty(c.Seen)
 
             b.Click("LinkAbout")
-            b.Click("LinkTutrial_3D")
-            b.Click("LinkHelp")
-            Assert.Equal({"エラー|about.htm が見つかりません", "エラー|ファイルが見つかりません", "エラー|FST7.chm が見つかりません"}, c.Seen)
+            Assert.Equal({"エラー|about.htm が見つかりません"}, c.Seen)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TutorialsAndHelpOpenOnAMouseClick()
+        Using b As New LauncherBench(), c As New DialogCloser()
+            Directory.CreateDirectory(b.ProgDir & "Docs")
+            For Each s In {"2D", "3D", "Bld"}
+                File.WriteAllText(b.ProgDir & "Docs/Tutrial_" & s & ".pdf", "")
+            Next
+            b.Open()
+            b.Ctl(Of TabControl)("TabControl1").SelectedIndex = 0
+            For Each s In {"2D", "3D", "Bld"}
+                b.MouseClick("LinkTutrial_" & s)
+                Assert.NotEqual("", LauncherBench.WaitStarted("xdg-open " & b.ProgDir & "Docs/Tutrial_" & s & ".pdf"))
+            Next
+            b.MouseClick("LinkTutrial_Fem")
+            b.MouseClick("LinkHelp")
+            Assert.Equal({"エラー|ファイルが見つかりません", "エラー|FST7.chm が見つかりません"}, c.Seen)
+
+            File.WriteAllText(b.ProgDir & "FST7.CHM", "")
+            b.Form.Close()
+            b.Open().Refresh()
+            b.MouseClick("LinkHelp")
+            Assert.NotEqual("", LauncherBench.WaitStarted("xdg-open " & b.ProgDir & "FST7.CHM"))
         End Using
     End Sub
 

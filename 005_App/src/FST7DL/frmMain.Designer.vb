@@ -140,7 +140,7 @@ Partial Class frmMain
         '
         'LinkTutrial_2D
         '
-        Me.LinkTutrial_2D.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LinkTutrial_2D.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LinkTutrial_2D.ImageIndex = 8
         Me.LinkTutrial_2D.ImageList = Me.imgTool
         Me.LinkTutrial_2D.LinkBehavior = System.Windows.Forms.LinkBehavior.HoverUnderline
@@ -151,7 +151,6 @@ Partial Class frmMain
         Me.LinkTutrial_2D.TabIndex = 14
         Me.LinkTutrial_2D.TabStop = True
         Me.LinkTutrial_2D.Text = "平面骨組"
-        Me.LinkTutrial_2D.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'imgTool
         '
@@ -171,7 +170,7 @@ Partial Class frmMain
         '
         'LinkTutrial_3D
         '
-        Me.LinkTutrial_3D.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LinkTutrial_3D.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LinkTutrial_3D.ImageIndex = 8
         Me.LinkTutrial_3D.ImageList = Me.imgTool
         Me.LinkTutrial_3D.LinkBehavior = System.Windows.Forms.LinkBehavior.HoverUnderline
@@ -182,11 +181,10 @@ Partial Class frmMain
         Me.LinkTutrial_3D.TabIndex = 15
         Me.LinkTutrial_3D.TabStop = True
         Me.LinkTutrial_3D.Text = "立体骨組"
-        Me.LinkTutrial_3D.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'LinkTutrial_Fem
         '
-        Me.LinkTutrial_Fem.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LinkTutrial_Fem.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LinkTutrial_Fem.ImageIndex = 8
         Me.LinkTutrial_Fem.ImageList = Me.imgTool
         Me.LinkTutrial_Fem.LinkBehavior = System.Windows.Forms.LinkBehavior.HoverUnderline
@@ -197,11 +195,10 @@ Partial Class frmMain
         Me.LinkTutrial_Fem.TabIndex = 15
         Me.LinkTutrial_Fem.TabStop = True
         Me.LinkTutrial_Fem.Text = "平面板"
-        Me.LinkTutrial_Fem.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'LinkTutrial_Bld
         '
-        Me.LinkTutrial_Bld.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LinkTutrial_Bld.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LinkTutrial_Bld.ImageIndex = 8
         Me.LinkTutrial_Bld.ImageList = Me.imgTool
         Me.LinkTutrial_Bld.LinkBehavior = System.Windows.Forms.LinkBehavior.HoverUnderline
@@ -212,7 +209,6 @@ Partial Class frmMain
         Me.LinkTutrial_Bld.TabIndex = 15
         Me.LinkTutrial_Bld.TabStop = True
         Me.LinkTutrial_Bld.Text = "建築骨組"
-        Me.LinkTutrial_Bld.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'TableLayoutPanel1
         '
@@ -813,7 +809,7 @@ Partial Class frmMain
         '
         'LinkHelp
         '
-        Me.LinkHelp.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LinkHelp.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LinkHelp.ImageIndex = 6
         Me.LinkHelp.ImageList = Me.imgTool
         Me.LinkHelp.LinkBehavior = System.Windows.Forms.LinkBehavior.HoverUnderline
@@ -824,7 +820,6 @@ Partial Class frmMain
         Me.LinkHelp.TabIndex = 14
         Me.LinkHelp.TabStop = True
         Me.LinkHelp.Text = "ヘルプ"
-        Me.LinkHelp.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'LinkUpdate
         '

@@ -1020,7 +1020,7 @@ Public Class frmMain
 
     Private Sub LinkHelp_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkHelp.LinkClicked
         If strHelp <> "" Then
-            Help.ShowHelp(Me, strHelp, HelpNavigator.TableOfContents)
+            OpenDocument(strHelp)
         Else
             MsgBox("FST7.chm が見つかりません", MsgBoxStyle.Critical, "エラー")
         End If
