@@ -73,9 +73,11 @@ Public Class frmActivate
       End If
       Dim frm As New frmRegister
       frm.ShowDialog()
+      frm.Dispose()
     Else
       Dim frm As New frmProxy
       frm.ShowDialog()
+      frm.Dispose()
     End If
     '-- ライセンスチェック
     nReturn = ActivationHelper.myActivate.APIActivateStatusCheck()

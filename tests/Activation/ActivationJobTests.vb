@@ -138,6 +138,23 @@ Public Class ActivationJobTests
     End Sub
 
     <Fact>
+    Public Sub ActivationDialogsAreDisposedWhenCancelled()
+        Dim shown As New List(Of Form)
+        Using frm As frmActivate = OpenActivate()
+            Using c As New DialogCloser(Function(f)
+                                            shown.Add(f)
+                                            Return Press(f, "btnCancel")
+                                        End Function)
+                ClickNext(frm, VALID_KEY)
+                CType(frm.Controls("chkProxy"), CheckBox).Checked = True
+                ClickNext(frm, VALID_KEY)
+            End Using
+        End Using
+        Assert.Equal({"オンライン認証", "オフライン認証"}, shown.Select(Function(f) f.Text))
+        Assert.All(shown, Sub(f) Assert.True(f.IsDisposed))
+    End Sub
+
+    <Fact>
     Public Sub ActivationCloseClosesWindow()
         Dim frm As frmActivate = OpenActivate()
         CType(frm.Controls("btnClose"), Button).PerformClick()
