@@ -28,12 +28,22 @@ Public Class ActivationJobTests
         CType(frm.Controls("btnActivate"), Button).PerformClick()
     End Sub
 
+    ''' <summary>The display's windows with their titles, as xwininfo lists them.</summary>
+    Private Shared Function WindowList() As String
+        Dim psi As New Diagnostics.ProcessStartInfo("xwininfo", "-root -tree") With {.UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Text.Encoding.UTF8}
+        psi.EnvironmentVariables("LANG") = "C.UTF-8"
+        Using p As Diagnostics.Process = Diagnostics.Process.Start(psi)
+            Return p.StandardOutput.ReadToEnd()
+        End Using
+    End Function
+
     <Fact>
     Public Sub ActivationStartIsRefusedAndWindowStays()
         Dim psi As New Diagnostics.ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "FST7NR.exe") & """ -a") With {.UseShellExecute = False}
         Using p As Diagnostics.Process = Diagnostics.Process.Start(psi)
             Try
                 Assert.False(p.WaitForExit(3000))
+                Assert.Contains("""FreeStructure7 のユーザー認証""", WindowList())
             Finally
                 If Not p.HasExited Then p.Kill()
             End Try
