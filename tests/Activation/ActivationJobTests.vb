@@ -28,12 +28,22 @@ Public Class ActivationJobTests
         CType(frm.Controls("btnActivate"), Button).PerformClick()
     End Sub
 
+    ''' <summary>The display's windows with their titles, as xwininfo lists them.</summary>
+    Private Shared Function WindowList() As String
+        Dim psi As New Diagnostics.ProcessStartInfo("xwininfo", "-root -tree") With {.UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Text.Encoding.UTF8}
+        psi.EnvironmentVariables("LANG") = "C.UTF-8"
+        Using p As Diagnostics.Process = Diagnostics.Process.Start(psi)
+            Return p.StandardOutput.ReadToEnd()
+        End Using
+    End Function
+
     <Fact>
     Public Sub ActivationStartIsRefusedAndWindowStays()
         Dim psi As New Diagnostics.ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "FST7NR.exe") & """ -a") With {.UseShellExecute = False}
         Using p As Diagnostics.Process = Diagnostics.Process.Start(psi)
             Try
                 Assert.False(p.WaitForExit(3000))
+                Assert.Contains("""FreeStructure7 のユーザー認証""", WindowList())
             Finally
                 If Not p.HasExited Then p.Kill()
             End Try
@@ -135,6 +145,23 @@ Public Class ActivationJobTests
             End Using
             Assert.True(frm.Visible)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub ActivationDialogsAreDisposedWhenCancelled()
+        Dim shown As New List(Of Form)
+        Using frm As frmActivate = OpenActivate()
+            Using c As New DialogCloser(Function(f)
+                                            shown.Add(f)
+                                            Return Press(f, "btnCancel")
+                                        End Function)
+                ClickNext(frm, VALID_KEY)
+                CType(frm.Controls("chkProxy"), CheckBox).Checked = True
+                ClickNext(frm, VALID_KEY)
+            End Using
+        End Using
+        Assert.Equal({"オンライン認証", "オフライン認証"}, shown.Select(Function(f) f.Text))
+        Assert.All(shown, Sub(f) Assert.True(f.IsDisposed))
     End Sub
 
     <Fact>

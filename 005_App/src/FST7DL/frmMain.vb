@@ -328,9 +328,9 @@ Public Class frmMain
             ' + 1.
             pItem = New ListViewItem(strApp, nIndex - 1)
             ListViewEx.Items.Add(pItem)
-            ' Only the name without extension is shown. Commands rebuild the file name by adding
-            ' EXT_NAME for the item's type.
-            pItem.SubItems.Add(Path.GetFileNameWithoutExtension(strExName(nID)))
+            ' A file shows its name without extension; commands rebuild the file name by adding
+            ' EXT_NAME for the item's type. A folder shows its whole name.
+            pItem.SubItems.Add(If(nIndex < 5, Path.GetFileNameWithoutExtension(strExName(nID)), CStr(strExName(nID))))
             pItem.SubItems.Add(strStr)
         Next
 
@@ -643,7 +643,7 @@ Public Class frmMain
             bDefaultExDir = dlgViewOpt.m_bDefaultExDir
 
             Dim rkReg = Registry.CurrentUser.OpenSubKey(KEY_START, True)
-            rkReg.SetValue(VAL_DEFAULT_FOLDER, strDefaultExDir)
+            rkReg.SetValue(VAL_DEFAULT_FOLDER, If(bDefaultExDir, strDefaultExDir, ""))
             rkReg.Close()
         End If
         dlgViewOpt.Dispose()
@@ -1020,7 +1020,7 @@ Public Class frmMain
 
     Private Sub LinkHelp_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkHelp.LinkClicked
         If strHelp <> "" Then
-            Help.ShowHelp(Me, strHelp, HelpNavigator.TableOfContents)
+            OpenDocument(strHelp)
         Else
             MsgBox("FST7.chm が見つかりません", MsgBoxStyle.Critical, "エラー")
         End If
