@@ -26,7 +26,6 @@ Public Class LibraryJobTests
     Public Sub EachFormOpensWithAllDeclaredControls()
         Dim preview As New Global.Printing.PrintPreviewForm()
         preview.PreviewControl.Document = MakeDoc(1)
-        preview.PreviewControl.Document.PrintController = New PreviewPrintController()
         Dim forms() As Form = {New JointCalc.Forms.MainForm(), New ShapeForms.ParameterForm(), preview, New Global.Dialogs.AboutForm(),
             New TitleSelectionForm() With {.Titles = {}, .SelectedIndices = {}},
             New PageLayoutForm(), New ItemPickerForm() With {.Titles = {"A"}, .Codes = {0}}}
@@ -56,14 +55,15 @@ Public Class LibraryJobTests
     <Fact>
     Public Sub PreviewZoomsPagesPrintsAndCloses()
         Dim pdfDir = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "PDF")
+        Directory.CreateDirectory(pdfDir)
+        Dim before = Directory.GetFiles(pdfDir)
         Dim f As New Global.Printing.PrintPreviewForm()
-        Dim doc = MakeDoc(3)
-        doc.PrintController = New PreviewPrintController()
-        f.PreviewControl.Document = doc
+        f.PreviewControl.Document = MakeDoc(3)
         f.Show()
         Application.DoEvents()
         Assert.Equal(5, f.StyleComboBox.Items.Count)
         Assert.Equal(4, f.StyleComboBox.SelectedIndex)
+        Assert.False(f.PreviewControl.AutoZoom)
         f.ZoomInButton.PerformClick()
         Assert.Equal(4, f.StyleComboBox.SelectedIndex)
         For i = 1 To 5
@@ -85,17 +85,22 @@ Public Class LibraryJobTests
         Assert.Equal(1, f.PreviewControl.StartPage)
         Assert.True(f.NextButton.Enabled)
 
-        Dim before = If(Directory.Exists(pdfDir), Directory.GetFiles(pdfDir).Length, 0)
-        doc.PrintController = New StandardPrintController()
+        ' One new PDF holds the document's three pages: the one that 印刷 prints.
         f.PrintButton.PerformClick()
+        Dim printed = Function() Directory.GetFiles(pdfDir).Except(before).Count(Function(p) System.Text.RegularExpressions.Regex.Matches(
+            File.ReadAllText(p, System.Text.Encoding.GetEncoding(28591)), "/Type\s*/Page(?!s)").Count = 3)
         Dim t = Date.Now
-        While (Not Directory.Exists(pdfDir) OrElse Directory.GetFiles(pdfDir).Length = before) AndAlso (Date.Now - t).TotalSeconds < 30
+        While printed() = 0 AndAlso (Date.Now - t).TotalSeconds < 30
             Threading.Thread.Sleep(200)
         End While
-        Assert.True(Directory.GetFiles(pdfDir).Length > before, "no PDF appeared")
+        Assert.Equal(1, printed())
 
         f.CloseButton.PerformClick()
         Assert.True(f.IsDisposed)
+        ' Shown modally, as the tools show it, 閉じる ends the dialog.
+        Dim g As New Global.Printing.PrintPreviewForm()
+        g.PreviewControl.Document = MakeDoc(1)
+        Assert.Equal(DialogResult.Cancel, RunModal(g, Sub() g.CloseButton.PerformClick()))
     End Sub
 
     <Fact>

@@ -1,4 +1,3 @@
-Imports System.Drawing.Printing
 Imports System.Reflection
 Imports App.Printing.Layout
 Imports App.Printing.Selection
@@ -30,7 +29,6 @@ Public Class LibraryRuleTests
     Public Sub PreviewOfOnePageKeepsNextDisabled()
         Dim f As New Global.Printing.PrintPreviewForm()
         f.PreviewControl.Document = LibraryJobTests.MakeDoc(1)
-        f.PreviewControl.Document.PrintController = New PreviewPrintController()
         f.Show()
         Assert.False(f.NextButton.Enabled)
         f.Close()

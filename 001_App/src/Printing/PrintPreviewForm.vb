@@ -76,15 +76,13 @@ Public Class PrintPreviewForm
         Me.StyleComboBox.SelectedIndex = curStyle                   '倍率ボックス初期表示
         Me.PreviewControl.Columns = 1                     '1列で表示
         Me.PreviewControl.Rows = 1                        '1行で表示
-        Me.PreviewControl.AutoZoom = True                 '自動で倍率を変更する/しない
 
         Me.PreviewControl.Document.PrinterSettings.ToPage = plotPages
-        Me.PreviewControl.Document.Print()
 
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseButton.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
 
@@ -168,6 +166,7 @@ Public Class PrintPreviewForm
     '印刷ボタン押下時(印刷するためのフォームを表示)
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintButton.Click
 
+        Me.PreviewControl.Document.PrintController = New StandardPrintController()
         Me.PreviewControl.Document.Print()
     End Sub
 
