@@ -194,8 +194,8 @@ Public Class GirderJobTests
                                                                     Find(Of Button)(d, "OkButton").PerformClick()
                                                                 End Sub)
                                             ElseIf TypeOf d Is ItemPickerForm Then
-                                                CType(d, ItemPickerForm).SelectedIndex = 1
                                                 Return Later(d, Sub()
+                                                                    LibraryHelpers.TypeKeys(d, "{END}")
                                                                     Find(Of Button)(d, "UpButton").PerformClick()
                                                                     Find(Of Button)(d, "OkButton").PerformClick()
                                                                 End Sub)

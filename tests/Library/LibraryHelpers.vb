@@ -13,6 +13,17 @@ Public Module LibraryHelpers
         GetType(Form).GetMethod("OnActivated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, New Object() {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Brings f to the front, as a click on its window does, and types keys (SendKeys syntax)
+    ''' into its focused control once the window manager has made it the active window.</summary>
+    Public Sub TypeKeys(ByVal f As Form, ByVal strKeys As String)
+        f.Activate()
+        Dim t = Date.Now
+        While Form.ActiveForm IsNot f AndAlso (Date.Now - t).TotalSeconds < 10
+            Application.DoEvents()
+        End While
+        SendKeys.SendWait(strKeys)
+    End Sub
+
     ''' <summary>Puts splash.png (shipped beside the test assembly) beside the library's shadow copy, where
     ''' AboutForm looks for it.</summary>
     Public Sub PlaceSplash()

@@ -181,9 +181,12 @@ Public Class LibraryJobTests
     <Fact>
     Public Sub ItemPickerReordersAndStopsAtTheEnds()
         Dim codes = New Integer() {0, 1, 2}
-        Dim f As New ItemPickerForm() With {.Titles = {"A", "B", "C"}, .Codes = codes, .SelectedIndex = 1}
+        Dim f As New ItemPickerForm() With {.Titles = {"A", "B", "C"}, .Codes = codes}
         Dim r = RunModal(f, Sub()
-                                f.TitleList.SelectedIndex = 0
+                                TypeKeys(f, "{HOME}")
+                                Assert.Equal("A", f.TitleList.SelectedItem)
+                                Assert.False(f.UpButton.Enabled)
+                                Assert.True(f.DownButton.Enabled)
                                 f.DownButton.PerformClick()
                                 Assert.Equal({1, 0, 2}, codes)
                                 Assert.Equal("A", f.TitleList.Items(1))

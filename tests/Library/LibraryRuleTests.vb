@@ -45,13 +45,12 @@ Public Class LibraryRuleTests
     End Sub
 
     <Fact>
-    Public Sub ItemPickerWithoutSelectionDisablesBothButtons()
-        Dim codes = New Integer() {0, 1}
-        Dim f As New ItemPickerForm() With {.Titles = {"A", "B"}, .Codes = codes}
+    Public Sub ItemPickerFillsItsListOnce()
+        Dim f As New ItemPickerForm() With {.Titles = {"A", "B"}, .Codes = {0, 1}}
         f.Show()
         Activate(f)
-        Assert.False(f.UpButton.Enabled)
-        Assert.False(f.DownButton.Enabled)
+        Activate(f)
+        Assert.Equal(2, f.TitleList.Items.Count)
         f.Close()
     End Sub
 

@@ -25,8 +25,12 @@ Public Class ItemPickerForm
 
     End Sub
 
+    Private m_Filled As Boolean
+
     Private Sub ItemPickerForm_Activated(sender As Object, e As EventArgs) Handles Me.Activated
 
+        If m_Filled Then Exit Sub
+        m_Filled = True
         表示()
 
     End Sub
@@ -52,6 +56,8 @@ Public Class ItemPickerForm
     Private Sub TitleList_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TitleList.SelectedIndexChanged
 
         SelectedIndex = TitleList.SelectedIndex
+        UpButton.Enabled = SelectedIndex > 0
+        DownButton.Enabled = SelectedIndex < Titles.Length - 1
 
     End Sub
 
