@@ -1,4 +1,3 @@
-Imports System.Drawing.Printing
 Imports System.Reflection
 Imports App.Printing.Layout
 Imports App.Printing.Selection
@@ -30,7 +29,6 @@ Public Class LibraryRuleTests
     Public Sub PreviewOfOnePageKeepsNextDisabled()
         Dim f As New Global.Printing.PrintPreviewForm()
         f.PreviewControl.Document = LibraryJobTests.MakeDoc(1)
-        f.PreviewControl.Document.PrintController = New PreviewPrintController()
         f.Show()
         Assert.False(f.NextButton.Enabled)
         f.Close()
@@ -47,13 +45,12 @@ Public Class LibraryRuleTests
     End Sub
 
     <Fact>
-    Public Sub ItemPickerWithoutSelectionDisablesBothButtons()
-        Dim codes = New Integer() {0, 1}
-        Dim f As New ItemPickerForm() With {.Titles = {"A", "B"}, .Codes = codes}
+    Public Sub ItemPickerFillsItsListOnce()
+        Dim f As New ItemPickerForm() With {.Titles = {"A", "B"}, .Codes = {0, 1}}
         f.Show()
         Activate(f)
-        Assert.False(f.UpButton.Enabled)
-        Assert.False(f.DownButton.Enabled)
+        Activate(f)
+        Assert.Equal(2, f.TitleList.Items.Count)
         f.Close()
     End Sub
 
