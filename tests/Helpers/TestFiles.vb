@@ -57,10 +57,11 @@ Public Module TestFiles
         Assert.Contains(strLastPage, strText)
     End Sub
 
-    ''' <summary>Answers the print preview: presses its 印刷, then 閉じる.</summary>
+    ''' <summary>Answers the print preview once it has drawn its pages: presses its 印刷, then 閉じる.</summary>
     Public Function PreviewPrintAndClose(d As Form) As DialogResult
         Dim p As Global.Printing.PrintPreviewForm = CType(d, Global.Printing.PrintPreviewForm)
         p.BeginInvoke(New MethodInvoker(Sub()
+                                            p.Refresh()
                                             p.PrintButton.PerformClick()
                                             p.CloseButton.PerformClick()
                                         End Sub))

@@ -54,9 +54,6 @@ Public Class LibraryJobTests
 
     <Fact>
     Public Sub PreviewZoomsPagesPrintsAndCloses()
-        Dim pdfDir = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "PDF")
-        Directory.CreateDirectory(pdfDir)
-        Dim before = Directory.GetFiles(pdfDir)
         Dim f As New Global.Printing.PrintPreviewForm()
         f.PreviewControl.Document = MakeDoc(3)
         f.Show()
@@ -85,15 +82,8 @@ Public Class LibraryJobTests
         Assert.Equal(1, f.PreviewControl.StartPage)
         Assert.True(f.NextButton.Enabled)
 
-        ' One new PDF holds the document's three pages: the one that 印刷 prints.
-        f.PrintButton.PerformClick()
-        Dim printed = Function() Directory.GetFiles(pdfDir).Except(before).Count(Function(p) System.Text.RegularExpressions.Regex.Matches(
-            File.ReadAllText(p, System.Text.Encoding.GetEncoding(28591)), "/Type\s*/Page(?!s)").Count = 3)
-        Dim t = Date.Now
-        While printed() = 0 AndAlso (Date.Now - t).TotalSeconds < 30
-            Threading.Thread.Sleep(200)
-        End While
-        Assert.Equal(1, printed())
+        ' The document's three pages, as 印刷 prints them.
+        Assert.Equal("page1page2page3", PrintedText(Sub() f.PrintButton.PerformClick()))
 
         f.CloseButton.PerformClick()
         Assert.True(f.IsDisposed)
