@@ -800,7 +800,7 @@ Partial Public Class frmMain
                     cnt = cnt + 1
                     ' After pr_yn records, a column is full: the page ends if there is one column
                     ' or this was the second column, otherwise printing moves to column 1.
-                    If i < Counter And cnt = pr_yn Then
+                    If i < last And cnt = pr_yn Then
                         cnt = 0
                         If pr_xn = 1 Or Col_no = 1 Then
                             Return (i + 1)

@@ -140,13 +140,20 @@ Public Class ColumnJobTests
     <Fact>
     Public Sub PrintStylePrintAllChosenAndPreviewPrintPages()
         Dim titles() As String = {"1階 C1 (H形鋼)", "1階 C2 (CFT 角形鋼管)", "2階 C3 (組立H 弱軸)"}, results() As String = {"最大の検定比0.71OK", "最大の検定比0.75OK", "最大の検定比1.13NG"}
-        Dim checkAll = Sub(strText As String) AssertAllPrinted(strText, titles, results, "-1-")
-        Dim f As ColumnDesignForm = ColumnStart(ColumnExample())
+        Dim checkAll = Sub(strText As String) AssertAllPrinted(strText, titles, results, "-2-")
+        ' The example's records twice: six records take two pages.
+        Dim x As XDocument = XDocument.Load(ColumnExample()), strFile As String = TempName("columns", ".xml")
+        x.Root.Add(x.Root.Elements().ToList())
+        x.Save(strFile)
+        Dim f As ColumnDesignForm = ColumnStart(strFile)
         Using c As New DialogCloser(Function(d)
                                         If d.Name = "TitleSelectionForm" Then ColumnChoose(d, 2)
+                                        If TypeOf d Is Global.Printing.PrintPreviewForm Then Return PreviewPrintAndClose(d, False)
                                         Return DialogResult.OK
                                     End Function)
             f.MnuPrnStyle.PerformClick()
+            ' The tool's 印刷 still prints after a preview closed with 閉じる.
+            f.MnuPreview.PerformClick()
             checkAll(PrintedText(Sub() f.MnuPrint.PerformClick()))
             Dim strChosen As String = PrintedText(Sub() f.MnuPrintData.PerformClick())
             Assert.Contains("■2階C3(組立H弱軸)", strChosen)
@@ -156,6 +163,7 @@ Public Class ColumnJobTests
             checkAll(PrintedText(Sub() f.MnuPreview.PerformClick()))
         End Using
         ColumnClose(f)
+        File.Delete(strFile)
     End Sub
 
     <Fact>

@@ -235,7 +235,8 @@ Public Class GirderJobTests
             Using c As New DialogCloser(Function(d)
                                             If TypeOf d Is TitleSelectionForm Then
                                                 Return Later(d, Sub()
-                                                                    Find(Of CheckedListBox)(d, "TitleList").SetItemChecked(2, True)
+                                                                    Find(Of CheckedListBox)(d, "TitleList").SetItemChecked(0, True)
+                                                                    Find(Of CheckedListBox)(d, "TitleList").SetItemChecked(1, True)
                                                                     Find(Of Button)(d, "OkButton").PerformClick()
                                                                 End Sub)
                                             End If
@@ -243,9 +244,11 @@ Public Class GirderJobTests
                                         End Function)
                 f.mnuPrnStyle.PerformClick()
                 checkAll(PrintedText(Sub() f.mnuPrint.PerformClick()))
+                ' The two chosen records fill page 1, and no empty page follows.
                 Dim strChosen As String = PrintedText(Sub() f.mnuPrintData.PerformClick())
-                Assert.Contains("■B12C", strChosen)
-                Assert.DoesNotContain("G1", strChosen)
+                Assert.Contains("■G2BH端部", strChosen)
+                Assert.DoesNotContain("B1", strChosen)
+                Assert.DoesNotContain("-2-", strChosen)
             End Using
             Using c As New DialogCloser(AddressOf PreviewPrintAndClose)
                 checkAll(PrintedText(Sub() f.mnuPreview.PerformClick()))

@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports System.Text.RegularExpressions
 
 ''' <summary>What the tests of several parts share: the repository's files, fresh temp names and the forms' own members.</summary>
 Public Module TestFiles
@@ -33,7 +34,14 @@ Public Module TestFiles
             Threading.Thread.Sleep(500)
             For Each strPdf As String In Directory.GetFiles(strDir, "*.pdf").Where(Function(s) Not before.Contains(s))
                 Dim strText As String = Output("pdftotext", """" & strPdf & """ -")
-                If strText.Trim() <> "" Then Return String.Concat(strText.Where(Function(ch) Not Char.IsWhiteSpace(ch)))
+                If strText.Trim() = "" Then Continue For
+                ' Every page is drawn at page 1's scale: each page's most common word height is page 1's.
+                Dim heights As List(Of Double) = Output("pdftotext", "-bbox """ & strPdf & """ -").Split({"<page "}, StringSplitOptions.None).Skip(1) _
+                    .Select(Function(strPage) Regex.Matches(strPage, "yMin=""([\d.]+)"" xMax=""[\d.]+"" yMax=""([\d.]+)""").Cast(Of Match)() _
+                        .GroupBy(Function(m) Math.Round(Double.Parse(m.Groups(2).Value) - Double.Parse(m.Groups(1).Value), 1)) _
+                        .OrderByDescending(Function(gr) gr.Count()).First().Key).ToList()
+                Assert.All(heights, Sub(h) Assert.Equal(heights(0), h, 1))
+                Return String.Concat(strText.Where(Function(ch) Not Char.IsWhiteSpace(ch)))
             Next
         Loop
         Throw New Xunit.Sdk.XunitException("no PDF was printed")
@@ -57,12 +65,12 @@ Public Module TestFiles
         Assert.Contains(strLastPage, strText)
     End Sub
 
-    ''' <summary>Answers the print preview once it has drawn its pages: presses its 印刷, then 閉じる.</summary>
-    Public Function PreviewPrintAndClose(d As Form) As DialogResult
+    ''' <summary>Answers the print preview once it has drawn its pages: presses its 印刷 (unless bPrint is False), then 閉じる.</summary>
+    Public Function PreviewPrintAndClose(d As Form, Optional bPrint As Boolean = True) As DialogResult
         Dim p As Global.Printing.PrintPreviewForm = CType(d, Global.Printing.PrintPreviewForm)
         p.BeginInvoke(New MethodInvoker(Sub()
                                             p.Refresh()
-                                            p.PrintButton.PerformClick()
+                                            If bPrint Then p.PrintButton.PerformClick()
                                             p.CloseButton.PerformClick()
                                         End Sub))
         Return DialogResult.None

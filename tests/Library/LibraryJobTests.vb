@@ -68,8 +68,9 @@ Public Class LibraryJobTests
         Next
         Assert.Equal(0, f.StyleComboBox.SelectedIndex)
         Assert.Equal(0.2, f.PreviewControl.Zoom, 3)
+        f.StyleComboBox.SelectedIndex = 2
         f.ZoomInButton.PerformClick()
-        Assert.Equal(0.3, f.PreviewControl.Zoom, 3)
+        Assert.Equal(0.7, f.PreviewControl.Zoom, 3)
 
         Assert.True(f.NextButton.Enabled)
         f.NextButton.PerformClick()

@@ -23,6 +23,7 @@ Public Class PrintPreviewForm
     Dim plotPages As Integer                             'プロットページ数
     Dim currentPlot As Integer                                  'カレントページ
     Dim currentZoom As Integer                                  '倍率
+    Dim savedController As PrintController                      '開いたときの文書の PrintController
 
     Public Sub New()
         InitializeComponent()
@@ -57,6 +58,7 @@ Public Class PrintPreviewForm
         currentZoom = curStyle
 
         '*****ページの設定
+        savedController = Me.PreviewControl.Document.PrintController
         plotPages = CountPages(Me.PreviewControl.Document)
         Me.PreviewControl.Document.PrinterSettings.ToPage = plotPages
 
@@ -135,6 +137,7 @@ Public Class PrintPreviewForm
     End Function
 
     Private Sub cboStyle_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles StyleComboBox.SelectedIndexChanged
+        currentZoom = StyleComboBox.SelectedIndex
         Me.PreviewControl.Zoom = zoomValue(StyleComboBox.SelectedIndex)
     End Sub
 
@@ -173,7 +176,8 @@ Public Class PrintPreviewForm
 
     '閉じるボタン押下時(フォームを閉じる)
     Private Sub Form1_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
-
+        ' プレビューが文書に残す PrintController を戻し、ツールの印刷が用紙に出るようにする
+        Me.PreviewControl.Document.PrintController = savedController
     End Sub
 
 End Class

@@ -65,8 +65,9 @@ Public Module PrintCommon
 
     'ページ番号(書式で指定された位置)と各ページの表題
     Public Sub PrintPageNum(ByVal g As Graphics, ByVal nPage As Integer)
-        'Mono の印刷ページは 1 単位を 1 ポイントで描き PageUnit を無視するので、1/100 インチに合わせる
-        If g.IsVisibleClipEmpty Then g.ScaleTransform(0.72F, 0.72F)
+        'Mono の印刷ページは文字を 1 単位 1 ポイントで描き PageUnit を無視するので、図形も Point にそろえて 1/100 インチに合わせる
+        '(変換は次のページに持ち越されるので、ページごとに設定し直す)
+        If g.IsVisibleClipEmpty Then g.PageUnit = GraphicsUnit.Point : g.ResetTransform() : g.ScaleTransform(0.72F, 0.72F)
         If m_style.Caption <> "" Then
             g.DrawString(m_style.Caption, pr_font, Brushes.Black, origin_x, m_top - pr_lh)
         End If
