@@ -1,3 +1,4 @@
+Imports System.Drawing
 Imports System.Reflection
 Imports Microsoft.Win32
 
@@ -86,14 +87,21 @@ Public Class LauncherBench
     ''' <summary>
     ''' Clicks a link with the mouse as the user does: the left button goes down and up on the
     ''' middle of the link's text where the label aligns it, sent to its window procedure as the
-    ''' system delivers them.
+    ''' system delivers them. The text must be painted there first, in both its halves.
     ''' </summary>
     Public Sub MouseClick(ByVal strName As String)
         Dim lnk = Ctl(Of LinkLabel)(strName)
         Dim sz = TextRenderer.MeasureText(lnk.Text, lnk.Font)
         ' TextAlign is 2 ^ (4 * row + column), row and column 0 to 2 from the top left.
         Dim n = CInt(Math.Log(lnk.TextAlign, 2))
-        Dim pos As New IntPtr(((lnk.Height - sz.Height) * (n \ 4) \ 2 + sz.Height \ 2) << 16 Or ((lnk.Width - sz.Width) * (n Mod 4) \ 2 + sz.Width \ 2))
+        Dim x = (lnk.Width - sz.Width) * (n Mod 4) \ 2, y = (lnk.Height - sz.Height) * (n \ 4) \ 2
+        Using bmp As New Bitmap(lnk.Width, lnk.Height)
+            lnk.DrawToBitmap(bmp, New Rectangle(0, 0, lnk.Width, lnk.Height))
+            For Each x0 In {x, x + sz.Width \ 2}
+                Assert.True(Enumerable.Range(x0, sz.Width \ 2).Any(Function(px) Enumerable.Range(y, sz.Height).Any(Function(py) px < bmp.Width AndAlso py < bmp.Height AndAlso bmp.GetPixel(px, py).GetBrightness() < 0.4)), strName & " is not painted")
+            Next
+        End Using
+        Dim pos As New IntPtr((y + sz.Height \ 2) << 16 Or (x + sz.Width \ 2))
         ' WM_LBUTTONDOWN with the left button held, then WM_LBUTTONUP.
         For Each m In {Message.Create(lnk.Handle, &H201, New IntPtr(1), pos), Message.Create(lnk.Handle, &H202, IntPtr.Zero, pos)}
             lnk.GetType().GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(lnk, {m})

@@ -245,7 +245,7 @@ Public Class LauncherJobTests
     End Sub
 
     <Fact>
-    Public Sub TutorialsAndHelpOpenOnAMouseClick()
+    Public Sub TutorialsProgramsAndHelpOpenOnAMouseClick()
         Using b As New LauncherBench(), c As New DialogCloser()
             Directory.CreateDirectory(b.ProgDir & "Docs")
             For Each s In {"2D", "3D", "Bld"}
@@ -256,6 +256,10 @@ Public Class LauncherJobTests
             For Each s In {"2D", "3D", "Bld"}
                 b.MouseClick("LinkTutrial_" & s)
                 Assert.NotEqual("", LauncherBench.WaitStarted("xdg-open " & b.ProgDir & "Docs/Tutrial_" & s & ".pdf"))
+            Next
+            For i = 0 To 3
+                b.MouseClick({"Link2D", "Link3D", "LinkBld", "LinkFem"}(i))
+                Assert.NotEqual("", LauncherBench.WaitStarted(b.RegDir & "\" & LauncherBench.ExeNames(i)))
             Next
             b.MouseClick("LinkTutrial_Fem")
             b.MouseClick("LinkHelp")

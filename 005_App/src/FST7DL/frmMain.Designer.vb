@@ -232,7 +232,7 @@ Partial Class frmMain
         '
         Me.Link2D.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Link2D.Image = CType(resources.GetObject("Link2D.Image"), System.Drawing.Image)
-        Me.Link2D.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Link2D.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Link2D.LinkBehavior = System.Windows.Forms.LinkBehavior.NeverUnderline
         Me.Link2D.LinkColor = System.Drawing.SystemColors.ControlText
         Me.Link2D.Location = New System.Drawing.Point(3, 0)
@@ -241,13 +241,12 @@ Partial Class frmMain
         Me.Link2D.TabIndex = 8
         Me.Link2D.TabStop = True
         Me.Link2D.Text = "平面骨組"
-        Me.Link2D.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Link3D
         '
         Me.Link3D.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Link3D.Image = CType(resources.GetObject("Link3D.Image"), System.Drawing.Image)
-        Me.Link3D.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Link3D.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Link3D.LinkBehavior = System.Windows.Forms.LinkBehavior.NeverUnderline
         Me.Link3D.LinkColor = System.Drawing.SystemColors.ControlText
         Me.Link3D.Location = New System.Drawing.Point(112, 0)
@@ -256,13 +255,12 @@ Partial Class frmMain
         Me.Link3D.TabIndex = 9
         Me.Link3D.TabStop = True
         Me.Link3D.Text = "立体骨組"
-        Me.Link3D.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'LinkBld
         '
         Me.LinkBld.Cursor = System.Windows.Forms.Cursors.Hand
         Me.LinkBld.Image = CType(resources.GetObject("LinkBld.Image"), System.Drawing.Image)
-        Me.LinkBld.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LinkBld.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LinkBld.LinkBehavior = System.Windows.Forms.LinkBehavior.NeverUnderline
         Me.LinkBld.LinkColor = System.Drawing.SystemColors.ControlText
         Me.LinkBld.Location = New System.Drawing.Point(221, 0)
@@ -271,13 +269,12 @@ Partial Class frmMain
         Me.LinkBld.TabIndex = 10
         Me.LinkBld.TabStop = True
         Me.LinkBld.Text = "建築骨組"
-        Me.LinkBld.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'LinkFem
         '
         Me.LinkFem.Cursor = System.Windows.Forms.Cursors.Hand
         Me.LinkFem.Image = CType(resources.GetObject("LinkFem.Image"), System.Drawing.Image)
-        Me.LinkFem.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LinkFem.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LinkFem.LinkBehavior = System.Windows.Forms.LinkBehavior.NeverUnderline
         Me.LinkFem.LinkColor = System.Drawing.SystemColors.ControlText
         Me.LinkFem.Location = New System.Drawing.Point(330, 0)
@@ -286,7 +283,6 @@ Partial Class frmMain
         Me.LinkFem.TabIndex = 11
         Me.LinkFem.TabStop = True
         Me.LinkFem.Text = "平面板"
-        Me.LinkFem.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Label11
         '
@@ -454,7 +450,7 @@ Partial Class frmMain
         '
         'LinkUpdateData
         '
-        Me.LinkUpdateData.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LinkUpdateData.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LinkUpdateData.ImageIndex = 3
         Me.LinkUpdateData.ImageList = Me.imgTool
         Me.LinkUpdateData.LinkBehavior = System.Windows.Forms.LinkBehavior.HoverUnderline
@@ -465,11 +461,10 @@ Partial Class frmMain
         Me.LinkUpdateData.TabIndex = 18
         Me.LinkUpdateData.TabStop = True
         Me.LinkUpdateData.Text = "リストの更新"
-        Me.LinkUpdateData.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'LinkViewOpt
         '
-        Me.LinkViewOpt.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LinkViewOpt.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LinkViewOpt.ImageIndex = 2
         Me.LinkViewOpt.ImageList = Me.imgTool
         Me.LinkViewOpt.LinkBehavior = System.Windows.Forms.LinkBehavior.HoverUnderline
@@ -480,11 +475,10 @@ Partial Class frmMain
         Me.LinkViewOpt.TabIndex = 17
         Me.LinkViewOpt.TabStop = True
         Me.LinkViewOpt.Text = "既定のフォルダの指定"
-        Me.LinkViewOpt.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'LinkUpperFolder
         '
-        Me.LinkUpperFolder.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LinkUpperFolder.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LinkUpperFolder.ImageIndex = 1
         Me.LinkUpperFolder.ImageList = Me.imgTool
         Me.LinkUpperFolder.LinkBehavior = System.Windows.Forms.LinkBehavior.HoverUnderline
@@ -495,11 +489,10 @@ Partial Class frmMain
         Me.LinkUpperFolder.TabIndex = 15
         Me.LinkUpperFolder.TabStop = True
         Me.LinkUpperFolder.Text = "上位のフォルダを表示"
-        Me.LinkUpperFolder.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'LinkNewFolder
         '
-        Me.LinkNewFolder.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LinkNewFolder.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LinkNewFolder.ImageIndex = 0
         Me.LinkNewFolder.ImageList = Me.imgTool
         Me.LinkNewFolder.LinkBehavior = System.Windows.Forms.LinkBehavior.HoverUnderline
@@ -510,7 +503,6 @@ Partial Class frmMain
         Me.LinkNewFolder.TabIndex = 16
         Me.LinkNewFolder.TabStop = True
         Me.LinkNewFolder.Text = "フォルダの指定"
-        Me.LinkNewFolder.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Label7
         '
@@ -583,7 +575,7 @@ Partial Class frmMain
         '
         'LinkManual
         '
-        Me.LinkManual.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LinkManual.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LinkManual.ImageIndex = 8
         Me.LinkManual.ImageList = Me.imgTool
         Me.LinkManual.LinkBehavior = System.Windows.Forms.LinkBehavior.HoverUnderline
@@ -594,11 +586,10 @@ Partial Class frmMain
         Me.LinkManual.TabIndex = 27
         Me.LinkManual.TabStop = True
         Me.LinkManual.Text = "製品マニュアルを見る"
-        Me.LinkManual.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'LinkHistory
         '
-        Me.LinkHistory.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LinkHistory.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LinkHistory.ImageIndex = 7
         Me.LinkHistory.ImageList = Me.imgTool
         Me.LinkHistory.LinkBehavior = System.Windows.Forms.LinkBehavior.HoverUnderline
@@ -609,11 +600,10 @@ Partial Class frmMain
         Me.LinkHistory.TabIndex = 26
         Me.LinkHistory.TabStop = True
         Me.LinkHistory.Text = "プログラムの更新履歴を見る"
-        Me.LinkHistory.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'LinkAbout
         '
-        Me.LinkAbout.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LinkAbout.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LinkAbout.ImageIndex = 7
         Me.LinkAbout.ImageList = Me.imgTool
         Me.LinkAbout.LinkBehavior = System.Windows.Forms.LinkBehavior.HoverUnderline
@@ -624,7 +614,6 @@ Partial Class frmMain
         Me.LinkAbout.TabIndex = 25
         Me.LinkAbout.TabStop = True
         Me.LinkAbout.Text = "プログラムの補足説明を見る"
-        Me.LinkAbout.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Label4
         '
@@ -823,7 +812,7 @@ Partial Class frmMain
         '
         'LinkUpdate
         '
-        Me.LinkUpdate.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LinkUpdate.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LinkUpdate.ImageIndex = 5
         Me.LinkUpdate.ImageList = Me.imgTool
         Me.LinkUpdate.LinkBehavior = System.Windows.Forms.LinkBehavior.HoverUnderline
@@ -834,11 +823,10 @@ Partial Class frmMain
         Me.LinkUpdate.TabIndex = 13
         Me.LinkUpdate.TabStop = True
         Me.LinkUpdate.Text = "プログラムの更新"
-        Me.LinkUpdate.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'LinkActivate
         '
-        Me.LinkActivate.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LinkActivate.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LinkActivate.ImageIndex = 10
         Me.LinkActivate.ImageList = Me.imgTool
         Me.LinkActivate.LinkBehavior = System.Windows.Forms.LinkBehavior.HoverUnderline
@@ -849,7 +837,6 @@ Partial Class frmMain
         Me.LinkActivate.TabIndex = 15
         Me.LinkActivate.TabStop = True
         Me.LinkActivate.Text = "ユーザー認証"
-        Me.LinkActivate.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'frmMain
         '
