@@ -80,8 +80,8 @@ Module MainMod
         End If
         'レジストリに値の保存
         SubKey = Registry.CurrentUser.OpenSubKey(REG_KEY, True)
-        ' The registry is written on every path. Result stays 0 when the command line is empty or
-        ' the file is missing, and is 1 only after a completed conversion.
+        ' The registry is written on every path. Result stays 0 when the command line is empty, the
+        ' file is missing or not well-formed, and is 1 only after a completed conversion.
         SubKey.SetValue("Result", sResult)      '成否
         SubKey.SetValue("Node", nNode)          '節点数
         SubKey.SetValue("Member", nMemb)        '部材数
@@ -107,8 +107,10 @@ Module MainMod
             XmlDoc.Load(InputFile)
         Catch ex As System.IO.FileNotFoundException
             MsgBox("ファイルが見つかりません", MsgBoxStyle.Critical, "致命的エラー")
+            Return (nResult)
         Catch ex As System.Xml.XmlException
             MsgBox(ex.ToString, MsgBoxStyle.Critical, "致命的エラー")
+            Return (nResult)
         End Try
         ' Both files are overwritten on every run and written in the system's ANSI code page.
         InpFiler = New IO.StreamWriter(OutputPath + OUT_FILE1, False, System.Text.Encoding.Default)
@@ -142,8 +144,9 @@ Module MainMod
         '更新情報節点
         DocE = XmlDoc.DocumentElement
         ' Only direct children of the root element count as nodes or members. nNode and nMemb
-        ' count the lines written, and Main stores them in the registry.
-        For Each Elem In DocE.ChildNodes
+        ' count the lines written, and Main stores them in the registry. Comments and text between
+        ' them are skipped.
+        For Each Elem In DocE.SelectNodes("*")
             If Elem.Name = "Node" Then              '節点情報
                 PutNodeInfo(Elem, InpFiler)         '節点情報の取り出し＆書き込み
                 nNode += 1
@@ -182,7 +185,7 @@ Module MainMod
             NodePos(17) = NodeElem.GetAttribute("Status")                   '解析対象
         End If
         '荷重情報収集
-        For Each ChildElem As XmlElement In NodeElem.ChildNodes
+        For Each ChildElem As XmlElement In NodeElem.SelectNodes("*")
             If ChildElem.Name = "LoadCase" Then
                 GetNodeLoad(ChildElem)      '荷重収集
             Else
@@ -274,7 +277,7 @@ Module MainMod
         If (Num < 1 Or nLoadCaseCount < Num) Then
             Exit Sub
         End If
-        For Each ChildElem As XmlElement In NodeLoadElem.ChildNodes
+        For Each ChildElem As XmlElement In NodeLoadElem.SelectNodes("*")
             ' 対象文字列判定
             nIndx = -1
             MatchKey = ChildElem.Name
@@ -325,7 +328,7 @@ Module MainMod
             MembPos(0) = MembElem.GetAttribute("Status")                   '解析対象
         End If
         '荷重情報収集
-        For Each ChildElem As XmlElement In MembElem.ChildNodes
+        For Each ChildElem As XmlElement In MembElem.SelectNodes("*")
             If ChildElem.Name = "LoadCase" Then
                 GetMembLoad(ChildElem)      '荷重収集
             Else
@@ -433,7 +436,7 @@ Module MainMod
         If (Num < 1 Or nLoadCaseCount < Num) Then
             Exit Sub
         End If
-        For Each ChildElem As XmlElement In MembLoadElem.ChildNodes
+        For Each ChildElem As XmlElement In MembLoadElem.SelectNodes("*")
             ' 対象文字列判定
             nIndx = -1
             MatchKey = ChildElem.Name
