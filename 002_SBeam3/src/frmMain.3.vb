@@ -290,7 +290,8 @@ Partial Public Class frmMain
         If dati(11) = 1 Or dati(12) = 1 Then
             '継ぎ手の部材形状を梁と同じとする
             dati(2) = dati(0)
-        ElseIf dati(11) = 2 Or dati(12) = 2 Then
+        End If
+        If dati(11) = 2 Or dati(12) = 2 Then
             dati(1) = dati(0)
             dati(2) = dati(0)
         End If

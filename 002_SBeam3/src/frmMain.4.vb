@@ -226,6 +226,7 @@ Partial Public Class frmMain
         End If
         If IsXml(aPath) Then
             ret = DataToXml(aPath)
+            If ret > 0 Then DataChanged = 0
             ' DataToXml loads every record into the working fields, so the current record is
             ' reloaded afterwards.
             GetOneData(CurData - 1)
@@ -606,7 +607,7 @@ Partial Public Class frmMain
     End Function
 
     Private Function DataToXml(ByVal aPath As String) As Integer
-        Dim fs As FileStream
+        Dim fs As FileStream = Nothing
         Dim sw As StreamWriter
         Dim ret, i As Integer
 
@@ -637,6 +638,7 @@ Partial Public Class frmMain
             fs.Close()
             ret = 1
         Catch ex As Exception
+            If fs IsNot Nothing Then fs.Close()
             ShowError(8)
             ret = 0
         End Try
@@ -651,8 +653,9 @@ Partial Public Class frmMain
 
         cnt = 0
         ResetShapeIndex(shape_index)
+        Dim reader As System.Xml.XmlTextReader = Nothing
         Try
-            Dim reader As New System.Xml.XmlTextReader(aPath)
+            reader = New System.Xml.XmlTextReader(aPath)
             ' No external entities or DTDs are resolved.
             reader.XmlResolver = Nothing
             Do While reader.Read()
@@ -674,6 +677,7 @@ Partial Public Class frmMain
             InitData(cnt)
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
             cnt = 0
             ShowError(1)
         End Try

@@ -362,7 +362,8 @@ Partial Public Class frmMain
                     cboTitle.Items.Add(Data(i).title)
                 Next
 
-                cboTitle.SelectedIndex = 0
+                ' すべて削除したときは一覧が空なので選択しない
+                If Counter > 0 Then cboTitle.SelectedIndex = 0
                 '表示をアップデート
                 CurData = 1
                 GetOneData(CurData - 1)
@@ -473,6 +474,7 @@ Partial Public Class frmMain
         Dim f As New AboutForm
 
         f.ShowDialog()
+        f.Dispose()
 
     End Sub
 

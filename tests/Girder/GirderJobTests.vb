@@ -104,6 +104,13 @@ Public Class GirderJobTests
             Assert.False(f.cboMem1.Enabled)
             f.chkScallop.Checked = False
             Assert.True(f.txtSvf12.Enabled)
+            'one shape for all members: the first joint takes the beam's, also when it keeps its own size
+            f.cboShape1.SelectedIndex = 2
+            f.radShape2.Checked = True
+            f.radSize1.Checked = True
+            f.btnNext.PerformClick()
+            f.btnBefore.PerformClick()
+            Assert.Equal(3, f.cboShape1.SelectedIndex)
         End Using
     End Sub
 
@@ -224,6 +231,19 @@ Public Class GirderJobTests
             Assert.Equal(2, f.cboTitle.Items.Count)
             Assert.Equal("B1 2C", f.cboTitle.Items(0))
             Assert.Equal("4", f.txtDatf10.Text)
+            'deleting every record leaves an empty list
+            Using c As New DialogCloser(Function(d)
+                                            If TypeOf d Is TitleSelectionForm Then
+                                                Return Later(d, Sub()
+                                                                    LibraryHelpers.ClickLink(Find(Of LinkLabel)(d, "SelectAllLink"))
+                                                                    Find(Of Button)(d, "OkButton").PerformClick()
+                                                                End Sub)
+                                            End If
+                                            Return DialogResult.Yes
+                                        End Function)
+                f.mnuDeleteData.PerformClick()
+            End Using
+            Assert.Equal(0, f.cboTitle.Items.Count)
         End Using
     End Sub
 
