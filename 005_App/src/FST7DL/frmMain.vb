@@ -267,6 +267,8 @@ Public Class frmMain
         strSearch = "*." & strExt
         strFiles = Directory.GetFiles(strExDir, strSearch)
         For Each strFullPath In strFiles
+            ' "*.fst" also finds longer extensions such as ".fstbak" on Windows; those are no product's file.
+            If String.Compare(Path.GetExtension(strFullPath), "." & strExt, True) <> 0 Then Continue For
             strExIndex.Add(CStr(nIndex))
             strExName.Add(Path.GetFileName(strFullPath))
             strFileTime = File.GetLastWriteTime(strFullPath)
@@ -828,6 +830,7 @@ Public Class frmMain
                     ListViewEx.Items(nSel).SubItems(1).Text = strNewName
                 Catch ex As Exception
                     ShowWarning("ファイル名の変更に失敗しました")
+                    dlgName.Dispose()
                     Exit Sub
                 End Try
             End If
