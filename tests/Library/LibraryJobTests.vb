@@ -67,10 +67,12 @@ Public Class LibraryJobTests
             f.ZoomOutButton.PerformClick()
         Next
         Assert.Equal(0, f.StyleComboBox.SelectedIndex)
-        Assert.Equal(0.2, f.PreviewControl.Zoom, 3)
+        Assert.Equal(0.1, f.PreviewControl.Zoom, 3)
         f.StyleComboBox.SelectedIndex = 2
         f.ZoomInButton.PerformClick()
-        Assert.Equal(0.7, f.PreviewControl.Zoom, 3)
+        ' Each step applies the percentage that the list shows.
+        Assert.Equal("50%", f.StyleComboBox.Text)
+        Assert.Equal(0.5, f.PreviewControl.Zoom, 3)
 
         Assert.True(f.NextButton.Enabled)
         f.NextButton.PerformClick()
@@ -193,5 +195,11 @@ Public Class LibraryJobTests
                                 f.OkButton.PerformClick()
                             End Sub)
         Assert.Equal(DialogResult.OK, r)
+        ' The list opens in the order that Codes gives.
+        Dim g As New ItemPickerForm() With {.Titles = {"A", "B", "C"}, .Codes = {2, 0, 1}}
+        RunModal(g, Sub()
+                        Assert.Equal({"C", "A", "B"}, g.TitleList.Items.Cast(Of String)())
+                        g.OkButton.PerformClick()
+                    End Sub)
     End Sub
 End Class

@@ -10,6 +10,8 @@ Partial Class AboutForm
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            ' 読み込んだ splash.png の画像を解放する
+            If disposing AndAlso LogoBox.Image IsNot Nothing Then LogoBox.Image.Dispose()
         Finally
             MyBase.Dispose(disposing)
         End Try

@@ -19,7 +19,7 @@ Public Class PrintPreviewForm
     ''' Entry i is applied when StyleComboBox item i is selected, so the array and the five combo
     ''' items must keep the same order and count (indices 0 to 4).
     ''' </summary>
-    Dim zoomValue() As Single = {0.2F, 0.3F, 0.5F, 0.7F, 1.0F}
+    Dim zoomValue() As Single = {0.1F, 0.15F, 0.2F, 0.5F, 1.0F}
     Dim plotPages As Integer                             'プロットページ数
     Dim currentPlot As Integer                                  'カレントページ
     Dim currentZoom As Integer                                  '倍率

@@ -38,7 +38,7 @@ Public Class ItemPickerForm
     Private Sub 表示()
 
         For i As Integer = 0 To Titles.Length - 1
-            TitleList.Items.Add(Titles(i))
+            TitleList.Items.Add(Titles(Codes(i)))
         Next i
 
         If SelectedIndex = 0 Then
