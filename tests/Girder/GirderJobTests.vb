@@ -200,11 +200,16 @@ Public Class GirderJobTests
         Using f0 As frmMain = StartWith(ExampleFile())
             CallPrivate(f0, "DataToFile", strBin)
         End Using
+        Dim bAll As Boolean = False
         Using f As frmMain = StartWith(strBin)
             Using c As New DialogCloser(Function(d)
                                             If TypeOf d Is TitleSelectionForm Then
                                                 Return Later(d, Sub()
-                                                                    Find(Of CheckedListBox)(d, "TitleList").SetItemChecked(1, True)
+                                                                    If bAll Then
+                                                                        LibraryHelpers.ClickLink(Find(Of LinkLabel)(d, "SelectAllLink"))
+                                                                    Else
+                                                                        Find(Of CheckedListBox)(d, "TitleList").SetItemChecked(1, True)
+                                                                    End If
                                                                     Find(Of Button)(d, "OkButton").PerformClick()
                                                                 End Sub)
                                             ElseIf TypeOf d Is ItemPickerForm Then
@@ -225,25 +230,16 @@ Public Class GirderJobTests
                 Assert.Equal("B1 2C", f.txtTitle.Text)
                 Assert.Equal("4", f.txtDatf10.Text)
                 f.mnuSave.PerformClick()
+                'deleting every record leaves an empty list
+                bAll = True
+                f.mnuDeleteData.PerformClick()
+                Assert.Equal(0, f.cboTitle.Items.Count)
             End Using
         End Using
         Using f As frmMain = StartWith(strBin)
             Assert.Equal(2, f.cboTitle.Items.Count)
             Assert.Equal("B1 2C", f.cboTitle.Items(0))
             Assert.Equal("4", f.txtDatf10.Text)
-            'deleting every record leaves an empty list
-            Using c As New DialogCloser(Function(d)
-                                            If TypeOf d Is TitleSelectionForm Then
-                                                Return Later(d, Sub()
-                                                                    LibraryHelpers.ClickLink(Find(Of LinkLabel)(d, "SelectAllLink"))
-                                                                    Find(Of Button)(d, "OkButton").PerformClick()
-                                                                End Sub)
-                                            End If
-                                            Return DialogResult.Yes
-                                        End Function)
-                f.mnuDeleteData.PerformClick()
-            End Using
-            Assert.Equal(0, f.cboTitle.Items.Count)
         End Using
     End Sub
 
