@@ -24,8 +24,7 @@ Public Class frmMain
 
 
     ''' <summary>
-    ''' Folder entries use this type code. SearchFiles, InitExList, RunFromEx, SetExSel and
-    ''' LinkRename write it as the literal 5, so those places must change together with it.
+    ''' Folder entries use this type code.
     ''' </summary>
     Const FOLDER_INDEX = 5
 
@@ -245,7 +244,7 @@ Public Class frmMain
             nIndex = nIndex + 1
         Loop
         If bShowFolder Then
-            SearchFolder(5)
+            SearchFolder(FOLDER_INDEX)
         End If
 
         ' The view returns to forward type order after each rescan.
@@ -317,7 +316,7 @@ Public Class frmMain
             End If
 
             nIndex = CInt(strExIndex(nID))
-            If nIndex < 5 Then
+            If nIndex < FOLDER_INDEX Then
                 strApp = EXE_TITLE(nIndex)
             Else
                 strApp = ""
@@ -332,7 +331,7 @@ Public Class frmMain
             ListViewEx.Items.Add(pItem)
             ' A file shows its name without extension; commands rebuild the file name by adding
             ' EXT_NAME for the item's type. A folder shows its whole name.
-            pItem.SubItems.Add(If(nIndex < 5, Path.GetFileNameWithoutExtension(strExName(nID)), CStr(strExName(nID))))
+            pItem.SubItems.Add(If(nIndex < FOLDER_INDEX, Path.GetFileNameWithoutExtension(strExName(nID)), CStr(strExName(nID))))
             pItem.SubItems.Add(strStr)
         Next
 
@@ -417,12 +416,12 @@ Public Class frmMain
         strExe = ListViewEx.Items(nSel).SubItems(1).Text
         nProduct = ListViewEx.Items(nSel).ImageIndex + 1
 
-        If nProduct < 5 Then
+        If nProduct < FOLDER_INDEX Then
             nIndex = nProduct  '' ListViewItemIndex = EXT_NAME Index
             Dim strFile As String
             strFile = strExDir + PATH_CHAR + strExe + "." + EXT_NAME(nIndex)
             RunExe(nIndex, strFile)
-        ElseIf nProduct = 5 Then
+        ElseIf nProduct = FOLDER_INDEX Then
             strExDir = strExDir + PATH_CHAR + strExe
             SearchFiles()
         End If
@@ -481,7 +480,7 @@ Public Class frmMain
         For i = 0 To nCount - 1
             nSelItem = ListViewEx.SelectedItems(i).Index
             nIndex = ListViewEx.Items(nSelItem).ImageIndex + 1
-            If nIndex < 5 Then
+            If nIndex < FOLDER_INDEX Then
                 strFile = strExDir + PATH_CHAR + ListViewEx.Items(nSelItem).SubItems(1).Text + "." + EXT_NAME(nIndex)
                 '' 選択情報をセット
                 strExSel.Add(Path.GetFileName(strFile))
@@ -805,7 +804,7 @@ Public Class frmMain
         If nSel = -1 Then Exit Sub
 
         nIndex = ListViewEx.Items(nSel).ImageIndex + 1
-        If nIndex = 5 Then
+        If nIndex = FOLDER_INDEX Then
             ShowWarning("フォルダの名前を変更することはできません")
             ListViewEx.SelectedItems.Clear()
             Exit Sub
