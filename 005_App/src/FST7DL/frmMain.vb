@@ -395,7 +395,7 @@ Public Class frmMain
         End If
 
         Try
-            Dim p As Process = Process.Start(psi)
+            Process.Start(psi)
         Catch
             MsgBox("プログラムの起動に失敗しました", MsgBoxStyle.Critical, "エラー")
             Exit Sub
