@@ -295,9 +295,9 @@ Public Class frmMain
 
     '' リストビューの表示
     Private Sub InitExList()
-        Dim strApp As String
+        Dim strTitle As String
         Dim strDate As Date
-        Dim strStr As String
+        Dim strTime As String
         Dim nIndex As Integer
 
         ' Any column sorter must be removed first. Otherwise items added below would be re-sorted
@@ -317,22 +317,22 @@ Public Class frmMain
 
             nIndex = CInt(strExIndex(nID))
             If nIndex < FOLDER_INDEX Then
-                strApp = EXE_TITLE(nIndex)
+                strTitle = EXE_TITLE(nIndex)
             Else
-                strApp = ""
+                strTitle = ""
             End If
             strDate = CDate(strExTime(nID))
-            strStr = Format$(strDate, "yyyy/MM/dd HH:mm")
+            strTime = Format$(strDate, "yyyy/MM/dd HH:mm")
 
             ' The image index is the type code minus 1: Img16 holds the four product icons at 0 to
             ' 3 and the folder icon at 4. RunFromEx and SetExSel read the type back as ImageIndex
             ' + 1.
-            pItem = New ListViewItem(strApp, nIndex - 1)
+            pItem = New ListViewItem(strTitle, nIndex - 1)
             ListViewEx.Items.Add(pItem)
             ' A file shows its name without extension; commands rebuild the file name by adding
             ' EXT_NAME for the item's type. A folder shows its whole name.
             pItem.SubItems.Add(If(nIndex < FOLDER_INDEX, Path.GetFileNameWithoutExtension(strExName(nID)), CStr(strExName(nID))))
-            pItem.SubItems.Add(strStr)
+            pItem.SubItems.Add(strTime)
         Next
 
         ' Rebuilding drops any name or date sort, so the next click on those columns starts again
