@@ -164,7 +164,6 @@ Module MainMod
     Private Sub PutNodeInfo(NodeElem As XmlElement, OutFile As IO.StreamWriter)
         Dim NodePos(17) As String       ' (0) ->節点番号、(1)->x座標、(2)->Y座標、(3)->Z座標
         '(4～9) ->支点条件、(10～15)->支点条件の値，(16)->グループ No,(17)->解析対象
-        Dim MatchKey As String
         Dim i As Integer, j As Integer
         Dim Ans As Integer
         Dim OutStr As String
@@ -191,8 +190,7 @@ Module MainMod
             Else
                 Ans = -1
                 ' 対象文字列判定
-                MatchKey = ChildElem.Name
-                Select Case MatchKey
+                Select Case ChildElem.Name
                     Case "Number"
                         Ans = 0                 '節点番号
                     Case "PositionX"
@@ -265,7 +263,6 @@ Module MainMod
     Private Sub GetNodeLoad(NodeLoadElem As XmlElement)
         Dim Num As Integer              'ロードケースのインデックス、最大255
         Dim nIndx As Integer            '荷重のインデックス、(0-5)合計6項目
-        Dim MatchKey As String
         '
         Num = 0
         If NodeLoadElem.HasAttribute("ID") Then
@@ -280,8 +277,7 @@ Module MainMod
         For Each ChildElem As XmlElement In NodeLoadElem.SelectNodes("*")
             ' 対象文字列判定
             nIndx = -1
-            MatchKey = ChildElem.Name
-            Select Case MatchKey
+            Select Case ChildElem.Name
                 Case "FX"
                     nIndx = 0                 '節点荷重(X)
                 Case "FY"
@@ -307,7 +303,6 @@ Module MainMod
         '(0) ->解析対象,(1)->iNode、(2)->jNode、(3)->kNode、(4)->lNode、 (5)->コード角
         '(6～11)->端部支点条件、(12～17)->端部支点条件の値、(18～21)->端部剛接合、
         '(22)->A、(23)->Asy、(24)->Asz、(25)->Ix、(26)->Iy、(27)->Iz、(28)->E、(29)->nu
-        Dim MatchKey As String
         Dim i As Integer, j As Integer
         Dim Ans As Integer
         Dim OutStr As String
@@ -334,8 +329,7 @@ Module MainMod
             Else
                 Ans = -1
                 ' 対象文字列判定
-                MatchKey = ChildElem.Name
-                Select Case MatchKey
+                Select Case ChildElem.Name
                     Case "iNode"
                         Ans = 1                 'iNode
                     Case "jNode"
@@ -426,7 +420,6 @@ Module MainMod
     Private Sub GetMembLoad(MembLoadElem As XmlElement)
         Dim Num As Integer              'ロードケースのインデックス、最大255
         Dim nIndx As Integer            '荷重のインデックス、(0-11)合計12項目、Y,Z両方向
-        Dim MatchKey As String
         '
         Num = 0
         If MembLoadElem.HasAttribute("ID") Then
@@ -439,8 +432,7 @@ Module MainMod
         For Each ChildElem As XmlElement In MembLoadElem.SelectNodes("*")
             ' 対象文字列判定
             nIndx = -1
-            MatchKey = ChildElem.Name
-            Select Case MatchKey
+            Select Case ChildElem.Name
                 Case "iCy"
                     nIndx = 0                 'iCy
                 Case "jCy"
