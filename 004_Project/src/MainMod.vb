@@ -93,9 +93,7 @@ Module MainMod
         Dim nResult As Integer
         Dim InpFiler As IO.StreamWriter         '節点出力ファイル
         Dim MembFiler As IO.StreamWriter        '部材出力ファイル
-        Dim wStr As String
         Dim XmlDoc As XmlDocument = New XmlDocument
-        Dim DocE As XmlElement
         Dim Elem As XmlElement
         Dim XmlNodeList As XmlNodeList
 
@@ -138,15 +136,13 @@ Module MainMod
 
         ' This writes the header line, e.g. "0,1,3" for the default units and three load cases.
         ' Missing tags keep the defaults, and Val turns non-numeric text into 0.
-        wStr = LengthUnit & SEPARATER & ForceUnit & SEPARATER & nLoadCaseCount
-        InpFiler.WriteLine(wStr)
+        InpFiler.WriteLine(LengthUnit & SEPARATER & ForceUnit & SEPARATER & nLoadCaseCount)
 
         '更新情報節点
-        DocE = XmlDoc.DocumentElement
         ' Only direct children of the root element count as nodes or members. nNode and nMemb
         ' count the lines written, and Main stores them in the registry. Comments and text between
         ' them are skipped.
-        For Each Elem In DocE.SelectNodes("*")
+        For Each Elem In XmlDoc.DocumentElement.SelectNodes("*")
             If Elem.Name = "Node" Then              '節点情報
                 PutNodeInfo(Elem, InpFiler)         '節点情報の取り出し＆書き込み
                 nNode += 1
