@@ -93,9 +93,7 @@ Module MainMod
         Dim nResult As Integer
         Dim InpFiler As IO.StreamWriter         '節点出力ファイル
         Dim MembFiler As IO.StreamWriter        '部材出力ファイル
-        Dim wStr As String
         Dim XmlDoc As XmlDocument = New XmlDocument
-        Dim DocE As XmlElement
         Dim Elem As XmlElement
         Dim XmlNodeList As XmlNodeList
 
@@ -138,15 +136,13 @@ Module MainMod
 
         ' This writes the header line, e.g. "0,1,3" for the default units and three load cases.
         ' Missing tags keep the defaults, and Val turns non-numeric text into 0.
-        wStr = LengthUnit & SEPARATER & ForceUnit & SEPARATER & nLoadCaseCount
-        InpFiler.WriteLine(wStr)
+        InpFiler.WriteLine(LengthUnit & SEPARATER & ForceUnit & SEPARATER & nLoadCaseCount)
 
         '更新情報節点
-        DocE = XmlDoc.DocumentElement
         ' Only direct children of the root element count as nodes or members. nNode and nMemb
         ' count the lines written, and Main stores them in the registry. Comments and text between
         ' them are skipped.
-        For Each Elem In DocE.SelectNodes("*")
+        For Each Elem In XmlDoc.DocumentElement.SelectNodes("*")
             If Elem.Name = "Node" Then              '節点情報
                 PutNodeInfo(Elem, InpFiler)         '節点情報の取り出し＆書き込み
                 nNode += 1
@@ -164,7 +160,6 @@ Module MainMod
     Private Sub PutNodeInfo(NodeElem As XmlElement, OutFile As IO.StreamWriter)
         Dim NodePos(17) As String       ' (0) ->節点番号、(1)->x座標、(2)->Y座標、(3)->Z座標
         '(4～9) ->支点条件、(10～15)->支点条件の値，(16)->グループ No,(17)->解析対象
-        Dim MatchKey As String
         Dim i As Integer, j As Integer
         Dim Ans As Integer
         Dim OutStr As String
@@ -191,8 +186,7 @@ Module MainMod
             Else
                 Ans = -1
                 ' 対象文字列判定
-                MatchKey = ChildElem.Name
-                Select Case MatchKey
+                Select Case ChildElem.Name
                     Case "Number"
                         Ans = 0                 '節点番号
                     Case "PositionX"
@@ -265,7 +259,6 @@ Module MainMod
     Private Sub GetNodeLoad(NodeLoadElem As XmlElement)
         Dim Num As Integer              'ロードケースのインデックス、最大255
         Dim nIndx As Integer            '荷重のインデックス、(0-5)合計6項目
-        Dim MatchKey As String
         '
         Num = 0
         If NodeLoadElem.HasAttribute("ID") Then
@@ -280,8 +273,7 @@ Module MainMod
         For Each ChildElem As XmlElement In NodeLoadElem.SelectNodes("*")
             ' 対象文字列判定
             nIndx = -1
-            MatchKey = ChildElem.Name
-            Select Case MatchKey
+            Select Case ChildElem.Name
                 Case "FX"
                     nIndx = 0                 '節点荷重(X)
                 Case "FY"
@@ -307,7 +299,6 @@ Module MainMod
         '(0) ->解析対象,(1)->iNode、(2)->jNode、(3)->kNode、(4)->lNode、 (5)->コード角
         '(6～11)->端部支点条件、(12～17)->端部支点条件の値、(18～21)->端部剛接合、
         '(22)->A、(23)->Asy、(24)->Asz、(25)->Ix、(26)->Iy、(27)->Iz、(28)->E、(29)->nu
-        Dim MatchKey As String
         Dim i As Integer, j As Integer
         Dim Ans As Integer
         Dim OutStr As String
@@ -334,8 +325,7 @@ Module MainMod
             Else
                 Ans = -1
                 ' 対象文字列判定
-                MatchKey = ChildElem.Name
-                Select Case MatchKey
+                Select Case ChildElem.Name
                     Case "iNode"
                         Ans = 1                 'iNode
                     Case "jNode"
@@ -426,7 +416,6 @@ Module MainMod
     Private Sub GetMembLoad(MembLoadElem As XmlElement)
         Dim Num As Integer              'ロードケースのインデックス、最大255
         Dim nIndx As Integer            '荷重のインデックス、(0-11)合計12項目、Y,Z両方向
-        Dim MatchKey As String
         '
         Num = 0
         If MembLoadElem.HasAttribute("ID") Then
@@ -439,8 +428,7 @@ Module MainMod
         For Each ChildElem As XmlElement In MembLoadElem.SelectNodes("*")
             ' 対象文字列判定
             nIndx = -1
-            MatchKey = ChildElem.Name
-            Select Case MatchKey
+            Select Case ChildElem.Name
                 Case "iCy"
                     nIndx = 0                 'iCy
                 Case "jCy"
