@@ -142,7 +142,7 @@ Public Class LibraryJobTests
         Using New SavedPrnStyle()
             Dim f As New PageLayoutForm()
             f.Show()
-            f.SpinZeroBox.Value = 12
+            f.Font0HeightBox.Value = 12
             f.Font0Combo.SelectedIndex = 2
             f.PageCheck.Checked = False
             f.CaptionBox.Text = "表題A"
@@ -151,12 +151,12 @@ Public Class LibraryJobTests
 
             Dim g As New PageLayoutForm()
             g.Show()
-            Assert.Equal(12D, g.SpinZeroBox.Value)
+            Assert.Equal(12D, g.Font0HeightBox.Value)
             Assert.Equal(2, g.Font0Combo.SelectedIndex)
             Assert.False(g.PageCheck.Checked)
             Assert.Equal("表題A", g.CaptionBox.Text)
             ClickLink(g.ResetLink)
-            Assert.Equal(10D, g.SpinZeroBox.Value)
+            Assert.Equal(10D, g.Font0HeightBox.Value)
             Assert.Equal(0, g.Font0Combo.SelectedIndex)
             Assert.True(g.PageCheck.Checked)
             Assert.Equal("", g.CaptionBox.Text)

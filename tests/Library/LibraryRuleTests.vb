@@ -12,15 +12,15 @@ Public Class LibraryRuleTests
             Dim f As New PageLayoutForm()
             f.Show()
             Assert.True(f.PagePositionCombo.Enabled)
-            Assert.False(f.SpinFourBox.Enabled)
-            Assert.True(f.SpinSixBox.Enabled)
+            Assert.False(f.FirstIndentBox.Enabled)
+            Assert.True(f.SpacingBox.Enabled)
             f.PageCheck.Checked = False
             f.SectionCheck.Checked = True
             f.CenteringCheck.Checked = True
             Assert.False(f.PagePositionCombo.Enabled)
-            Assert.True(f.SpinFourBox.Enabled)
-            Assert.True(f.CaptionSpinFive.Enabled)
-            Assert.False(f.SpinSixBox.Enabled)
+            Assert.True(f.FirstIndentBox.Enabled)
+            Assert.True(f.OthersIndentBox.Enabled)
+            Assert.False(f.SpacingBox.Enabled)
             f.Close()
         End Using
     End Sub

@@ -31,13 +31,13 @@ Partial Class PageLayoutForm
     Friend WithEvents Page0Label As System.Windows.Forms.Label
     Friend WithEvents PageCheck As System.Windows.Forms.CheckBox
     Friend WithEvents PageCheckLabel As System.Windows.Forms.Label
-    Friend WithEvents CaptionSpinFive As System.Windows.Forms.NumericUpDown
+    Friend WithEvents OthersIndentBox As System.Windows.Forms.NumericUpDown
     Friend WithEvents Margin4Label As System.Windows.Forms.Label
-    Friend WithEvents SpinFiveLabel As System.Windows.Forms.Label
+    Friend WithEvents OthersIndentLabel As System.Windows.Forms.Label
     Friend WithEvents SectionCheck As System.Windows.Forms.CheckBox
     Friend WithEvents LineSpaceCombo As System.Windows.Forms.ComboBox
     Friend WithEvents CenteringCheck As System.Windows.Forms.CheckBox
-    Friend WithEvents SpinFourBox As System.Windows.Forms.NumericUpDown
+    Friend WithEvents FirstIndentBox As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Label9 As System.Windows.Forms.Label
@@ -53,18 +53,18 @@ Partial Class PageLayoutForm
     Friend WithEvents CancelButton As System.Windows.Forms.Button
     Friend WithEvents Margin0Label As System.Windows.Forms.Label
     Friend WithEvents Font0Combo As System.Windows.Forms.ComboBox
-    Friend WithEvents SpinZeroBox As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Font0HeightBox As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents SpinOneBox As System.Windows.Forms.NumericUpDown
-    Friend WithEvents SpinTwoBox As System.Windows.Forms.NumericUpDown
-    Friend WithEvents SpinThreeBox As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Font0PitchBox As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Font1HeightBox As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Font1PitchBox As System.Windows.Forms.NumericUpDown
     Friend WithEvents FontNameCombo As System.Windows.Forms.ComboBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents OkButton As System.Windows.Forms.Button
     Friend WithEvents Label18 As System.Windows.Forms.Label
     Friend WithEvents Label19 As System.Windows.Forms.Label
     Friend WithEvents Label20 As System.Windows.Forms.Label
-    Friend WithEvents SpinSixBox As System.Windows.Forms.NumericUpDown
+    Friend WithEvents SpacingBox As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label21 As System.Windows.Forms.Label
     Friend WithEvents ResetLink As System.Windows.Forms.LinkLabel
     Friend WithEvents Label22 As System.Windows.Forms.Label
@@ -90,19 +90,19 @@ Partial Class PageLayoutForm
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Font0Combo = New System.Windows.Forms.ComboBox()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.SpinZeroBox = New System.Windows.Forms.NumericUpDown()
+        Me.Font0HeightBox = New System.Windows.Forms.NumericUpDown()
         Me.Margin0Label = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
-        Me.SpinOneBox = New System.Windows.Forms.NumericUpDown()
+        Me.Font0PitchBox = New System.Windows.Forms.NumericUpDown()
         Me.Margin1Label = New System.Windows.Forms.Label()
         Me.Label21 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Font1Combo = New System.Windows.Forms.ComboBox()
         Me.Label5 = New System.Windows.Forms.Label()
-        Me.SpinTwoBox = New System.Windows.Forms.NumericUpDown()
+        Me.Font1HeightBox = New System.Windows.Forms.NumericUpDown()
         Me.Margin2Label = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
-        Me.SpinThreeBox = New System.Windows.Forms.NumericUpDown()
+        Me.Font1PitchBox = New System.Windows.Forms.NumericUpDown()
         Me.Margin3Label = New System.Windows.Forms.Label()
         Me.CapStyleLabel = New System.Windows.Forms.Label()
         Me.CapStyleCheck = New System.Windows.Forms.CheckBox()
@@ -123,15 +123,15 @@ Partial Class PageLayoutForm
         Me.Label9 = New System.Windows.Forms.Label()
         Me.SectionCheck = New System.Windows.Forms.CheckBox()
         Me.Label10 = New System.Windows.Forms.Label()
-        Me.SpinFourBox = New System.Windows.Forms.NumericUpDown()
+        Me.FirstIndentBox = New System.Windows.Forms.NumericUpDown()
         Me.Margin4Label = New System.Windows.Forms.Label()
-        Me.SpinFiveLabel = New System.Windows.Forms.Label()
-        Me.CaptionSpinFive = New System.Windows.Forms.NumericUpDown()
+        Me.OthersIndentLabel = New System.Windows.Forms.Label()
+        Me.OthersIndentBox = New System.Windows.Forms.NumericUpDown()
         Me.Label18 = New System.Windows.Forms.Label()
         Me.Label19 = New System.Windows.Forms.Label()
         Me.CenteringCheck = New System.Windows.Forms.CheckBox()
         Me.Label26 = New System.Windows.Forms.Label()
-        Me.SpinSixBox = New System.Windows.Forms.NumericUpDown()
+        Me.SpacingBox = New System.Windows.Forms.NumericUpDown()
         Me.Label27 = New System.Windows.Forms.Label()
         Me.CaptionLabel = New System.Windows.Forms.Label()
         Me.CaptionBox = New System.Windows.Forms.TextBox()
@@ -150,13 +150,13 @@ Partial Class PageLayoutForm
         Me.PicturePreview2 = New System.Windows.Forms.PictureBox()
         Me.CloseLink = New System.Windows.Forms.LinkLabel()
         Me.SamplePanel.SuspendLayout()
-        CType(Me.SpinZeroBox, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SpinOneBox, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SpinTwoBox, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SpinThreeBox, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SpinFourBox, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.CaptionSpinFive, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SpinSixBox, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Font0HeightBox, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Font0PitchBox, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Font1HeightBox, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Font1PitchBox, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.FirstIndentBox, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.OthersIndentBox, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SpacingBox, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicturePreview1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicturePreview2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -197,14 +197,14 @@ Partial Class PageLayoutForm
         Me.Label2.TabIndex = 3
         Me.Label2.Text = "大きさ"
         '
-        'SpinZeroBox
+        'Font0HeightBox
         '
-        Me.SpinZeroBox.Maximum = New Decimal(New Integer() {72, 0, 0, 0})
-        Me.SpinZeroBox.Minimum = New Decimal(New Integer() {6, 0, 0, 0})
-        Me.SpinZeroBox.Location = New System.Drawing.Point(110, 60)
-        Me.SpinZeroBox.Name = "SpinZeroBox"
-        Me.SpinZeroBox.Size = New System.Drawing.Size(60, 19)
-        Me.SpinZeroBox.TabIndex = 4
+        Me.Font0HeightBox.Maximum = New Decimal(New Integer() {72, 0, 0, 0})
+        Me.Font0HeightBox.Minimum = New Decimal(New Integer() {6, 0, 0, 0})
+        Me.Font0HeightBox.Location = New System.Drawing.Point(110, 60)
+        Me.Font0HeightBox.Name = "Font0HeightBox"
+        Me.Font0HeightBox.Size = New System.Drawing.Size(60, 19)
+        Me.Font0HeightBox.TabIndex = 4
         '
         'Margin0Label
         '
@@ -224,14 +224,14 @@ Partial Class PageLayoutForm
         Me.Label3.TabIndex = 6
         Me.Label3.Text = "文字間隔"
         '
-        'SpinOneBox
+        'Font0PitchBox
         '
-        Me.SpinOneBox.Maximum = New Decimal(New Integer() {50, 0, 0, 0})
-        Me.SpinOneBox.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.SpinOneBox.Location = New System.Drawing.Point(110, 86)
-        Me.SpinOneBox.Name = "SpinOneBox"
-        Me.SpinOneBox.Size = New System.Drawing.Size(60, 19)
-        Me.SpinOneBox.TabIndex = 7
+        Me.Font0PitchBox.Maximum = New Decimal(New Integer() {50, 0, 0, 0})
+        Me.Font0PitchBox.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.Font0PitchBox.Location = New System.Drawing.Point(110, 86)
+        Me.Font0PitchBox.Name = "Font0PitchBox"
+        Me.Font0PitchBox.Size = New System.Drawing.Size(60, 19)
+        Me.Font0PitchBox.TabIndex = 7
         '
         'Margin1Label
         '
@@ -278,14 +278,14 @@ Partial Class PageLayoutForm
         Me.Label5.TabIndex = 12
         Me.Label5.Text = "大きさ"
         '
-        'SpinTwoBox
+        'Font1HeightBox
         '
-        Me.SpinTwoBox.Maximum = New Decimal(New Integer() {72, 0, 0, 0})
-        Me.SpinTwoBox.Minimum = New Decimal(New Integer() {6, 0, 0, 0})
-        Me.SpinTwoBox.Location = New System.Drawing.Point(110, 166)
-        Me.SpinTwoBox.Name = "SpinTwoBox"
-        Me.SpinTwoBox.Size = New System.Drawing.Size(60, 19)
-        Me.SpinTwoBox.TabIndex = 13
+        Me.Font1HeightBox.Maximum = New Decimal(New Integer() {72, 0, 0, 0})
+        Me.Font1HeightBox.Minimum = New Decimal(New Integer() {6, 0, 0, 0})
+        Me.Font1HeightBox.Location = New System.Drawing.Point(110, 166)
+        Me.Font1HeightBox.Name = "Font1HeightBox"
+        Me.Font1HeightBox.Size = New System.Drawing.Size(60, 19)
+        Me.Font1HeightBox.TabIndex = 13
         '
         'Margin2Label
         '
@@ -305,14 +305,14 @@ Partial Class PageLayoutForm
         Me.Label6.TabIndex = 15
         Me.Label6.Text = "文字間隔"
         '
-        'SpinThreeBox
+        'Font1PitchBox
         '
-        Me.SpinThreeBox.Maximum = New Decimal(New Integer() {50, 0, 0, 0})
-        Me.SpinThreeBox.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.SpinThreeBox.Location = New System.Drawing.Point(110, 192)
-        Me.SpinThreeBox.Name = "SpinThreeBox"
-        Me.SpinThreeBox.Size = New System.Drawing.Size(60, 19)
-        Me.SpinThreeBox.TabIndex = 16
+        Me.Font1PitchBox.Maximum = New Decimal(New Integer() {50, 0, 0, 0})
+        Me.Font1PitchBox.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.Font1PitchBox.Location = New System.Drawing.Point(110, 192)
+        Me.Font1PitchBox.Name = "Font1PitchBox"
+        Me.Font1PitchBox.Size = New System.Drawing.Size(60, 19)
+        Me.Font1PitchBox.TabIndex = 16
         '
         'Margin3Label
         '
@@ -501,14 +501,14 @@ Partial Class PageLayoutForm
         Me.Label10.TabIndex = 36
         Me.Label10.Text = "見出し"
         '
-        'SpinFourBox
+        'FirstIndentBox
         '
-        Me.SpinFourBox.Maximum = New Decimal(New Integer() {20, 0, 0, 0})
-        Me.SpinFourBox.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.SpinFourBox.Location = New System.Drawing.Point(340, 174)
-        Me.SpinFourBox.Name = "SpinFourBox"
-        Me.SpinFourBox.Size = New System.Drawing.Size(60, 19)
-        Me.SpinFourBox.TabIndex = 37
+        Me.FirstIndentBox.Maximum = New Decimal(New Integer() {20, 0, 0, 0})
+        Me.FirstIndentBox.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.FirstIndentBox.Location = New System.Drawing.Point(340, 174)
+        Me.FirstIndentBox.Name = "FirstIndentBox"
+        Me.FirstIndentBox.Size = New System.Drawing.Size(60, 19)
+        Me.FirstIndentBox.TabIndex = 37
         '
         'Margin4Label
         '
@@ -519,23 +519,23 @@ Partial Class PageLayoutForm
         Me.Margin4Label.TabIndex = 38
         Me.Margin4Label.Text = "文字"
         '
-        'SpinFiveLabel
+        'OthersIndentLabel
         '
-        Me.SpinFiveLabel.AutoSize = True
-        Me.SpinFiveLabel.Location = New System.Drawing.Point(274, 202)
-        Me.SpinFiveLabel.Name = "SpinFiveLabel"
-        Me.SpinFiveLabel.Size = New System.Drawing.Size(29, 12)
-        Me.SpinFiveLabel.TabIndex = 39
-        Me.SpinFiveLabel.Text = "本文"
+        Me.OthersIndentLabel.AutoSize = True
+        Me.OthersIndentLabel.Location = New System.Drawing.Point(274, 202)
+        Me.OthersIndentLabel.Name = "OthersIndentLabel"
+        Me.OthersIndentLabel.Size = New System.Drawing.Size(29, 12)
+        Me.OthersIndentLabel.TabIndex = 39
+        Me.OthersIndentLabel.Text = "本文"
         '
-        'CaptionSpinFive
+        'OthersIndentBox
         '
-        Me.CaptionSpinFive.Maximum = New Decimal(New Integer() {20, 0, 0, 0})
-        Me.CaptionSpinFive.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.CaptionSpinFive.Location = New System.Drawing.Point(340, 200)
-        Me.CaptionSpinFive.Name = "CaptionSpinFive"
-        Me.CaptionSpinFive.Size = New System.Drawing.Size(60, 19)
-        Me.CaptionSpinFive.TabIndex = 40
+        Me.OthersIndentBox.Maximum = New Decimal(New Integer() {20, 0, 0, 0})
+        Me.OthersIndentBox.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.OthersIndentBox.Location = New System.Drawing.Point(340, 200)
+        Me.OthersIndentBox.Name = "OthersIndentBox"
+        Me.OthersIndentBox.Size = New System.Drawing.Size(60, 19)
+        Me.OthersIndentBox.TabIndex = 40
         '
         'Label18
         '
@@ -574,14 +574,14 @@ Partial Class PageLayoutForm
         Me.Label26.TabIndex = 44
         Me.Label26.Text = "左余白"
         '
-        'SpinSixBox
+        'SpacingBox
         '
-        Me.SpinSixBox.Maximum = New Decimal(New Integer() {100, 0, 0, 0})
-        Me.SpinSixBox.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.SpinSixBox.Location = New System.Drawing.Point(340, 278)
-        Me.SpinSixBox.Name = "SpinSixBox"
-        Me.SpinSixBox.Size = New System.Drawing.Size(60, 19)
-        Me.SpinSixBox.TabIndex = 45
+        Me.SpacingBox.Maximum = New Decimal(New Integer() {100, 0, 0, 0})
+        Me.SpacingBox.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.SpacingBox.Location = New System.Drawing.Point(340, 278)
+        Me.SpacingBox.Name = "SpacingBox"
+        Me.SpacingBox.Size = New System.Drawing.Size(60, 19)
+        Me.SpacingBox.TabIndex = 45
         '
         'Label27
         '
@@ -760,19 +760,19 @@ Partial Class PageLayoutForm
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Font0Combo)
         Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.SpinZeroBox)
+        Me.Controls.Add(Me.Font0HeightBox)
         Me.Controls.Add(Me.Margin0Label)
         Me.Controls.Add(Me.Label3)
-        Me.Controls.Add(Me.SpinOneBox)
+        Me.Controls.Add(Me.Font0PitchBox)
         Me.Controls.Add(Me.Margin1Label)
         Me.Controls.Add(Me.Label21)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.Font1Combo)
         Me.Controls.Add(Me.Label5)
-        Me.Controls.Add(Me.SpinTwoBox)
+        Me.Controls.Add(Me.Font1HeightBox)
         Me.Controls.Add(Me.Margin2Label)
         Me.Controls.Add(Me.Label6)
-        Me.Controls.Add(Me.SpinThreeBox)
+        Me.Controls.Add(Me.Font1PitchBox)
         Me.Controls.Add(Me.Margin3Label)
         Me.Controls.Add(Me.CapStyleLabel)
         Me.Controls.Add(Me.CapStyleCheck)
@@ -793,15 +793,15 @@ Partial Class PageLayoutForm
         Me.Controls.Add(Me.Label9)
         Me.Controls.Add(Me.SectionCheck)
         Me.Controls.Add(Me.Label10)
-        Me.Controls.Add(Me.SpinFourBox)
+        Me.Controls.Add(Me.FirstIndentBox)
         Me.Controls.Add(Me.Margin4Label)
-        Me.Controls.Add(Me.SpinFiveLabel)
-        Me.Controls.Add(Me.CaptionSpinFive)
+        Me.Controls.Add(Me.OthersIndentLabel)
+        Me.Controls.Add(Me.OthersIndentBox)
         Me.Controls.Add(Me.Label18)
         Me.Controls.Add(Me.Label19)
         Me.Controls.Add(Me.CenteringCheck)
         Me.Controls.Add(Me.Label26)
-        Me.Controls.Add(Me.SpinSixBox)
+        Me.Controls.Add(Me.SpacingBox)
         Me.Controls.Add(Me.Label27)
         Me.Controls.Add(Me.CaptionLabel)
         Me.Controls.Add(Me.CaptionBox)
@@ -820,13 +820,13 @@ Partial Class PageLayoutForm
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.SamplePanel.BringToFront()
-        CType(Me.SpinZeroBox, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SpinOneBox, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SpinTwoBox, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SpinThreeBox, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SpinFourBox, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.CaptionSpinFive, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SpinSixBox, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Font0HeightBox, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Font0PitchBox, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Font1HeightBox, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Font1PitchBox, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.FirstIndentBox, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.OthersIndentBox, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SpacingBox, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicturePreview1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicturePreview2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.SamplePanel.ResumeLayout(False)

@@ -54,17 +54,17 @@ Public Class PageLayoutForm
     Private Sub ShowStyle(ByVal s As RCS8.PrnStyle)
         Font0Combo.SelectedIndex = s.Font0Name
         Font1Combo.SelectedIndex = s.Font1Name
-        SpinZeroBox.Value = s.Font0Height
-        SpinOneBox.Value = s.Font0Pitch
-        SpinTwoBox.Value = s.Font1Height
-        SpinThreeBox.Value = s.Font1Pitch
+        Font0HeightBox.Value = s.Font0Height
+        Font0PitchBox.Value = s.Font0Pitch
+        Font1HeightBox.Value = s.Font1Height
+        Font1PitchBox.Value = s.Font1Pitch
         PageCheck.Checked = (s.Pages = 1)
         PagePositionCombo.SelectedIndex = s.PagePos
-        SpinSixBox.Value = s.Spacing
+        SpacingBox.Value = s.Spacing
         CenteringCheck.Checked = (s.Centering = 1)
         SectionCheck.Checked = (s.Section = 1)
-        SpinFourBox.Value = s.FirstIndent
-        CaptionSpinFive.Value = s.OthersIndent
+        FirstIndentBox.Value = s.FirstIndent
+        OthersIndentBox.Value = s.OthersIndent
         CmqFormCombo.SelectedIndex = s.FromCmdQ
         CapStyleCheck.Checked = (s.CapStyle = 1)
         LineSpaceCombo.SelectedIndex = s.LineSpac
@@ -82,25 +82,25 @@ Public Class PageLayoutForm
 
     '字下げするときだけ字下げ量を入力できる
     Private Sub SectionCheck_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        SpinFourBox.Enabled = SectionCheck.Checked
-        CaptionSpinFive.Enabled = SectionCheck.Checked
+        FirstIndentBox.Enabled = SectionCheck.Checked
+        OthersIndentBox.Enabled = SectionCheck.Checked
     End Sub
 
     '中央に配置するときは左余白を使わない
     Private Sub CenteringCheck_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        SpinSixBox.Enabled = Not CenteringCheck.Checked
+        SpacingBox.Enabled = Not CenteringCheck.Checked
     End Sub
 
     'コントロールの書式を保存して閉じる
     Private Sub OkButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim s As RCS8.PrnStyle
         setFont0Name = Font0Combo.SelectedIndex : setFont1Name = Font1Combo.SelectedIndex
-        setFont0Height = CInt(SpinZeroBox.Value) : setFont0Pitch = CInt(SpinOneBox.Value)
-        setFont1Height = CInt(SpinTwoBox.Value) : setFont1Pitch = CInt(SpinThreeBox.Value)
+        setFont0Height = CInt(Font0HeightBox.Value) : setFont0Pitch = CInt(Font0PitchBox.Value)
+        setFont1Height = CInt(Font1HeightBox.Value) : setFont1Pitch = CInt(Font1PitchBox.Value)
         setPages = If(PageCheck.Checked, 1, 0) : setPagePos = PagePositionCombo.SelectedIndex
-        setSpacing = CInt(SpinSixBox.Value) : setCentering = If(CenteringCheck.Checked, 1, 0)
-        setSection = If(SectionCheck.Checked, 1, 0) : setFirstIndent = CInt(SpinFourBox.Value)
-        setOthersIndent = CInt(CaptionSpinFive.Value) : setFromCmdQ = CmqFormCombo.SelectedIndex
+        setSpacing = CInt(SpacingBox.Value) : setCentering = If(CenteringCheck.Checked, 1, 0)
+        setSection = If(SectionCheck.Checked, 1, 0) : setFirstIndent = CInt(FirstIndentBox.Value)
+        setOthersIndent = CInt(OthersIndentBox.Value) : setFromCmdQ = CmqFormCombo.SelectedIndex
         setCapStyle = If(CapStyleCheck.Checked, 1, 0) : setLineSpac = LineSpaceCombo.SelectedIndex
         setLineWidth = LineWidthCombo.SelectedIndex
         s.Font0Name = setFont0Name : s.Font1Name = setFont1Name
