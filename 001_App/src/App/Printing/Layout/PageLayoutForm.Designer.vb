@@ -32,7 +32,7 @@ Partial Class PageLayoutForm
     Friend WithEvents PageCheck As System.Windows.Forms.CheckBox
     Friend WithEvents PageCheckLabel As System.Windows.Forms.Label
     Friend WithEvents OthersIndentBox As System.Windows.Forms.NumericUpDown
-    Friend WithEvents Margin4Label As System.Windows.Forms.Label
+    Friend WithEvents FirstIndentUnitLabel As System.Windows.Forms.Label
     Friend WithEvents OthersIndentLabel As System.Windows.Forms.Label
     Friend WithEvents SectionCheck As System.Windows.Forms.CheckBox
     Friend WithEvents LineSpaceCombo As System.Windows.Forms.ComboBox
@@ -46,12 +46,12 @@ Partial Class PageLayoutForm
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Font1Combo As System.Windows.Forms.ComboBox
-    Friend WithEvents Margin3Label As System.Windows.Forms.Label
-    Friend WithEvents Margin2Label As System.Windows.Forms.Label
+    Friend WithEvents Font1PitchUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents Font1HeightUnitLabel As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents Margin1Label As System.Windows.Forms.Label
+    Friend WithEvents Font0PitchUnitLabel As System.Windows.Forms.Label
     Friend WithEvents CancelButton As System.Windows.Forms.Button
-    Friend WithEvents Margin0Label As System.Windows.Forms.Label
+    Friend WithEvents Font0HeightUnitLabel As System.Windows.Forms.Label
     Friend WithEvents Font0Combo As System.Windows.Forms.ComboBox
     Friend WithEvents Font0HeightBox As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label2 As System.Windows.Forms.Label
@@ -91,19 +91,19 @@ Partial Class PageLayoutForm
         Me.Font0Combo = New System.Windows.Forms.ComboBox()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Font0HeightBox = New System.Windows.Forms.NumericUpDown()
-        Me.Margin0Label = New System.Windows.Forms.Label()
+        Me.Font0HeightUnitLabel = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Font0PitchBox = New System.Windows.Forms.NumericUpDown()
-        Me.Margin1Label = New System.Windows.Forms.Label()
+        Me.Font0PitchUnitLabel = New System.Windows.Forms.Label()
         Me.Label21 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Font1Combo = New System.Windows.Forms.ComboBox()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Font1HeightBox = New System.Windows.Forms.NumericUpDown()
-        Me.Margin2Label = New System.Windows.Forms.Label()
+        Me.Font1HeightUnitLabel = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.Font1PitchBox = New System.Windows.Forms.NumericUpDown()
-        Me.Margin3Label = New System.Windows.Forms.Label()
+        Me.Font1PitchUnitLabel = New System.Windows.Forms.Label()
         Me.CapStyleLabel = New System.Windows.Forms.Label()
         Me.CapStyleCheck = New System.Windows.Forms.CheckBox()
         Me.Label8 = New System.Windows.Forms.Label()
@@ -124,7 +124,7 @@ Partial Class PageLayoutForm
         Me.SectionCheck = New System.Windows.Forms.CheckBox()
         Me.Label10 = New System.Windows.Forms.Label()
         Me.FirstIndentBox = New System.Windows.Forms.NumericUpDown()
-        Me.Margin4Label = New System.Windows.Forms.Label()
+        Me.FirstIndentUnitLabel = New System.Windows.Forms.Label()
         Me.OthersIndentLabel = New System.Windows.Forms.Label()
         Me.OthersIndentBox = New System.Windows.Forms.NumericUpDown()
         Me.Label18 = New System.Windows.Forms.Label()
@@ -206,14 +206,14 @@ Partial Class PageLayoutForm
         Me.Font0HeightBox.Size = New System.Drawing.Size(60, 19)
         Me.Font0HeightBox.TabIndex = 4
         '
-        'Margin0Label
+        'Font0HeightUnitLabel
         '
-        Me.Margin0Label.AutoSize = True
-        Me.Margin0Label.Location = New System.Drawing.Point(176, 62)
-        Me.Margin0Label.Name = "Margin0Label"
-        Me.Margin0Label.Size = New System.Drawing.Size(17, 12)
-        Me.Margin0Label.TabIndex = 5
-        Me.Margin0Label.Text = "pt"
+        Me.Font0HeightUnitLabel.AutoSize = True
+        Me.Font0HeightUnitLabel.Location = New System.Drawing.Point(176, 62)
+        Me.Font0HeightUnitLabel.Name = "Font0HeightUnitLabel"
+        Me.Font0HeightUnitLabel.Size = New System.Drawing.Size(17, 12)
+        Me.Font0HeightUnitLabel.TabIndex = 5
+        Me.Font0HeightUnitLabel.Text = "pt"
         '
         'Label3
         '
@@ -233,14 +233,14 @@ Partial Class PageLayoutForm
         Me.Font0PitchBox.Size = New System.Drawing.Size(60, 19)
         Me.Font0PitchBox.TabIndex = 7
         '
-        'Margin1Label
+        'Font0PitchUnitLabel
         '
-        Me.Margin1Label.AutoSize = True
-        Me.Margin1Label.Location = New System.Drawing.Point(176, 88)
-        Me.Margin1Label.Name = "Margin1Label"
-        Me.Margin1Label.Size = New System.Drawing.Size(41, 12)
-        Me.Margin1Label.TabIndex = 8
-        Me.Margin1Label.Text = "0.1mm"
+        Me.Font0PitchUnitLabel.AutoSize = True
+        Me.Font0PitchUnitLabel.Location = New System.Drawing.Point(176, 88)
+        Me.Font0PitchUnitLabel.Name = "Font0PitchUnitLabel"
+        Me.Font0PitchUnitLabel.Size = New System.Drawing.Size(41, 12)
+        Me.Font0PitchUnitLabel.TabIndex = 8
+        Me.Font0PitchUnitLabel.Text = "0.1mm"
         '
         'Label21
         '
@@ -287,14 +287,14 @@ Partial Class PageLayoutForm
         Me.Font1HeightBox.Size = New System.Drawing.Size(60, 19)
         Me.Font1HeightBox.TabIndex = 13
         '
-        'Margin2Label
+        'Font1HeightUnitLabel
         '
-        Me.Margin2Label.AutoSize = True
-        Me.Margin2Label.Location = New System.Drawing.Point(176, 168)
-        Me.Margin2Label.Name = "Margin2Label"
-        Me.Margin2Label.Size = New System.Drawing.Size(17, 12)
-        Me.Margin2Label.TabIndex = 14
-        Me.Margin2Label.Text = "pt"
+        Me.Font1HeightUnitLabel.AutoSize = True
+        Me.Font1HeightUnitLabel.Location = New System.Drawing.Point(176, 168)
+        Me.Font1HeightUnitLabel.Name = "Font1HeightUnitLabel"
+        Me.Font1HeightUnitLabel.Size = New System.Drawing.Size(17, 12)
+        Me.Font1HeightUnitLabel.TabIndex = 14
+        Me.Font1HeightUnitLabel.Text = "pt"
         '
         'Label6
         '
@@ -314,14 +314,14 @@ Partial Class PageLayoutForm
         Me.Font1PitchBox.Size = New System.Drawing.Size(60, 19)
         Me.Font1PitchBox.TabIndex = 16
         '
-        'Margin3Label
+        'Font1PitchUnitLabel
         '
-        Me.Margin3Label.AutoSize = True
-        Me.Margin3Label.Location = New System.Drawing.Point(176, 194)
-        Me.Margin3Label.Name = "Margin3Label"
-        Me.Margin3Label.Size = New System.Drawing.Size(41, 12)
-        Me.Margin3Label.TabIndex = 17
-        Me.Margin3Label.Text = "0.1mm"
+        Me.Font1PitchUnitLabel.AutoSize = True
+        Me.Font1PitchUnitLabel.Location = New System.Drawing.Point(176, 194)
+        Me.Font1PitchUnitLabel.Name = "Font1PitchUnitLabel"
+        Me.Font1PitchUnitLabel.Size = New System.Drawing.Size(41, 12)
+        Me.Font1PitchUnitLabel.TabIndex = 17
+        Me.Font1PitchUnitLabel.Text = "0.1mm"
         '
         'CapStyleLabel
         '
@@ -510,14 +510,14 @@ Partial Class PageLayoutForm
         Me.FirstIndentBox.Size = New System.Drawing.Size(60, 19)
         Me.FirstIndentBox.TabIndex = 37
         '
-        'Margin4Label
+        'FirstIndentUnitLabel
         '
-        Me.Margin4Label.AutoSize = True
-        Me.Margin4Label.Location = New System.Drawing.Point(406, 176)
-        Me.Margin4Label.Name = "Margin4Label"
-        Me.Margin4Label.Size = New System.Drawing.Size(29, 12)
-        Me.Margin4Label.TabIndex = 38
-        Me.Margin4Label.Text = "文字"
+        Me.FirstIndentUnitLabel.AutoSize = True
+        Me.FirstIndentUnitLabel.Location = New System.Drawing.Point(406, 176)
+        Me.FirstIndentUnitLabel.Name = "FirstIndentUnitLabel"
+        Me.FirstIndentUnitLabel.Size = New System.Drawing.Size(29, 12)
+        Me.FirstIndentUnitLabel.TabIndex = 38
+        Me.FirstIndentUnitLabel.Text = "文字"
         '
         'OthersIndentLabel
         '
@@ -761,19 +761,19 @@ Partial Class PageLayoutForm
         Me.Controls.Add(Me.Font0Combo)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Font0HeightBox)
-        Me.Controls.Add(Me.Margin0Label)
+        Me.Controls.Add(Me.Font0HeightUnitLabel)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Font0PitchBox)
-        Me.Controls.Add(Me.Margin1Label)
+        Me.Controls.Add(Me.Font0PitchUnitLabel)
         Me.Controls.Add(Me.Label21)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.Font1Combo)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.Font1HeightBox)
-        Me.Controls.Add(Me.Margin2Label)
+        Me.Controls.Add(Me.Font1HeightUnitLabel)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Font1PitchBox)
-        Me.Controls.Add(Me.Margin3Label)
+        Me.Controls.Add(Me.Font1PitchUnitLabel)
         Me.Controls.Add(Me.CapStyleLabel)
         Me.Controls.Add(Me.CapStyleCheck)
         Me.Controls.Add(Me.Label8)
@@ -794,7 +794,7 @@ Partial Class PageLayoutForm
         Me.Controls.Add(Me.SectionCheck)
         Me.Controls.Add(Me.Label10)
         Me.Controls.Add(Me.FirstIndentBox)
-        Me.Controls.Add(Me.Margin4Label)
+        Me.Controls.Add(Me.FirstIndentUnitLabel)
         Me.Controls.Add(Me.OthersIndentLabel)
         Me.Controls.Add(Me.OthersIndentBox)
         Me.Controls.Add(Me.Label18)
