@@ -42,10 +42,10 @@ Partial Class ParameterForm
     Friend WithEvents OkButton As System.Windows.Forms.Button
     Friend WithEvents CancelButton As System.Windows.Forms.Button
     Friend WithEvents ShapePicture As System.Windows.Forms.PictureBox
-    Friend WithEvents LabelTwo As System.Windows.Forms.Label
-    Friend WithEvents LabelThree As System.Windows.Forms.Label
-    Friend WithEvents LabelFour As System.Windows.Forms.Label
-    Friend WithEvents LabelFive As System.Windows.Forms.Label
+    Friend WithEvents AreaLabel As System.Windows.Forms.Label
+    Friend WithEvents AreaValueLabel As System.Windows.Forms.Label
+    Friend WithEvents AreaUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents HintLabel As System.Windows.Forms.Label
     Friend WithEvents ShowAllCheck As System.Windows.Forms.CheckBox
     Friend WithEvents EditLink As System.Windows.Forms.LinkLabel
     Friend WithEvents DrawLink As System.Windows.Forms.LinkLabel
@@ -75,10 +75,10 @@ Partial Class ParameterForm
         Me.ParamLabel4 = New System.Windows.Forms.Label()
         Me.ParamBox4 = New System.Windows.Forms.TextBox()
         Me.UnitLabel4 = New System.Windows.Forms.Label()
-        Me.LabelTwo = New System.Windows.Forms.Label()
-        Me.LabelThree = New System.Windows.Forms.Label()
-        Me.LabelFour = New System.Windows.Forms.Label()
-        Me.LabelFive = New System.Windows.Forms.Label()
+        Me.AreaLabel = New System.Windows.Forms.Label()
+        Me.AreaValueLabel = New System.Windows.Forms.Label()
+        Me.AreaUnitLabel = New System.Windows.Forms.Label()
+        Me.HintLabel = New System.Windows.Forms.Label()
         Me.BothCheck = New System.Windows.Forms.CheckBox()
         Me.ShowAllCheck = New System.Windows.Forms.CheckBox()
         Me.EditLink = New System.Windows.Forms.LinkLabel()
@@ -280,41 +280,41 @@ Partial Class ParameterForm
         Me.UnitLabel4.TabIndex = 20
         Me.UnitLabel4.Text = "mm"
         '
-        'LabelTwo
+        'AreaLabel
         '
-        Me.LabelTwo.AutoSize = True
-        Me.LabelTwo.Location = New System.Drawing.Point(12, 330)
-        Me.LabelTwo.Name = "LabelTwo"
-        Me.LabelTwo.Size = New System.Drawing.Size(53, 12)
-        Me.LabelTwo.TabIndex = 21
-        Me.LabelTwo.Text = "断面積"
+        Me.AreaLabel.AutoSize = True
+        Me.AreaLabel.Location = New System.Drawing.Point(12, 330)
+        Me.AreaLabel.Name = "AreaLabel"
+        Me.AreaLabel.Size = New System.Drawing.Size(53, 12)
+        Me.AreaLabel.TabIndex = 21
+        Me.AreaLabel.Text = "断面積"
         '
-        'LabelThree
+        'AreaValueLabel
         '
-        Me.LabelThree.AutoSize = True
-        Me.LabelThree.Location = New System.Drawing.Point(128, 330)
-        Me.LabelThree.Name = "LabelThree"
-        Me.LabelThree.Size = New System.Drawing.Size(11, 12)
-        Me.LabelThree.TabIndex = 22
-        Me.LabelThree.Text = "0"
+        Me.AreaValueLabel.AutoSize = True
+        Me.AreaValueLabel.Location = New System.Drawing.Point(128, 330)
+        Me.AreaValueLabel.Name = "AreaValueLabel"
+        Me.AreaValueLabel.Size = New System.Drawing.Size(11, 12)
+        Me.AreaValueLabel.TabIndex = 22
+        Me.AreaValueLabel.Text = "0"
         '
-        'LabelFour
+        'AreaUnitLabel
         '
-        Me.LabelFour.AutoSize = True
-        Me.LabelFour.Location = New System.Drawing.Point(214, 330)
-        Me.LabelFour.Name = "LabelFour"
-        Me.LabelFour.Size = New System.Drawing.Size(29, 12)
-        Me.LabelFour.TabIndex = 23
-        Me.LabelFour.Text = "mm2"
+        Me.AreaUnitLabel.AutoSize = True
+        Me.AreaUnitLabel.Location = New System.Drawing.Point(214, 330)
+        Me.AreaUnitLabel.Name = "AreaUnitLabel"
+        Me.AreaUnitLabel.Size = New System.Drawing.Size(29, 12)
+        Me.AreaUnitLabel.TabIndex = 23
+        Me.AreaUnitLabel.Text = "mm2"
         '
-        'LabelFive
+        'HintLabel
         '
-        Me.LabelFive.AutoSize = True
-        Me.LabelFive.Location = New System.Drawing.Point(12, 352)
-        Me.LabelFive.Name = "LabelFive"
-        Me.LabelFive.Size = New System.Drawing.Size(200, 12)
-        Me.LabelFive.TabIndex = 24
-        Me.LabelFive.Text = "形状をダブルクリックして選択してください。"
+        Me.HintLabel.AutoSize = True
+        Me.HintLabel.Location = New System.Drawing.Point(12, 352)
+        Me.HintLabel.Name = "HintLabel"
+        Me.HintLabel.Size = New System.Drawing.Size(200, 12)
+        Me.HintLabel.TabIndex = 24
+        Me.HintLabel.Text = "形状をダブルクリックして選択してください。"
         '
         'BothCheck
         '
@@ -394,10 +394,10 @@ Partial Class ParameterForm
         Me.Controls.Add(Me.ParamLabel4)
         Me.Controls.Add(Me.ParamBox4)
         Me.Controls.Add(Me.UnitLabel4)
-        Me.Controls.Add(Me.LabelTwo)
-        Me.Controls.Add(Me.LabelThree)
-        Me.Controls.Add(Me.LabelFour)
-        Me.Controls.Add(Me.LabelFive)
+        Me.Controls.Add(Me.AreaLabel)
+        Me.Controls.Add(Me.AreaValueLabel)
+        Me.Controls.Add(Me.AreaUnitLabel)
+        Me.Controls.Add(Me.HintLabel)
         Me.Controls.Add(Me.BothCheck)
         Me.Controls.Add(Me.EditLink)
         Me.Controls.Add(Me.DrawLink)
