@@ -54,11 +54,7 @@ Public Module SteelData
 
     Public Selections(9) As Integer
     Public GradeRanks(2) As Integer
-    ''' <summary>
-    ''' The bound 38 equals MaxLoadCaseCount but is written as a literal, so changing the constant
-    ''' does not resize the array.
-    ''' </summary>
-    Public LookupIndices(38) As Integer
+    Public LookupIndices(MaxLoadCaseCount) As Integer
     Public BoltDiameterRanks(4) As Integer
 
 
