@@ -54,7 +54,7 @@ Public Class PrintPreviewForm
         StyleComboBox.DropDownStyle = ComboBoxStyle.DropDownList
 
         ' Index 4 is the last entry of zoomValue, so the preview opens at zoom 1.0.
-        curStyle = 4
+        curStyle = widthpercentsize
         currentZoom = curStyle
 
         '*****ページの設定
@@ -144,9 +144,9 @@ Public Class PrintPreviewForm
     '拡大ボタン押下時(現在の倍率を１段階上げる)
     Private Sub btnZoomIn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZoomInButton.Click
 
-        ' The limit 4 is the last index of zoomValue. The combo is updated instead of Zoom, so its
-        ' handler applies the value and the combo text stays in step.
-        If currentZoom < 4 Then
+        ' The combo is updated instead of Zoom, so its handler applies the value and the combo text
+        ' stays in step.
+        If currentZoom < widthpercentsize Then
             currentZoom = currentZoom + 1
         End If
 
