@@ -7,11 +7,9 @@ Public Class AboutForm
     End Sub
 
     Private Sub FormShowImage_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim WorkDataBuffer As String
         Dim ImageFullFilePath As String
         Me.ProductLabel.Text = g_strProjectName
-        WorkDataBuffer = My.Application.Info.Version.ToString
-        Me.VersionLabel.Text = "Version : " + WorkDataBuffer
+        Me.VersionLabel.Text = "Version : " + My.Application.Info.Version.ToString
         ImageFullFilePath = IO.Path.Combine(My.Application.Info.DirectoryPath, "splash.png")
         ' Image.FromFile throws if splash.png is missing beside the executable, and keeps the file
         ' locked while the image is in use.
