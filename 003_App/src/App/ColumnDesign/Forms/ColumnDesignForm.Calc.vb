@@ -422,7 +422,7 @@ Partial Class ColumnDesignForm
         LblWarning.Text = ""
         LblSection.Text = ""
         SetResultItem(r)
-        For i = 0 To i_MyDias_Size
+        For i = 0 To i_LblResf_Max
             lblResf(i).Text = LabelTexts(i)
             lblResf(i).ForeColor = If(LabelValues(i) = 0, Color.Black, Color.OrangeRed)
         Next i
@@ -452,7 +452,7 @@ Partial Class ColumnDesignForm
         Dim i As Integer
         Dim sMark() As String = {"FA", "FB", "FC", "FD"}
 
-        For i = 0 To i_MyDias_Size
+        For i = 0 To i_LblResf_Max
             LabelTexts(i) = ""
             LabelValues(i) = 0
         Next i

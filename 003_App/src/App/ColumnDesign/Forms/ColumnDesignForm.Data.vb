@@ -70,7 +70,7 @@ Partial Class ColumnDesignForm
 
         selDat = New DesignRecord() {NewRecord()}
         iMax = 1
-        For i = 0 To i_MyDias_Size
+        For i = 0 To i_LblResf_Max
             lblResf(i).Text = ""
         Next i
         LblWarning.Text = ""

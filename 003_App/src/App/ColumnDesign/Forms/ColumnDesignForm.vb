@@ -12,7 +12,7 @@ Public Class ColumnDesignForm
 
     Private Const str_New_Data = "新しいデータ"
     Private Const str_MuDai_Data = "無題"
-    Private Const i_MyDias_Size = 22
+    Private Const i_LblResf_Max = 22
     Private Const MENU_ITEM_AUTO As String = "自動設定"
     Private Const MENU_ITEM_DIRECT As String = "直接入力による"
     Private Const MENU_ITEM_STB As String = "指定なし"
