@@ -22,13 +22,13 @@ Public Class ColumnDesignForm
     ''' VB bounds are upper indices, so this holds 23 labels (0 to 22), one per LblResf0 to
     ''' LblResf22. LabelTexts and LabelValues use the same bound.
     ''' </summary>
-    Private lblResf(22) As Label
+    Private lblResf(i_LblResf_Max) As Label
     Private txtDatf(18) As TextBox
     Private txtDati(3) As TextBox
     ''' <summary>ラベルに入れる文字列</summary>
-    Public LabelTexts(22) As String
+    Public LabelTexts(i_LblResf_Max) As String
 
-    Public LabelValues(22) As Integer
+    Public LabelValues(i_LblResf_Max) As Integer
 
     Private iOrder() As Integer
 
