@@ -170,7 +170,7 @@ Partial Class ColumnDesignForm
 
 #Region "ヘルプ"
     Private Sub MnuHelpFile_Click(ByVal sender As Object, ByVal e As EventArgs)
-        Dim s As String = Path.Combine(Path.GetDirectoryName(Application.ExecutablePath), "FST7_TOOL.chm")
+        Dim s As String = Path.Combine(Path.GetDirectoryName(Application.ExecutablePath), Configuration.HelpFileName)
         If File.Exists(s) Then
             Help.ShowHelp(Me, s, HelpNavigator.TableOfContents)
         Else
