@@ -107,7 +107,7 @@ Partial Class ColumnDesignForm
         If s <> r.Name Then c += 1
         r.Name = s
         selDat(n) = r
-        jdat += c
+        iChanged += c
     End Sub
 
     ' The text boxes of the typed section: BH takes four sizes, the square tube D and t.

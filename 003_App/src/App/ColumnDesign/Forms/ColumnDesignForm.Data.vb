@@ -6,7 +6,7 @@ Partial Class ColumnDesignForm
     Private Const TOOL_ID As Integer = 6
 
     ' selDat(0) to selDat(iMax - 1) hold the records and idat is the one on screen (from 0);
-    ' jdat counts the edits not yet saved.
+    ' iChanged counts the edits not yet saved.
 
 #Region "データ構造"
     Private Function NewRecord() As DesignRecord
@@ -86,12 +86,12 @@ Partial Class ColumnDesignForm
     Private Sub ColumnDesignForm_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)
         ' The record on screen is stored first, so that edits not yet stored also count.
         PutCurData()
-        If jdat > 0 Then
+        If iChanged > 0 Then
             ' 0 saves, -1 cancels the close, any other answer closes without saving.
             Select Case ShowConfirm(1)
                 Case 0
                     MnuSave_Click(sender, e)
-                    If jdat > 0 Then e.Cancel = True
+                    If iChanged > 0 Then e.Cancel = True
                 Case -1
                     e.Cancel = True
             End Select
@@ -121,7 +121,7 @@ Partial Class ColumnDesignForm
         iFileMode = 0
         SetTitleBar()
         SetTitleList(0)
-        jdat = 0
+        iChanged = 0
         Return True
     End Function
 
@@ -198,7 +198,7 @@ Partial Class ColumnDesignForm
             ShowError(8)
             Return 0
         End Try
-        jdat = 0
+        iChanged = 0
         PutRecentFile(aPath, Configuration.RecentFilesKeyPath)
         Return 1
     End Function
@@ -220,7 +220,7 @@ Partial Class ColumnDesignForm
             ShowError(8)
             Return 0
         End Try
-        jdat = 0
+        iChanged = 0
         Return 1
     End Function
 
@@ -302,7 +302,7 @@ Partial Class ColumnDesignForm
         If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         PutCurData()
         ' A reply of 0 keeps the edited data and stops the open.
-        If jdat > 0 AndAlso ShowConfirm(2) = 0 Then Exit Sub
+        If iChanged > 0 AndAlso ShowConfirm(2) = 0 Then Exit Sub
         OpenData(OpenFileDialog1.FileName)
     End Sub
 
@@ -427,7 +427,7 @@ Partial Class ColumnDesignForm
             If keep.Count < iMax Then
                 selDat = keep.ToArray()
                 iMax = keep.Count
-                jdat += 1
+                iChanged += 1
                 SetTitleList(0)
             End If
         End If
@@ -453,7 +453,7 @@ Partial Class ColumnDesignForm
             Dim d(iMax - 1) As DesignRecord
             For i = 0 To iMax - 1
                 d(i) = selDat(iOrder(i))
-                If iOrder(i) <> i Then jdat += 1
+                If iOrder(i) <> i Then iChanged += 1
             Next i
             selDat = d
             SetTitleList(0)

@@ -3,7 +3,7 @@ Public Class ColumnDesignForm
 
     Private idat As Integer
     Private iMax As Integer = 1
-    Private jdat As Integer
+    Private iChanged As Integer
     Private selDat() As DesignRecord
     Private sFileName As String
     Private sFilePath As String
