@@ -56,10 +56,10 @@ Partial Class ColumnDesignForm
         ToolTip1.SetToolTip(LabelNL, "長期の軸力 (圧縮を正)")
         ToolTip1.SetToolTip(LabelNE, "地震時の軸力")
 
-        OpenFileDialog1.Filter = GetFilter(MENU_ITEM_CAL, TOOL_SERIES, TOOL_ID)
-        SaveFileDialog1.Filter = GetFilter(MENU_ITEM_CAL, TOOL_SERIES, TOOL_ID)
-        g_strProjectName = MENU_ITEM_CAL
-        pr_caption = MENU_ITEM_CAL
+        OpenFileDialog1.Filter = GetFilter(TOOL_NAME, TOOL_SERIES, TOOL_ID)
+        SaveFileDialog1.Filter = GetFilter(TOOL_NAME, TOOL_SERIES, TOOL_ID)
+        g_strProjectName = TOOL_NAME
+        pr_caption = TOOL_NAME
         PanelResult.BackColor = GetBackColor()
         pr_xw = 89
         pr_yw = 10
@@ -208,13 +208,13 @@ Partial Class ColumnDesignForm
         Try
             Using sw As New StreamWriter(aPath, False, System.Text.Encoding.UTF8)
                 PutDeclare(sw)
-                PutTagOpen(sw, MENU_ITEM_CAL, "", -1)
+                PutTagOpen(sw, TOOL_NAME, "", -1)
                 For i = 0 To iMax - 1
                     PutTagOpen(sw, "Record", "", 0)
                     WriteXml(sw, selDat(i))
                     PutTagClose(sw, "Record", 0)
                 Next i
-                PutTagClose(sw, MENU_ITEM_CAL, -1)
+                PutTagClose(sw, TOOL_NAME, -1)
             End Using
         Catch ex As Exception
             ShowError(8)
@@ -336,9 +336,9 @@ Partial Class ColumnDesignForm
 
     Private Sub SetTitleBar()
         If sFileName = "" Then
-            Me.Text = str_MuDai_Data & " - " & MENU_ITEM_CAL
+            Me.Text = str_MuDai_Data & " - " & TOOL_NAME
         Else
-            Me.Text = sFileName & " - " & MENU_ITEM_CAL
+            Me.Text = sFileName & " - " & TOOL_NAME
         End If
     End Sub
 #End Region

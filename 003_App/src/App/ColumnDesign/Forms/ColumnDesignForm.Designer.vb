@@ -2008,7 +2008,7 @@ Partial Class ColumnDesignForm
         Me.MainMenuStrip = Me.MenuStrip1
         Me.Name = "ColumnDesignForm"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = MENU_ITEM_CAL
+        Me.Text = TOOL_NAME
         Me.MenuStrip1.ResumeLayout(False)
         Me.MenuStrip1.PerformLayout()
         Me.ToolStrip1.ResumeLayout(False)

@@ -16,7 +16,7 @@ Public Class ColumnDesignForm
     Private Const MENU_ITEM_AUTO As String = "自動設定"
     Private Const MENU_ITEM_DIRECT As String = "直接入力による"
     Private Const MENU_ITEM_STB As String = "指定なし"
-    Private Const MENU_ITEM_CAL As String = "柱の設計"
+    Private Const TOOL_NAME As String = "柱の設計"
 
     ''' <summary>
     ''' VB bounds are upper indices, so this holds 23 labels (0 to 22), one per LblResf0 to
