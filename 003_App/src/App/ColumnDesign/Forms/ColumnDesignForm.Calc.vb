@@ -152,7 +152,7 @@ Partial Class ColumnDesignForm
         If nGroup < 0 Then
             CboMemb.Items.Add(MENU_ITEM_DIRECT)
         Else
-            CboMemb.Items.Add(MENU_ITEM_STB)
+            CboMemb.Items.Add(MENU_ITEM_NONE)
             For i = shape_index(nGroup, 0) To shape_index(nGroup, 1)
                 For j = 0 To 4
                     v(j) = shape_list(i, j)

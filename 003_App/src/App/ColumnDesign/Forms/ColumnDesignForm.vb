@@ -15,7 +15,7 @@ Public Class ColumnDesignForm
     Private Const i_LblResf_Max = 22
     Private Const MENU_ITEM_AUTO As String = "自動設定"
     Private Const MENU_ITEM_DIRECT As String = "直接入力による"
-    Private Const MENU_ITEM_STB As String = "指定なし"
+    Private Const MENU_ITEM_NONE As String = "指定なし"
     Private Const TOOL_NAME As String = "柱の設計"
 
     ''' <summary>
