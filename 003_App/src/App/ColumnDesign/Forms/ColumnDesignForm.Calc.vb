@@ -424,7 +424,7 @@ Partial Class ColumnDesignForm
         SetResultItem(r)
         For i = 0 To i_LblResf_Max
             lblResf(i).Text = LabelTexts(i)
-            lblResf(i).ForeColor = If(LabelValues(i) = 0, Color.Black, Color.OrangeRed)
+            lblResf(i).ForeColor = If(LabelFlags(i) = 0, Color.Black, Color.OrangeRed)
         Next i
         Select Case r.Kind
             Case 1
@@ -447,14 +447,14 @@ Partial Class ColumnDesignForm
         End Select
     End Sub
 
-    ' Fills LabelTexts and LabelValues (1 = shown in red) from a calculated record.
+    ' Fills LabelTexts and LabelFlags (1 = shown in red) from a calculated record.
     Private Sub SetResultItem(ByVal r As DesignRecord)
         Dim i As Integer
         Dim sMark() As String = {"FA", "FB", "FC", "FD"}
 
         For i = 0 To i_LblResf_Max
             LabelTexts(i) = ""
-            LabelValues(i) = 0
+            LabelFlags(i) = 0
         Next i
         If r.Kind <> 0 Then Exit Sub
 
@@ -463,17 +463,17 @@ Partial Class ColumnDesignForm
         For i = 0 To 7
             LabelTexts(i) = FloatToStr(r.Stresses(i), 1)
             LabelTexts(8 + i) = r.Ratios(i).ToString("0.00")
-            LabelValues(8 + i) = BoolToInt(r.Ratios(i) > 1)
+            LabelFlags(8 + i) = BoolToInt(r.Ratios(i) > 1)
         Next i
         For i = 0 To 3
             LabelTexts(16 + i) = FloatToStr(r.Stresses(8 + i), 1)
         Next i
         LabelTexts(20) = sMark(CInt(r.Stresses(12))) & " / " & sMark(CInt(r.Stresses(13)))
-        If r.Stresses(12) = 3 Or r.Stresses(13) = 3 Then LabelValues(20) = 1
+        If r.Stresses(12) = 3 Or r.Stresses(13) = 3 Then LabelFlags(20) = 1
         LabelTexts(21) = r.Ratios(8).ToString("0.00")
         LabelTexts(22) = If(r.Ratios(8) > 1, "NG", "OK")
-        LabelValues(21) = BoolToInt(r.Ratios(8) > 1)
-        LabelValues(22) = LabelValues(21)
+        LabelFlags(21) = BoolToInt(r.Ratios(8) > 1)
+        LabelFlags(22) = LabelFlags(21)
     End Sub
 #End Region
 

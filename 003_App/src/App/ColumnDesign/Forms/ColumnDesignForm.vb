@@ -20,7 +20,7 @@ Public Class ColumnDesignForm
 
     ''' <summary>
     ''' VB bounds are upper indices, so this holds 23 labels (0 to 22), one per LblResf0 to
-    ''' LblResf22. LabelTexts and LabelValues use the same bound.
+    ''' LblResf22. LabelTexts and LabelFlags use the same bound.
     ''' </summary>
     Private lblResf(i_LblResf_Max) As Label
     Private txtDatf(18) As TextBox
@@ -28,7 +28,7 @@ Public Class ColumnDesignForm
     ''' <summary>ラベルに入れる文字列</summary>
     Public LabelTexts(i_LblResf_Max) As String
 
-    Public LabelValues(i_LblResf_Max) As Integer
+    Public LabelFlags(i_LblResf_Max) As Integer
 
     Private iOrder() As Integer
 
