@@ -3,7 +3,7 @@ Public Class ColumnDesignForm
 
     Private idat As Integer
     Private iMax As Integer = 1
-    Private jdat As Integer
+    Private iChanged As Integer
     Private selDat() As DesignRecord
     Private sFileName As String
     Private sFilePath As String
@@ -12,23 +12,23 @@ Public Class ColumnDesignForm
 
     Private Const str_New_Data = "新しいデータ"
     Private Const str_MuDai_Data = "無題"
-    Private Const i_MyDias_Size = 22
+    Private Const i_LblResf_Max = 22
     Private Const MENU_ITEM_AUTO As String = "自動設定"
     Private Const MENU_ITEM_DIRECT As String = "直接入力による"
-    Private Const MENU_ITEM_STB As String = "指定なし"
-    Private Const MENU_ITEM_CAL As String = "柱の設計"
+    Private Const MENU_ITEM_NONE As String = "指定なし"
+    Private Const TOOL_NAME As String = "柱の設計"
 
     ''' <summary>
     ''' VB bounds are upper indices, so this holds 23 labels (0 to 22), one per LblResf0 to
-    ''' LblResf22. LabelTexts and LabelValues use the same bound.
+    ''' LblResf22. LabelTexts and LabelFlags use the same bound.
     ''' </summary>
-    Private lblResf(22) As Label
+    Private lblResf(i_LblResf_Max) As Label
     Private txtDatf(18) As TextBox
     Private txtDati(3) As TextBox
     ''' <summary>ラベルに入れる文字列</summary>
-    Public LabelTexts(22) As String
+    Public LabelTexts(i_LblResf_Max) As String
 
-    Public LabelValues(22) As Integer
+    Public LabelFlags(i_LblResf_Max) As Integer
 
     Private iOrder() As Integer
 

@@ -6,7 +6,7 @@ Partial Class ColumnDesignForm
     Private Const TOOL_ID As Integer = 6
 
     ' selDat(0) to selDat(iMax - 1) hold the records and idat is the one on screen (from 0);
-    ' jdat counts the edits not yet saved.
+    ' iChanged counts the edits not yet saved.
 
 #Region "データ構造"
     Private Function NewRecord() As DesignRecord
@@ -56,10 +56,10 @@ Partial Class ColumnDesignForm
         ToolTip1.SetToolTip(LabelNL, "長期の軸力 (圧縮を正)")
         ToolTip1.SetToolTip(LabelNE, "地震時の軸力")
 
-        OpenFileDialog1.Filter = GetFilter(MENU_ITEM_CAL, TOOL_SERIES, TOOL_ID)
-        SaveFileDialog1.Filter = GetFilter(MENU_ITEM_CAL, TOOL_SERIES, TOOL_ID)
-        g_strProjectName = MENU_ITEM_CAL
-        pr_caption = MENU_ITEM_CAL
+        OpenFileDialog1.Filter = GetFilter(TOOL_NAME, TOOL_SERIES, TOOL_ID)
+        SaveFileDialog1.Filter = GetFilter(TOOL_NAME, TOOL_SERIES, TOOL_ID)
+        g_strProjectName = TOOL_NAME
+        pr_caption = TOOL_NAME
         PanelResult.BackColor = GetBackColor()
         pr_xw = 89
         pr_yw = 10
@@ -70,7 +70,7 @@ Partial Class ColumnDesignForm
 
         selDat = New DesignRecord() {NewRecord()}
         iMax = 1
-        For i = 0 To i_MyDias_Size
+        For i = 0 To i_LblResf_Max
             lblResf(i).Text = ""
         Next i
         LblWarning.Text = ""
@@ -86,12 +86,12 @@ Partial Class ColumnDesignForm
     Private Sub ColumnDesignForm_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)
         ' The record on screen is stored first, so that edits not yet stored also count.
         PutCurData()
-        If jdat > 0 Then
+        If iChanged > 0 Then
             ' 0 saves, -1 cancels the close, any other answer closes without saving.
             Select Case ShowConfirm(1)
                 Case 0
                     MnuSave_Click(sender, e)
-                    If jdat > 0 Then e.Cancel = True
+                    If iChanged > 0 Then e.Cancel = True
                 Case -1
                     e.Cancel = True
             End Select
@@ -121,7 +121,7 @@ Partial Class ColumnDesignForm
         iFileMode = 0
         SetTitleBar()
         SetTitleList(0)
-        jdat = 0
+        iChanged = 0
         Return True
     End Function
 
@@ -198,7 +198,7 @@ Partial Class ColumnDesignForm
             ShowError(8)
             Return 0
         End Try
-        jdat = 0
+        iChanged = 0
         PutRecentFile(aPath, Configuration.RecentFilesKeyPath)
         Return 1
     End Function
@@ -208,19 +208,19 @@ Partial Class ColumnDesignForm
         Try
             Using sw As New StreamWriter(aPath, False, System.Text.Encoding.UTF8)
                 PutDeclare(sw)
-                PutTagOpen(sw, MENU_ITEM_CAL, "", -1)
+                PutTagOpen(sw, TOOL_NAME, "", -1)
                 For i = 0 To iMax - 1
                     PutTagOpen(sw, "Record", "", 0)
                     WriteXml(sw, selDat(i))
                     PutTagClose(sw, "Record", 0)
                 Next i
-                PutTagClose(sw, MENU_ITEM_CAL, -1)
+                PutTagClose(sw, TOOL_NAME, -1)
             End Using
         Catch ex As Exception
             ShowError(8)
             Return 0
         End Try
-        jdat = 0
+        iChanged = 0
         Return 1
     End Function
 
@@ -302,7 +302,7 @@ Partial Class ColumnDesignForm
         If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         PutCurData()
         ' A reply of 0 keeps the edited data and stops the open.
-        If jdat > 0 AndAlso ShowConfirm(2) = 0 Then Exit Sub
+        If iChanged > 0 AndAlso ShowConfirm(2) = 0 Then Exit Sub
         OpenData(OpenFileDialog1.FileName)
     End Sub
 
@@ -336,9 +336,9 @@ Partial Class ColumnDesignForm
 
     Private Sub SetTitleBar()
         If sFileName = "" Then
-            Me.Text = str_MuDai_Data & " - " & MENU_ITEM_CAL
+            Me.Text = str_MuDai_Data & " - " & TOOL_NAME
         Else
-            Me.Text = sFileName & " - " & MENU_ITEM_CAL
+            Me.Text = sFileName & " - " & TOOL_NAME
         End If
     End Sub
 #End Region
@@ -427,7 +427,7 @@ Partial Class ColumnDesignForm
             If keep.Count < iMax Then
                 selDat = keep.ToArray()
                 iMax = keep.Count
-                jdat += 1
+                iChanged += 1
                 SetTitleList(0)
             End If
         End If
@@ -453,7 +453,7 @@ Partial Class ColumnDesignForm
             Dim d(iMax - 1) As DesignRecord
             For i = 0 To iMax - 1
                 d(i) = selDat(iOrder(i))
-                If iOrder(i) <> i Then jdat += 1
+                If iOrder(i) <> i Then iChanged += 1
             Next i
             selDat = d
             SetTitleList(0)
