@@ -264,7 +264,7 @@ Partial Public Class frmMain
 
     Private Function FileToData(ByVal aPath As String) As Integer
         Dim ret As Integer
-        Dim datid As Short
+        Dim nvar As Short
         Dim i As Integer, tmp As Short
         Dim j As Integer, k As Integer
         Dim index() As Integer
@@ -282,7 +282,7 @@ Partial Public Class frmMain
 
         Try
             FileOpen(1, aPath, OpenMode.Binary, OpenAccess.Read)
-            FileGet(1, datid)
+            FileGet(1, nvar)
             FileGet(1, tmp)
             ' Dispatch on the second Short: the current ID reads the array directly, while id4 and
             ' id5 go to the older per-field layout.
@@ -290,7 +290,7 @@ Partial Public Class frmMain
                 ' 現時点の形式
                 FileGet(1, tmp)
                 FileGet(1, tmp)
-                Counter = datid
+                Counter = nvar
                 ' FileGet fills the array as it stands, so all Counter+1 slots and their inner
                 ' arrays are sized before the read.
                 For i = 0 To CInt(Counter)
