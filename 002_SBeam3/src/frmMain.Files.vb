@@ -293,7 +293,7 @@ Partial Public Class frmMain
                 Counter = nvar
                 ' FileGet fills the array as it stands, so all Counter+1 slots and their inner
                 ' arrays are sized before the read.
-                For i = 0 To CInt(Counter)
+                For i = 0 To Counter
                     InitData(i)
                 Next i
                 FileGet(1, Data)
