@@ -117,14 +117,11 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub SetTitle()
-        Dim s As String
-
         If (CurData <= Counter) Then
-            s = title
             ' While Tag is 0, cboTitle_SelectedIndexChanged ignores the event, so changing the
             ' item text does not trigger a record switch.
             cboTitle.Tag = 0
-            cboTitle.Items(CurData - 1) = s
+            cboTitle.Items(CurData - 1) = title
             cboTitle.Tag = 1
         End If
     End Sub
