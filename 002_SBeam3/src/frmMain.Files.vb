@@ -247,7 +247,7 @@ Partial Public Class frmMain
             FileClose(1)
             DataChanged = 0
             If aPath <> RecentFile Then
-                PutRecentFile(aPath, "Software\Structure\FreeStructure7\Tools\RecentFiles")
+                PutRecentFile(aPath, Configuration.RecentFilesKeyPath)
                 RecentFile = aPath
             End If
             ret = 1

@@ -458,7 +458,7 @@ Partial Public Class frmMain
         ' GetDirectoryName already ends a drive root with "\", so the separator is added only when
         ' it is missing.
         If Strings.Right(s, 1) <> "\" Then s = s & "\"  '末尾に\をつける
-        s = s & "FST7_TOOL.chm"
+        s = s & Configuration.HelpFileName
 
         If System.IO.File.Exists(s) Then
             Help.ShowHelp(Me, s, HelpNavigator.TableOfContents)
