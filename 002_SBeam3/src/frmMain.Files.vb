@@ -117,14 +117,11 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub SetTitle()
-        Dim s As String
-
         If (CurData <= Counter) Then
-            s = title
             ' While Tag is 0, cboTitle_SelectedIndexChanged ignores the event, so changing the
             ' item text does not trigger a record switch.
             cboTitle.Tag = 0
-            cboTitle.Items(CurData - 1) = s
+            cboTitle.Items(CurData - 1) = title
             cboTitle.Tag = 1
         End If
     End Sub
@@ -250,7 +247,7 @@ Partial Public Class frmMain
             FileClose(1)
             DataChanged = 0
             If aPath <> RecentFile Then
-                PutRecentFile(aPath, "Software\Structure\FreeStructure7\Tools\RecentFiles")
+                PutRecentFile(aPath, Configuration.RecentFilesKeyPath)
                 RecentFile = aPath
             End If
             ret = 1
@@ -264,7 +261,7 @@ Partial Public Class frmMain
 
     Private Function FileToData(ByVal aPath As String) As Integer
         Dim ret As Integer
-        Dim datid As Short
+        Dim nvar As Short
         Dim i As Integer, tmp As Short
         Dim j As Integer, k As Integer
         Dim index() As Integer
@@ -282,7 +279,7 @@ Partial Public Class frmMain
 
         Try
             FileOpen(1, aPath, OpenMode.Binary, OpenAccess.Read)
-            FileGet(1, datid)
+            FileGet(1, nvar)
             FileGet(1, tmp)
             ' Dispatch on the second Short: the current ID reads the array directly, while id4 and
             ' id5 go to the older per-field layout.
@@ -290,10 +287,10 @@ Partial Public Class frmMain
                 ' 現時点の形式
                 FileGet(1, tmp)
                 FileGet(1, tmp)
-                Counter = datid
+                Counter = nvar
                 ' FileGet fills the array as it stands, so all Counter+1 slots and their inner
                 ' arrays are sized before the read.
-                For i = 0 To CInt(Counter)
+                For i = 0 To Counter
                     InitData(i)
                 Next i
                 FileGet(1, Data)
