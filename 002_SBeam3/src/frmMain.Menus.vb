@@ -192,7 +192,7 @@ Partial Public Class frmMain
             Next
         Else 'データ選択出力の場合
             Dim s As New TitleSelectionForm()
-            s.Result = 2
+            s.Mode = 2
             s.ItemCount = Counter
             ReDim s.Titles(Counter)
             ReDim s.SelectedIndices(Counter)
@@ -314,7 +314,7 @@ Partial Public Class frmMain
         If Counter = 0 Then Exit Sub
 
         '削除データを選択
-        s.Result = Del_Mark
+        s.Mode = Del_Mark
         s.ItemCount = Counter                     '最大データ数
         ReDim s.Titles(Counter)
         ReDim s.SelectedIndices(Counter)

@@ -110,7 +110,7 @@ Public Class LibraryJobTests
 
     <Fact>
     Public Sub TitleSelectionSelectsAllClearsAllAndAnswers()
-        Dim f As New TitleSelectionForm() With {.Titles = {"A", "B", "C"}, .ItemCount = 3, .Result = 2}
+        Dim f As New TitleSelectionForm() With {.Titles = {"A", "B", "C"}, .ItemCount = 3, .Mode = 2}
         ReDim f.SelectedIndices(3)
         Dim r = RunModal(f, Sub()
                                 Assert.Equal(3, f.TitleList.Items.Count)
@@ -126,7 +126,7 @@ Public Class LibraryJobTests
         Assert.Equal(DialogResult.OK, r)
         Assert.Equal({1, 0, 1}, f.SelectedIndices.Take(3).ToArray())
 
-        Dim g As New TitleSelectionForm() With {.Titles = {"A"}, .ItemCount = 1, .Result = 1}
+        Dim g As New TitleSelectionForm() With {.Titles = {"A"}, .ItemCount = 1, .Mode = 1}
         ReDim g.SelectedIndices(1)
         r = RunModal(g, Sub()
                             Assert.Contains("削除", g.InfoLabel.Text)

@@ -4,7 +4,7 @@ Public Class TitleSelectionForm
     Public Titles() As String
     Public SelectedIndices() As Integer
     Public ItemCount As Integer
-    Public Result As Integer
+    Public Mode As Integer
 
     Public Sub New()
         InitializeComponent()
@@ -22,7 +22,7 @@ Public Class TitleSelectionForm
     Private Sub TitleSelectionForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
         If m_Filled Then Exit Sub
         m_Filled = True
-        Select Case Result
+        Select Case Mode
             Case 1
                 InfoLabel.Text = "削除するデータを選択してください。"
             Case 2

@@ -406,7 +406,7 @@ Partial Class ColumnDesignForm
         Dim s As New TitleSelectionForm()
 
         PutCurData()
-        s.Result = 1
+        s.Mode = 1
         s.ItemCount = iMax
         ReDim s.Titles(iMax)
         ReDim s.SelectedIndices(iMax)

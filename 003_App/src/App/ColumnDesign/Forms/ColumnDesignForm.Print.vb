@@ -19,7 +19,7 @@ Partial Class ColumnDesignForm
         ReDim pr_flag(iMax)
         If CStr(CType(sender, ToolStripItem).Tag) = "1" Then
             Dim s As New TitleSelectionForm()
-            s.Result = 2
+            s.Mode = 2
             s.ItemCount = iMax
             ReDim s.Titles(iMax)
             ReDim s.SelectedIndices(iMax)
