@@ -195,13 +195,13 @@ Partial Public Class frmMain
             s.Mode = 2
             s.ItemCount = Counter
             ReDim s.Titles(Counter)
-            ReDim s.SelectedIndices(Counter)
+            ReDim s.CheckedFlags(Counter)
             For Idx = 0 To Counter - 1
                 s.Titles(Idx) = Data(Idx).title
             Next
             If s.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 For Idx = 0 To Counter - 1
-                    pr_flag(Idx + 1) = s.SelectedIndices(Idx)
+                    pr_flag(Idx + 1) = s.CheckedFlags(Idx)
                 Next
                 s.Dispose()
             Else
@@ -317,7 +317,7 @@ Partial Public Class frmMain
         s.Mode = Del_Mark
         s.ItemCount = Counter                     '最大データ数
         ReDim s.Titles(Counter)
-        ReDim s.SelectedIndices(Counter)
+        ReDim s.CheckedFlags(Counter)
 
         For i = 0 To Counter - 1
             s.Titles(i) = Data(i).title
@@ -330,7 +330,7 @@ Partial Public Class frmMain
 
                 b = 0
                 For i = 0 To Counter - 1
-                    If s.SelectedIndices(i) = 0 Then
+                    If s.CheckedFlags(i) = 0 Then
                         b = b + 1    '有効データの数
                         ' Only records the user left unselected are written, in their original
                         ' order, so reading them back compacts the array.
@@ -339,7 +339,7 @@ Partial Public Class frmMain
                 Next
                 ' The record after the kept ones is written too, but only the first b records are
                 ' read back below.
-                FilePut(1, Data(s.SelectedIndices(Counter)))        '一番端は常に有効データ
+                FilePut(1, Data(s.CheckedFlags(Counter)))        '一番端は常に有効データ
                 FileClose(1)
 
                 '残ったデータを読み込む

@@ -27,7 +27,7 @@ Public Class LibraryJobTests
         Dim preview As New Global.Printing.PrintPreviewForm()
         preview.PreviewControl.Document = MakeDoc(1)
         Dim forms() As Form = {New JointCalc.Forms.MainForm(), New ShapeForms.ParameterForm(), preview, New Global.Dialogs.AboutForm(),
-            New TitleSelectionForm() With {.Titles = {}, .SelectedIndices = {}},
+            New TitleSelectionForm() With {.Titles = {}, .CheckedFlags = {}},
             New PageLayoutForm(), New ItemPickerForm() With {.Titles = {"A"}, .Codes = {0}}}
         PlaceSplash()
         Using New SavedPrnStyle()
@@ -111,7 +111,7 @@ Public Class LibraryJobTests
     <Fact>
     Public Sub TitleSelectionSelectsAllClearsAllAndAnswers()
         Dim f As New TitleSelectionForm() With {.Titles = {"A", "B", "C"}, .ItemCount = 3, .Mode = 2}
-        ReDim f.SelectedIndices(3)
+        ReDim f.CheckedFlags(3)
         Dim r = RunModal(f, Sub()
                                 Assert.Equal(3, f.TitleList.Items.Count)
                                 Assert.Contains("印刷", f.InfoLabel.Text)
@@ -124,17 +124,17 @@ Public Class LibraryJobTests
                                 f.OkButton.PerformClick()
                             End Sub)
         Assert.Equal(DialogResult.OK, r)
-        Assert.Equal({1, 0, 1}, f.SelectedIndices.Take(3).ToArray())
+        Assert.Equal({1, 0, 1}, f.CheckedFlags.Take(3).ToArray())
 
         Dim g As New TitleSelectionForm() With {.Titles = {"A"}, .ItemCount = 1, .Mode = 1}
-        ReDim g.SelectedIndices(1)
+        ReDim g.CheckedFlags(1)
         r = RunModal(g, Sub()
                             Assert.Contains("削除", g.InfoLabel.Text)
                             g.TitleList.SetItemChecked(0, True)
                             g.CancelButton.PerformClick()
                         End Sub)
         Assert.Equal(DialogResult.Cancel, r)
-        Assert.Equal(0, g.SelectedIndices(0))
+        Assert.Equal(0, g.CheckedFlags(0))
     End Sub
 
     <Fact>

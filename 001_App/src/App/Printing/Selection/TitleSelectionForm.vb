@@ -2,7 +2,7 @@ Namespace App.Printing.Selection
 Public Class TitleSelectionForm
 
     Public Titles() As String
-    Public SelectedIndices() As Integer
+    Public CheckedFlags() As Integer
     Public ItemCount As Integer
     Public Mode As Integer
 
@@ -36,7 +36,7 @@ Public Class TitleSelectionForm
     'チェックしたデータを 1、それ以外を 0 にする
     Private Sub OkButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         For i As Integer = 0 To TitleList.Items.Count - 1
-            SelectedIndices(i) = If(TitleList.GetItemChecked(i), 1, 0)
+            CheckedFlags(i) = If(TitleList.GetItemChecked(i), 1, 0)
         Next
         Me.DialogResult = DialogResult.OK
     End Sub

@@ -409,14 +409,14 @@ Partial Class ColumnDesignForm
         s.Mode = 1
         s.ItemCount = iMax
         ReDim s.Titles(iMax)
-        ReDim s.SelectedIndices(iMax)
+        ReDim s.CheckedFlags(iMax)
         For i = 0 To iMax - 1
             s.Titles(i) = selDat(i).Name
         Next i
         If s.ShowDialog() = DialogResult.OK AndAlso ShowConfirm(3) = 1 Then
             Dim keep As New List(Of DesignRecord)
             For i = 0 To iMax - 1
-                If s.SelectedIndices(i) = 0 Then keep.Add(selDat(i))
+                If s.CheckedFlags(i) = 0 Then keep.Add(selDat(i))
             Next i
             ' At least one record stays: deleting every record leaves a new one.
             If keep.Count = 0 Then

@@ -22,13 +22,13 @@ Partial Class ColumnDesignForm
             s.Mode = 2
             s.ItemCount = iMax
             ReDim s.Titles(iMax)
-            ReDim s.SelectedIndices(iMax)
+            ReDim s.CheckedFlags(iMax)
             For i = 0 To iMax - 1
                 s.Titles(i) = selDat(i).Name
             Next i
             Dim ok As Boolean = s.ShowDialog() = DialogResult.OK
             For i = 0 To iMax - 1
-                pr_flag(i + 1) = s.SelectedIndices(i)
+                pr_flag(i + 1) = s.CheckedFlags(i)
             Next i
             s.Dispose()
             If Not ok Then Exit Sub
